@@ -1,0 +1,351 @@
+Option Explicit On
+Option Strict On
+Imports MySql.Data.MySqlClient
+
+Partial Public Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    'Application Data
+    Private XMoveCrd As Short
+    Private YMoveCrd As Short
+    Private processNum As Short
+
+    Friend WithEvents txbTDSN As System.Windows.Forms.TextBox
+    Friend WithEvents txbDate As System.Windows.Forms.TextBox
+    Friend WithEvents txbGrade As System.Windows.Forms.TextBox
+    Friend WithEvents txbFreq As System.Windows.Forms.TextBox
+    Friend WithEvents nudSaveCk As System.Windows.Forms.NumericUpDown
+
+    Private Sub IQCReCount()
+        txbDayCount.Text = CStr(Val(txbDayCount.Text) + 1)
+        If TestError = False Then
+            txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
+        Else
+            txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
+        End If
+    End Sub
+    Private Sub RFReCount()
+        If dupDATA = 0 Then
+            txbDayCount.Text = CStr(Val(txbDayCount.Text) + 1)
+            If processNum = 23 Or processNum = 27 Then
+                txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
+            Else
+                txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
+            End If
+        Else
+            If CDbl(TDDataSet(0)) = 24 Or CDbl(TDDataSet(0)) = 28 Then
+                If processNum = 23 Or processNum = 27 Then
+                    txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
+                    txbNgCount.Text = CStr(Val(txbNgCount.Text) - 1)
+                End If
+            Else
+                If processNum = 24 Or processNum = 28 Then
+                    txbOkCount.Text = CStr(Val(txbOkCount.Text) - 1)
+                    txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
+                End If
+            End If
+        End If
+    End Sub
+    Private Function CountUpdate() As Boolean
+        If formType = 7 Then
+            DBCmd = "UPDATE " & pd1CntTableNow & " SET PD1_AltoCnt = '" & txbDayCount.Text & "', PD1_AltoOkCnt = '" & txbOkCount.Text & _
+                "', PD1_AltoNgCnt = '" & txbNgCount.Text & "' WHERE PD1_Date = '" & NowDate & "'"
+        ElseIf formType = 5 Then
+            DBCmd = "UPDATE " & pd1CntTableNow & " SET PD1_MaxHFTotalCnt = '" & txbDayCount.Text & "', PD1_MaxHFOkCnt = '" & txbOkCount.Text & _
+                "', PD1_MaxHFNgCnt = '" & txbNgCount.Text & "' WHERE PD1_Date = '" & NowDate & "'"
+        ElseIf formType = 6 Then
+            DBCmd = "UPDATE " & pd1CntTableNow & " SET PD1_MaxRFTotalCnt = '" & txbDayCount.Text & "', PD1_MaxRFOkCnt = '" & txbOkCount.Text & _
+                "', PD1_MaxRFNgCnt = '" & txbNgCount.Text & "' WHERE PD1_Date = '" & NowDate & "'"
+        ElseIf formType = 1 Then
+            DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_MAXTotalCnt = '" & txbDayCount.Text & "', IQC_MAXOkCnt = '" & txbOkCount.Text & _
+                "', IQC_MAXNgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
+        ElseIf formType = 3 Then
+            DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_ALTOTotalCnt = '" & txbDayCount.Text & "', IQC_ALTOOkCnt = '" & txbOkCount.Text & _
+                "', IQC_ALTONgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
+        ElseIf formType = 2 Then
+            DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_EFFECTTotalCnt = '" & txbDayCount.Text & "', IQC_EFFECTOkCnt = '" & txbOkCount.Text & _
+                "', IQC_EFFECTNgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
+        End If
+        If DBCommand(DBCmd) = True Then
+            Return False
+        Else
+            Return True
+        End If
+    End Function
+    Private Function TDDataSearch() As Boolean
+        MeasureTimeFunc(True)
+        If TDExist() = True Then
+            TDCompare()
+            If TDTestNG() = True Then
+                MsgBox("해당 시리얼 번호는 데이터가 존재하지 않습니다. TD 수입검사 진행 여부를 확인하여 주십시오.", MsgBoxStyle.Critical, Program_Name & Program_Version)
+                MeasureTimeFunc(False)
+                Return True
+            Else
+                If CDbl(TDDataSet(0)) = 1 Then
+                    MsgBox("전류측정을 진행하지 않은 TD 시리얼 번호입니다. 전류측정을 진행하여 주십시오.", MsgBoxStyle.Critical, Program_Name & Program_Version)
+                    MeasureTimeFunc(False)
+                    Return True
+                Else
+                    txbTDSN.Text = TestData.Test_Serial
+                    txbTDSN.Refresh()
+                    txbDate.Text = TDDataSet(1)
+                    txbDate.Refresh()
+                    txbFreq.Text = TDDataSet(2)
+                    txbFreq.Refresh()
+                    txbGrade.Text = TDDataSet(3)
+                    txbGrade.Refresh()
+                    txbWindow.AppendText("TD Data Time(s) : " & CStr(MeasureTimeFunc(False)) & vbCrLf)
+                    Return False
+                End If
+            End If
+        Else
+            MsgBox("TD 데이터가 존재하지 않습니다. 성적서를 등록하여 주십시오.", MsgBoxStyle.Exclamation, Program_Name & Program_Version)
+            MeasureTimeFunc(False)
+            Return True
+        End If
+    End Function
+    Private Sub ImageLocation(ColorCode As Short, NowNum As Short, ReCnt As Integer)
+        XMoveCrd = 0
+        YMoveCrd = 0
+        Select Case NowNum
+            Case 0
+                XMoveCrd = LedCoordinate(ColorCode, 0)
+                YMoveCrd = LedCoordinate(ColorCode, 1)
+            Case 1
+                XMoveCrd = CShort(LedCoordinate(ColorCode, 0) + ReCnt)
+                YMoveCrd = LedCoordinate(ColorCode, 1)
+            Case 2
+                XMoveCrd = LedCoordinate(ColorCode, 0)
+                YMoveCrd = CShort(LedCoordinate(ColorCode, 1) + ReCnt)
+            Case 3
+                XMoveCrd = CShort(LedCoordinate(ColorCode, 0) - ReCnt)
+                YMoveCrd = LedCoordinate(ColorCode, 1)
+            Case 4
+                XMoveCrd = LedCoordinate(ColorCode, 0)
+                YMoveCrd = CShort(LedCoordinate(ColorCode, 1) - ReCnt)
+            Case 5
+                XMoveCrd = CShort(LedCoordinate(ColorCode, 0) + ReCnt)
+                YMoveCrd = CShort(LedCoordinate(ColorCode, 1) - ReCnt)
+            Case 6
+                XMoveCrd = CShort(LedCoordinate(ColorCode, 0) + ReCnt)
+                YMoveCrd = CShort(LedCoordinate(ColorCode, 1) + ReCnt)
+            Case 7
+                XMoveCrd = CShort(LedCoordinate(ColorCode, 0) - ReCnt)
+                YMoveCrd = CShort(LedCoordinate(ColorCode, 1) + ReCnt)
+            Case 8
+                XMoveCrd = CShort(LedCoordinate(ColorCode, 0) - ReCnt)
+                YMoveCrd = CShort(LedCoordinate(ColorCode, 1) - ReCnt)
+        End Select
+        If XMoveCrd < 0 Then XMoveCrd = 0
+        If YMoveCrd < 0 Then YMoveCrd = 0
+        If XMoveCrd > 640 Then XMoveCrd = 640
+        If YMoveCrd > 480 Then YMoveCrd = 480
+    End Sub
+    Private Sub SuccessRunning()
+        textRunning(TestStep).Text = "O K"
+        textRunning(TestStep).BackColor = Color.Green
+    End Sub
+    Private Sub ErrorRunning()
+        textRunning(TestStep).Text = "F A I L"
+        textRunning(TestStep).BackColor = Color.Red
+    End Sub
+    Private Sub TestRunningState(ByVal stateType As Short, ByVal bColor As Color)
+        Dim targetLamp As New TextBox
+        Dim result As Boolean = True
+        Select Case TestStep
+            Case 12
+                If formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSFirm
+                Else
+                    result = False
+                End If
+            Case 5
+                If formType = 5 Then
+                    targetLamp = txbBat
+                ElseIf formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSBat
+                Else
+                    result = False
+                End If
+            Case 6
+                If formType = 5 Then
+                    targetLamp = txbTemp
+                ElseIf formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSTemp
+                Else
+                    result = False
+                End If
+            Case 1
+                If formType = 5 Then
+                    targetLamp = txbHFresult
+                ElseIf formType = 1 Or formType = 2 Then
+                    targetLamp = txbIQCHF
+                ElseIf formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSHifu
+                Else
+                    result = False
+                End If
+            Case 2
+                If formType = 6 Then
+                    targetLamp = txbRFresult
+                ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+                    targetLamp = txbAlIQCRF
+                ElseIf formType = 1 Then
+                    targetLamp = txbIQCRF
+                Else
+                    result = False
+                End If
+            Case 3
+                If formType = 6 Then
+                    targetLamp = txbMCresult
+                Else
+                    result = False
+                End If
+            Case 4
+                If formType = 6 Then
+                    targetLamp = txbEPresult
+                ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+                    targetLamp = txbAlIQCEP
+                ElseIf formType = 1 Then
+                    targetLamp = txbIQCEP
+                Else
+                    result = False
+                End If
+            Case 7
+                If formType = 5 Then
+                    targetLamp = txbTDreg
+                ElseIf formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSWrite
+                Else
+                    result = False
+                End If
+            Case 9
+                If formType = 5 Then
+                    targetLamp = txbDBreg
+                Else
+                    result = False
+                End If
+            Case 10
+                If formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSWrite_2
+                Else
+                    result = False
+                End If
+            Case 11
+                If formType = 4 Or formType = 8 Then
+                    targetLamp = txbDSWrite_3
+                Else
+                    result = False
+                End If
+            Case Else
+                result = False
+        End Select
+        If result = True Then
+            targetLamp.Text = testState(stateType)
+            targetLamp.BackColor = bColor
+            targetLamp.Refresh()
+        End If
+    End Sub
+    Private Sub FailMain()
+        txbBarcode.Text = " 불  합  격"
+        txbBarcode.BackColor = Color.Red
+        txbBarcode.Refresh()
+    End Sub
+    Private Sub SuccessMain()
+        txbBarcode.Text = " 합  격"
+        txbBarcode.BackColor = Color.Green
+        txbBarcode.Refresh()
+    End Sub
+    Private Sub MainTextChange(ByVal ChangeText As String)
+        txbBarcode.Text = ChangeText
+        txbBarcode.BackColor = Color.GreenYellow
+        txbBarcode.Refresh()
+    End Sub
+    Private Shared Function SqlLiteral(ByVal value As String) As String
+        If value Is Nothing Then Return String.Empty
+        Return MySqlHelper.EscapeString(value)
+    End Function
+    Private Sub delay_run(ByVal millisecond As Double)
+        Dim x As Date
+        x = Now.AddSeconds(millisecond / 1000.0)
+        While Now <= x
+            Application.DoEvents()
+        End While
+    End Sub
+    Private Function dbAltoSave() As Boolean
+        Dim isExist As Boolean
+        If formType = 7 Then
+            MeasureTimeFunc(True)
+            MainTextChange("DB입력중..")
+            TestStep = 9
+            TestRunningState(0, Color.Yellow)
+            Dim serialNo As String = SqlLiteral(TestData.Test_Serial)
+            Dim firmware As String = SqlLiteral(TestData.Test_Firmware)
+            DBCmd = "SELECT EXISTS(SELECT 1 FROM " & rfTableNow & " WHERE PV_SN='" & serialNo & "') AS A;"
+            isExist = CBool(DBQueryScalar(DBCmd))
+            If isExist = True Then
+                DBCmd = "UPDATE " & rfTableNow & " SET TestDate='" & NowDate & "',TestTime='" & NowTime & "',RF_R1Vrms='" & TestData.Test_RFVRMS(0) & _
+                "',RF_R1Freq='" & CInt(TestData.Test_RFFreq(0)) & "',RF_R2Vrms='" & TestData.Test_RFVRMS(1) & _
+                "',RF_R2Freq='" & CInt(TestData.Test_RFFreq(1)) & "',RF_R3Vrms='" & TestData.Test_RFVRMS(2) & "',RF_R3Freq='" & CInt(TestData.Test_RFFreq(2)) & _
+                "',EP_R1Vpp='" & TestData.Test_EPVpp(0) & "',EP_R1Freq='" & TestData.Test_EPFreq(0) & "',EP_R1PWidth='" & TestData.Test_EPPWidth(0) & _
+                "',EP_R1NWidth='" & TestData.Test_EPNWidth(0) & "',EP_R2Vpp='" & TestData.Test_EPVpp(1) & "',EP_R2Freq='" & TestData.Test_EPFreq(1) & _
+                "',EP_R2PWidth='" & TestData.Test_EPPWidth(1) & "',EP_R2NWidth='" & TestData.Test_EPNWidth(1) & "',EP_R3Vpp='" & TestData.Test_EPVpp(2) & _
+                "',EP_R3Freq='" & TestData.Test_EPFreq(2) & "',EP_R3PWidth='" & TestData.Test_EPPWidth(2) & "',EP_R3NWidth='" & TestData.Test_EPNWidth(2) & _
+                "' WHERE PV_SN = '" & serialNo & "'"
+                If TestError = False Then
+                    processNum = 28
+                Else
+                    processNum = 27
+                End If
+            Else
+                DBCmd = "INSERT INTO " & rfTableNow & "(PV_SN,TestDate,TestTime,RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq,EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," & _
+                    "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth,EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth) VALUE ('" & serialNo & "','" & _
+                    NowDate & "','" & NowTime & "','" & TestData.Test_RFVRMS(0) & "','" & CInt(TestData.Test_RFFreq(0)) & "','" & TestData.Test_RFVRMS(1) & "','" & CInt(TestData.Test_RFFreq(1)) & _
+                    "','" & TestData.Test_RFVRMS(2) & "','" & CInt(TestData.Test_RFFreq(2)) & "','" & TestData.Test_EPVpp(0) & "','" & TestData.Test_EPFreq(0) & _
+                    "','" & TestData.Test_EPPWidth(0) & "','" & TestData.Test_EPNWidth(0) & "','" & TestData.Test_EPVpp(1) & "','" & TestData.Test_EPFreq(1) & _
+                    "','" & TestData.Test_EPPWidth(1) & "','" & TestData.Test_EPNWidth(1) & "','" & TestData.Test_EPVpp(2) & "','" & TestData.Test_EPFreq(2) & _
+                    "','" & TestData.Test_EPPWidth(2) & "','" & TestData.Test_EPNWidth(2) & "')"
+                If TestError = False Then
+                    processNum = 24
+                Else
+                    processNum = 23
+                End If
+            End If
+            txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(processNum) & vbCrLf)
+            If DBCommand(DBCmd) = False Then GoTo g02
+            If TDDataSet(0) = "11" Then
+                DBCmd = "INSERT INTO " & NonTDTableNow & "(TestStep,PV_SN,P1_DateTime,Fw_Ver,DivTemp,CtTemp,BatteryLv) VALUES('" & CStr(processNum) & "','" & _
+                    serialNo & "','" & NowDate & " " & NowTime & "','" & firmware & "','" & TestData.Test_Temperature(0) & "','" & TestData.Test_Temperature(1) & "','" & TestData.Test_Battery & "')"
+                txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
+                If DBCommand(DBCmd) = False Then GoTo g02
+            Else
+                Dim nextSave As Boolean = False
+                For i As Decimal = 1 To nudSaveCk.Value Step 1
+                    nextSave = False
+                    DBCmd = "UPDATE " & NonTDTableNow & " SET TestStep = '" & CStr(processNum) & "', P1_DateTime = '" & NowDate & " " & NowTime & "', Fw_Ver = '" & firmware & "', " & _
+                        "DivTemp = '" & TestData.Test_Temperature(0) & "', CtTemp = '" & TestData.Test_Temperature(1) & "', BatteryLv = '" & TestData.Test_Battery & "' WHERE PV_SN = '" & serialNo & "'"
+                    txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
+                    If DBCommand(DBCmd) = False Then GoTo g02
+                    DBCmd = "SELECT TestStep FROM " & NonTDTableNow & " WHERE PV_SN = '" & serialNo & "'"
+                    Dim nowStep As Short = CShort(DBQueryScalar(DBCmd))
+                    txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(nowStep) & "//" & CStr(processNum) & vbCrLf)
+                    If nowStep = processNum Then
+                        nextSave = True
+                        Exit For
+                    End If
+                Next
+                If nextSave = False Then GoTo g02
+            End If
+            txbWindow.AppendText("DataBase Save Full Time : " & CStr(MeasureTimeFunc(False)) & vbCrLf)
+            TestRunningState(2, Color.Green)
+        End If
+        Return True
+g02:
+        txbWindow.AppendText("DataBase Save FAIL" & vbCrLf)
+        MeasureTimeFunc(False)
+        TestRunningState(1, Color.Red)
+        TestError = False
+        Return False
+    End Function
+
+End Class
