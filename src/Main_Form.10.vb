@@ -54,13 +54,13 @@ Partial Public Class Main_Form
                     "EP_3Vpp,EP_3Freq,EP_3PWidth,EP_3NWidth,Test_Result"
                 ' Month and day are not zero-padded, so month 3, day 5 gives "_3_5_" in the name,
                 ' and files do not sort by name in date order.
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_ALL.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALL.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 5
                 CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_HF.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_HF.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 6
@@ -70,7 +70,7 @@ Partial Public Class Main_Form
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_RF.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_RF.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 3
@@ -79,7 +79,7 @@ Partial Public Class Main_Form
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_ALTOIQC.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOIQC.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 7
@@ -88,7 +88,7 @@ Partial Public Class Main_Form
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_ALTOPD.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOPD.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 1
@@ -98,13 +98,13 @@ Partial Public Class Main_Form
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_IQC.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 2
                 CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_IQC.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 9
@@ -114,14 +114,14 @@ Partial Public Class Main_Form
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_COMPANY.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_COMPANY.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 4, 8 'D
                 CSVgroup1 =
                     "TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
                     "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & Day(Now()) & "_DS_HF.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_DS_HF.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case Else
@@ -179,7 +179,7 @@ EH:
         End If
     End Sub
 
-    Private Sub btnWebCam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnWebCam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWebCam.Click
         ' The button text doubles as its state: "스캔" lists cameras and switches to "연결", and "연결"
         ' stores the selected index.
         If btnWebCam.Text = "스캔" Then
@@ -325,7 +325,7 @@ EH:
         txbBarcode.Focus()
     End Sub
 
-    Private Sub chkAdmin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkAdmin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAdmin.CheckedChanged
         If chkAdmin.Checked = True Then
             Button1.Visible = True
         Else
@@ -386,24 +386,24 @@ EH:
             ' Item(6) below depend on this column order.
             DBCmd = "SELECT DeviceTypeCode, CartTypeName, TDUseYn, HifuUseYn, RfUseYn, EpUseYn, McUseYn FROM " & ApplyModelInfoDB & " WHERE ModelCode = '" & MySqlHelper.EscapeString(ModelCode) & "' LIMIT 1"
             If DBQueryReader(DBCmd) Then
-                DeviceTypeCode = sqlDataQuery.Item(0)
-                CartTypeName = sqlDataQuery.Item(1)
-                If sqlDataQuery.Item(2) = "Y" Then
+                DeviceTypeCode = sqlDataQuery(0)
+                CartTypeName = sqlDataQuery(1)
+                If sqlDataQuery(2) = "Y" Then
                     TDUseYn = True
                 End If
-                If sqlDataQuery.Item(3) = "Y" Then
+                If sqlDataQuery(3) = "Y" Then
                     HifuUseYn = True
                     checkBoxHfUse.Checked = True
                 End If
-                If sqlDataQuery.Item(4) = "Y" Then
+                If sqlDataQuery(4) = "Y" Then
                     RfUseYn = True
                     checkBoxRfUse.Checked = True
                 End If
-                If sqlDataQuery.Item(5) = "Y" Then
+                If sqlDataQuery(5) = "Y" Then
                     EpUseYn = True
                     checkBoxEpUse.Checked = True
                 End If
-                If sqlDataQuery.Item(6) = "Y" Then
+                If sqlDataQuery(6) = "Y" Then
                     McUseYn = True
                     checkBoxMcUse.Checked = True
                 End If

@@ -363,5 +363,22 @@ EndLine:
         End If
     End Function
 
+    Private Sub StartClear()
+    End Sub
+
+    Private Sub btnRun_Click(sender As Object, e As EventArgs) Handles btnRun.Click
+    End Sub
+
+    Private Function AltoDataSetting() As Boolean
+    End Function
+
+    Private Function DataWriteAL() As Boolean
+    End Function
+
+    Private Function CountChanage() As Boolean
+    End Function
+
+    Private Function BuzzerTestFunc(buzzNum As Short) As Boolean
+    End Function
 #End Region
 End Class

@@ -194,7 +194,7 @@ Partial Public Class Main_Form
     End Function
 
     Private Function DBSave() As Boolean
-        MeasureTime(True)
+        MeasureTimeFunc(True)
 
         Dim NowDate As String = Format(Now, "yyyy") & "-" & Format(Now, "MM") & "-" & Format(Now, "dd")
         Dim NowTime As String = Format(Now, "HH") & ":" & Format(Now, "mm") & ":" & Format(Now, "ss")
@@ -303,8 +303,8 @@ Partial Public Class Main_Form
             If TestStepNum = 23 Then Exit For
         Next
         '----------완료 후 출력-----------'
-        txbWindow.AppendText("[" & MeasureTime(False) & "ms] DataBase Save : Success" & vbCrLf)
-        MeasureTime(True)
+        txbWindow.AppendText("[" & MeasureTimeFunc(False) & "ms] DataBase Save : Success" & vbCrLf)
+        MeasureTimeFunc(True)
 
         CsvAddData = NowDate & "," & NowTime & "," & TestData.Test_Serial & "," &
                 TestData.Test_Firmware & "," &
@@ -328,23 +328,23 @@ Partial Public Class Main_Form
             txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
             Return True
         End If
-        txbWindow.AppendText("[" & MeasureTime(False) & "ms] CSV Data Save : Success" & vbCrLf)
+        txbWindow.AppendText("[" & MeasureTimeFunc(False) & "ms] CSV Data Save : Success" & vbCrLf)
 
         Return False
     End Function
 
 #End Region
 #Region "Option Setting"
-    Private Sub btnEnd_Click(sender As Object, e As EventArgs)
+    Private Sub btnEnd_Click(sender As Object, e As EventArgs) Handles btnEnd.Click
         End
     End Sub
-    Private Sub btnSetup_Click(sender As Object, e As EventArgs)
+    Private Sub btnSetup_Click(sender As Object, e As EventArgs) Handles btnSetup.Click
         pnOption.Location = New Point(6, 1)
 
         pnMain.Visible = False
         pnOption.Visible = True
     End Sub
-    Private Sub btnOpExit_Click(sender As Object, e As EventArgs)
+    Private Sub btnOpExit_Click(sender As Object, e As EventArgs) Handles btnOpExit.Click
         pnMain.Location = New Point(6, 1)
 
         pnMain.Visible = True

@@ -403,7 +403,7 @@ Partial Public Class Main_Form
     ''' <summary>
     ''' A name or ID made only of spaces is rejected, but the stored text keeps any spaces it has.
     ''' </summary>
-    Private Sub btnScRg_Click(sender As Object, e As EventArgs)
+    Private Sub btnScRg_Click(sender As Object, e As EventArgs) Handles btnScRg.Click
         If txbRgScName.Text.Replace(" ", "") = "" Then      '장비 명이 공백일 경우
             MsgBox("장비명을 입력하지 않았습니다.", MsgBoxStyle.Exclamation)
         ElseIf txbRgScID.Text.Replace(" ", "") = "" Then    '장비 ID가 공백일 경우
@@ -425,7 +425,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub cbbScopeID_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbbScopeID_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbbScopeID.SelectedIndexChanged
         If cbbScopeID.SelectedIndex <> -1 Then          '선택한 값의 인덱스가 -1이 아닐경우(값이 선택된경우)
             ' This only works because EquipCBBLoad fills ScopeList and cbbScopeID together. Any
             ' other way of adding items to cbbScopeID breaks the index match. When the index is -1
@@ -434,7 +434,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub cbbSpecID_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbbSpecID_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbbSpecID.SelectedIndexChanged
         If cbbSpecID.SelectedIndex <> -1 Then           '선택한 값의 인덱스가 -1이 아닐경우(값이 선택된경우)
             txbSpecID.Text = SpecList(cbbSpecID.SelectedIndex)      'Mqtt 패킷에 사용될 분광기 ID값(Read Only) 변환
         End If
@@ -444,7 +444,7 @@ Partial Public Class Main_Form
     ''' Stops at Count - 2 because the grid's last row is the empty row for new entries. Each
     ''' selected row is confirmed separately.
     ''' </summary>
-    Private Sub btnScDel_Click(sender As Object, e As EventArgs)
+    Private Sub btnScDel_Click(sender As Object, e As EventArgs) Handles btnScDel.Click
         For i = 0 To dgvID.Rows.Count - 2
             If dgvID.Rows(i).Selected = True Then
                 If MsgBox("해당 장비 데이터를 삭제하시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation) = vbYes Then
@@ -653,5 +653,11 @@ Partial Public Class Main_Form
             Return True
         End Try
     End Function
+
+    Private Sub ConfigIniLoad()
+    End Sub
+
+    Private Sub modeConfigSave()
+    End Sub
 
 End Class

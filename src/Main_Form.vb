@@ -104,6 +104,26 @@ Partial Public Class Main_Form
 
     Dim todayCount As Short = 1
 
+    Dim InputCnt As Integer = 0
+    Dim TDSNHeadArray() As String = {}
+    Dim StepDelay As Integer
+    Dim HFRunCount As Short
+    Dim HFDataValid As Short
+    Dim HFReCkCount As Short
+    Dim HFLowShot As Short
+    Dim ParaComport As String
+    Dim WebCamNum As Integer = -1
+    Dim OLEDCamNum As Integer = -1
+    Dim ScopeList() As String = {}
+    Dim SpecList() As String = {}
+    Dim DeviceTypeCode As String
+    Dim VerificationStep As String
+    ''' <summary>
+    ''' The two image-handling texts of the config file that LED_LoadTxb case 12 accepts.
+    ''' </summary>
+    Const ImgSave As String = "SAVE"
+    Const ImgCvt As String = "CONVERT"
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -280,10 +300,10 @@ Partial Public Class Main_Form
         InputCnt = 10
         BarTimer.Enabled = True
     End Sub
-    Private Sub chbUseBarcode_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chbUseBarcode_CheckedChanged(sender As Object, e As EventArgs) Handles chbUseBarcode.CheckedChanged
         txbBarcode.Focus()
     End Sub
-    Private Sub BarTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub BarTimer_Tick(sender As Object, e As EventArgs) Handles BarTimer.Tick
         ' BarTimer counts 10 ticks from the first character and then checks the whole text once. A
         ' run starts only if the text holds a TDSNHead entry or "[START]".
         If InputCnt = 0 Then
@@ -302,7 +322,7 @@ Partial Public Class Main_Form
             InputCnt -= 1
         End If
     End Sub
-    Private Sub txbBarcode_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txbBarcode_TextChanged(sender As Object, e As EventArgs) Handles txbBarcode.TextChanged
         ' Only the first character of a scan is handled here. After SetInputCnt, InputCnt is
         ' nonzero, so later characters just accumulate in the box until BarTimer counts down.
         If InputCnt = 0 And chbUseBarcode.Checked = True Then
@@ -323,7 +343,7 @@ Partial Public Class Main_Form
             End If
         End If
     End Sub
-    Private Sub txbBarcode_Click(sender As Object, e As EventArgs)
+    Private Sub txbBarcode_Click(sender As Object, e As EventArgs) Handles txbBarcode.Click
         txbBarcode.BackColor = Color.White
         If chbUseBarcode.Checked = False Then
             txbBarcode.Clear()
@@ -482,7 +502,7 @@ Partial Public Class Main_Form
             txbWindow.AppendText("DataBase Connection Success!!" & vbCrLf)
         End If
     End Sub
-    Private Sub btnReStart_Click(sender As Object, e As EventArgs)
+    Private Sub btnReStart_Click(sender As Object, e As EventArgs) Handles btnReStart.Click
         StartSwitch = False
         loadLocalFile()
 
@@ -512,7 +532,7 @@ Partial Public Class Main_Form
         End If
 
     End Sub
-    Private Sub btnSerial_Click(sender As Object, e As EventArgs)
+    Private Sub btnSerial_Click(sender As Object, e As EventArgs) Handles btnSerial.Click
         '버튼 클릭시 텍스트가 '스캔'일 경우 ComPort 스캔을 시작
         '스캔 후 텍스트가 '연결'일 경우 : COMPORT가 존재하면 바로 IF로 이동. 존재하지 않으면 메세지 출력
         '스캔 후 텍스트가 '스캔'일 경우 : 아무 기능 실행 없음. <== 반복 실행될 여지가 있으므로 작성

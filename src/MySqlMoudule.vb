@@ -4,8 +4,15 @@ Imports MySql.Data.MySqlClient
 ''' All calls share one connection and one command object, so calls must not overlap.
 ''' </summary>
 Module MySqlMoudule
-    Private Const LocalHostIP As String = "192.168.0.250"
+    ''' <summary>
+    ''' The MySQL server: the setting TESTER_MYSQL_SERVER (environment), else the line's server.
+    ''' </summary>
+    Private ReadOnly LocalHostIP As String = If(Environment.GetEnvironmentVariable("TESTER_MYSQL_SERVER"), "192.168.0.250")
     Private Const DataBaseName As String = "orderTestDB"
+    ''' <summary>
+    ''' The model table: one row per model with its device type, cartridge type and Y/N flags.
+    ''' </summary>
+    Public Const mainModelInfoDB As String = "telranorTesterDB.telranorModelInfoTbl"
     Private Const UserName As String = "root"
     Private Const UserPasswrod As String = "<password>"
     Private sqlData As MySqlDataReader
@@ -163,6 +170,6 @@ Module MySqlMoudule
     End Function
 
     Public Function getNowDate() As String
-        Return Format(Year(Now), "0000") & "-" & Format(Month(Now), "00") & "-" & Format(Day(Now), "00")
+        Return Format(Year(Now), "0000") & "-" & Format(Month(Now), "00") & "-" & Format(DateAndTime.Day(Now), "00")
     End Function
 End Module

@@ -3,7 +3,11 @@ Imports Npgsql
 ''' One shared connection and one shared command, so calls must not overlap.
 ''' </summary>
 Module PostgreSQLModule
-    Private pgSqlCon As NpgsqlConnection = New NpgsqlConnection("Host=mes-db.example;Username=mes_user;Password=<password>;Database=mes-data")
+    ''' <summary>
+    ''' The MES host: the setting TESTER_PG_HOST (environment), else the line's host.
+    ''' </summary>
+    Private ReadOnly pgHost As String = If(Environment.GetEnvironmentVariable("TESTER_PG_HOST"), "mes-db.example")
+    Private pgSqlCon As NpgsqlConnection = New NpgsqlConnection("Host=" & pgHost & ";Username=mes_user;Password=<password>;Database=mes-data")
     Private sqlCmd As New NpgsqlCommand
     Private sqlData As NpgsqlDataReader
     Public pgDataQuery() As Object
