@@ -654,10 +654,96 @@ Partial Public Class Main_Form
         End Try
     End Function
 
+    ''' <summary>
+    ''' Reads Config.ini from the program's folder. Each section's lines go to its loader by their
+    ''' position: a line is "name=value", the name only documents the value. [Setting] lines name a
+    ''' control and give its start value; [Mode] holds the model and step chosen last, selected
+    ''' again here.
+    ''' </summary>
     Private Sub ConfigIniLoad()
+        Try
+            Dim Filename As String = System.AppDomain.CurrentDomain.BaseDirectory & "\Config.ini"
+            If Not File.Exists(Filename) Then Exit Sub
+            Dim section As String = ""
+            Dim pos As Short = 0
+            Dim mode As New Dictionary(Of String, String)
+            For Each line As String In File.ReadAllLines(Filename, Encoding.UTF8)
+                line = line.Trim()
+                If line = "" Or line.StartsWith(";") Then Continue For
+                If line.StartsWith("[") Then
+                    section = line.Trim("[]".ToCharArray())
+                    pos = 0
+                    Continue For
+                End If
+                Dim key As String = Mid(line, 1, InStr(line, "=") - 1).Trim()
+                Dim value As String = Mid(line, InStr(line, "=") + 1).Trim()
+                Select Case section
+                    Case "LED" : LED_LoadTxb(pos, value)
+                    Case "RF" : RF_LoadTxb(pos, value)
+                    Case "MC" : MC_LoadTxb(pos, value)
+                    Case "EP" : EP_LoadTxb(pos, value)
+                    Case "Standard" : Standard_LoadTxb(pos, value)
+                    Case "EquipList" : EquipList_LoadTxb(value)
+                    Case "Equip" : Equip_LoadTxb(pos, value)
+                    Case "Setting" : Setting_LoadTxb(key, value)
+                    Case "Mode" : mode(key) = value
+                End Select
+                pos += 1
+            Next
+            If mode.ContainsKey("Model") Then
+                For i = 0 To comboBoxModel.Items.Count - 1
+                    If comboBoxModel.Items(i).Key = mode("Model") Then comboBoxModel.SelectedIndex = i
+                Next
+            End If
+            If mode.ContainsKey("Step") Then
+                For i = 0 To comboBoxVerificationStep.Items.Count - 1
+                    If comboBoxVerificationStep.Items(i).Value = mode("Step") Then comboBoxVerificationStep.SelectedIndex = i
+                Next
+            End If
+        Catch ex As Exception
+            MsgBox("오류 발생 :: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
+    ''' <summary>
+    ''' A start value for the control of that name: a number for a NumericUpDown, Y or N for a
+    ''' CheckBox, the text for the rest.
+    ''' </summary>
+    Private Sub Setting_LoadTxb(ctrlName As String, LoadData As String)
+        Dim found() As Control = Controls.Find(ctrlName, True)
+        If found.Length = 0 Then
+            MsgBox("설정_잘못된 데이터가 존재합니다.", MsgBoxStyle.Exclamation)
+        ElseIf TypeOf found(0) Is NumericUpDown Then
+            CType(found(0), NumericUpDown).Value = CDec(LoadData)
+        ElseIf TypeOf found(0) Is CheckBox Then
+            CType(found(0), CheckBox).Checked = (LoadData.ToUpper = "Y")
+        Else
+            found(0).Text = LoadData
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the chosen model and step in the [Mode] section of Config.ini, once loading is over.
+    ''' </summary>
     Private Sub modeConfigSave()
+        If modeSaveSwitch = False Then Exit Sub
+        Try
+            Dim Filename As String = System.AppDomain.CurrentDomain.BaseDirectory & "\Config.ini"
+            Dim lines As New List(Of String)
+            If File.Exists(Filename) Then lines.AddRange(File.ReadAllLines(Filename, Encoding.UTF8))
+            Dim at As Integer = lines.IndexOf("[Mode]")
+            If at = -1 Then
+                lines.Add("[Mode]")
+                at = lines.Count - 1
+            End If
+            Do While at + 1 < lines.Count AndAlso Not lines(at + 1).StartsWith("[")
+                lines.RemoveAt(at + 1)
+            Loop
+            lines.InsertRange(at + 1, {"Model=" & ModelName, "Step=" & VerificationStep})
+            File.WriteAllLines(Filename, lines, Encoding.UTF8)
+        Catch ex As Exception
+            MsgBox("오류 발생 :: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
 End Class

@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Starts the tester with everything it needs on this machine: the database servers with their
+# schemas, the jig stand-in on its serial line, the instrument and camera stand-ins' settings.
+set -e
+source "$(dirname "$0")/env.sh"
+start_databases
+start_display
+start_serial_line
+cd "$ROOT"
+dotnet build src -v q -nologo
+exec mono src/bin/Debug/net48/ProductFunctionTester.exe
