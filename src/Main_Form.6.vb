@@ -67,7 +67,7 @@ CSVSave:
                         Jig_End()
                         ' CInt(Fix(x)) truncates toward zero, so 1234.9 becomes 1234 and -2.7
                         ' becomes -2. A value outside the Int32 range throws OverflowException.
-                        Dim CSVCont As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & ""
+                        Dim CSVCont As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & String.Join(",", TestData.Test_HFData) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError
                         If Save_Csv(CSVCont & Nothing) Then
                             txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
                         Else
@@ -95,8 +95,8 @@ CSVSave:
             MsgBox("스코프와 스펙트럼을 연결한 후 동작하여 주십시오.", vbCritical, (Program_Name & Program_Version))
         End If
         ' Reached on every path, including start-string and connection errors, so the scope I/O is
-        ' cleared after each attempt.
-        myscope.IO.Clear()
+        ' cleared after each attempt, when a scope session was opened.
+        myscope?.IO?.Clear()
         txbWindow.AppendText("[" & CStr(MeasureTimeAll(False)) & "ms] Test Play" & vbCrLf)
     End Sub
 
@@ -162,7 +162,7 @@ DBSave:
                 If ALPD_PostReg() = True Then
                     If dbAltoSave() = True Then
                         If CountChanage() Then
-                            Dim recoder As String = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & TestData.Test_Battery & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "" + Nothing            '테스트 수치 로그파일 기록
+                            Dim recoder As String = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & TestData.Test_Battery & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
                             ' Save_Csv returns True on failure. In that case only the log line is
                             ' written and no pass or fail result is shown.
                             If Save_Csv(recoder) Then
@@ -195,7 +195,7 @@ NextLine:
             MsgBox("스코프와 스펙트럼을 연결한 후 동작하여 주십시오.", vbCritical, (Program_Name & Program_Version))
         End If
 EndLine:
-        myscope.IO.Clear()
+        myscope?.IO?.Clear()
         txbWindow.AppendText("[" & CStr(MeasureTimeAll(False)) & "ms] Test Play" & vbCrLf)
     End Sub
 
@@ -291,7 +291,7 @@ EndLine:
         If ALIQC_PostReg() Then
             txbWindow.AppendText("PostgreSQL Data Save : OK" & vbCrLf)
             ' Unlike the PD record, this line has no serial and ends with the TestError text.
-            Dim recoder As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & TestData.Test_Battery & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
+            Dim recoder As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
             If Save_Csv(recoder) Then
                 txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
                 FailMain()
@@ -317,7 +317,7 @@ EndLine:
 NextLine:
         Jig_End()
 EndLine:
-        myscope.IO.Clear()
+        myscope?.IO?.Clear()
         txbWindow.AppendText("[" & CStr(MeasureTimeAll(False)) & "ms] Test Play" & vbCrLf)
     End Sub
 
@@ -363,22 +363,237 @@ EndLine:
         End If
     End Function
 
+    ''' <summary>
+    ''' Clears the last unit's results before the next: the state boxes, the unit's readings (sized
+    ''' for what the stages and the CSV lines index), TestError back to True (pass), and the date
+    ''' and time of the records.
+    ''' </summary>
     Private Sub StartClear()
+        For Each box As Control In {gbStep, gbIQC, gbAltoIQC, gbDSForm, gbHFTest, gbRFMCEP, Panel3}
+            ClearBoxes(box)
+        Next
+        TestData = New TestDataList With {.Test_Serial = "", .Test_Firmware = "",
+            .Test_Temperature = New Double(2) {}, .Test_HFData = New Double(2) {}, .Test_HFInterval = New Single(1) {},
+            .Test_RFVRMS = New Single(2) {}, .Test_RFFreq = New Short(2) {}, .Test_RFPWidth = New Single(2) {},
+            .Test_RFNWidth = New Single(2) {}, .Test_MCVpp = New Single(1) {}, .Test_MCWidth = New Single(1) {},
+            .Test_MCFreq = New Single(1) {}, .Test_EPVpp = New Single(2) {}, .Test_EPFreq = New Single(2) {},
+            .Test_EPPWidth = New Single(2) {}, .Test_EPNWidth = New Single(2) {}}
+        TestError = True
+        NowDate = Format(Now, "yyyy-MM-dd")
+        NowTime = Format(Now, "HH:mm:ss")
     End Sub
 
+    Private Sub ClearBoxes(parent As Control)
+        For Each c As Control In parent.Controls
+            If TypeOf c Is TextBox And Not c Is txbBarcode Then
+                c.Text = ""
+                c.BackColor = SystemColors.Window
+            ElseIf c.HasChildren Then
+                ClearBoxes(c)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs the flow of the chosen verification step, then waits for the next scan.
+    ''' </summary>
     Private Sub btnRun_Click(sender As Object, e As EventArgs) Handles btnRun.Click
+        StartClear()
+        Select Case formType
+            Case 3
+                altoFunctionIQC()
+            Case 7
+                AltoFunctionPD()
+            Case 9
+                CompanyFunction()
+            Case 1, 2, 4, 5, 6, 8
+                StepFunction()
+        End Select
+        TestStep = TestList.Wait
+        txbBarcode.Focus()
     End Sub
 
+    ''' <summary>
+    ''' Flow of the steps 1, 2, 4, 5, 6 and 8, in the form of the flows above: start checks, power-on
+    ''' with retries, the step's stages, then its records, counts and CSV line. Steps 5 and 6 start
+    ''' from a cartridge barcode and its TD data, the others from "[START]".
+    ''' </summary>
+    Private Sub StepFunction()
+        StartTime = MeasureTimeAll(True)
+        If StartSwitch = False Then
+            FailMain()
+            MsgBox("스코프와 스펙트럼을 연결한 후 동작하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo EndLine
+        End If
+        If JigSerial.IsOpen = False Then
+            FailMain()
+            MsgBox("지그를 연결한 후 동작하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo EndLine
+        End If
+        If formType = 5 Or formType = 6 Then
+            If CheckTDSNHead() = False Then
+                MsgBox("잘못된 시작 명령어를 입력하였습니다.", vbExclamation, (Program_Name & Program_Version)) : GoTo EndLine
+            End If
+            TestData.Test_Serial = txbBarcode.Text.Trim()
+            If TDDataSearch() Then
+                FailMain() : GoTo EndLine
+            End If
+        ElseIf txbBarcode.Text <> "[START]" Then
+            MsgBox("잘못된 시작 명령어를 입력하였습니다.", vbExclamation, (Program_Name & Program_Version)) : GoTo EndLine
+        End If
+        For i As Decimal = 0 To nudOnRe.Value
+            If JigRun_On() Then GoTo NextLine
+            If FirmVerCheck() Then
+                Dim Ares() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
+                If Ares(0) < 57 Then
+                    MsgBox("잘못된 펌웨어 버전입니다. 버전을 확인하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo NextLine
+                ElseIf i = nudOnRe.Value Then
+                    MsgBox("전원 ON에 실패하였습니다. 다시 시도하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo NextLine
+                End If
+            Else
+                Exit For
+            End If
+        Next
+        ' A stage that stops the run marks the unit failed and goes on to its records.
+        If formType = 4 Or formType = 5 Or formType = 8 Then
+            If BatteryTest() Then TestError = False : GoTo Save
+        End If
+        If formType <> 6 Then
+            If TempTest() Then TestError = False : GoTo Save
+            If HFTestRun() Then GoTo Save
+        End If
+        If formType = 1 Or formType = 6 Then
+            If RFTestRun() Then GoTo Save
+            If formType = 6 AndAlso MCTestRunSp() Then GoTo Save
+            If EPTestRun() Then GoTo Save
+        End If
+        If formType = 4 Or formType = 8 Then
+            If DataWriteAL() Then TestError = False : GoTo Save
+        ElseIf formType = 5 Then
+            MeasureTimeFunc(True)
+            MainTextChange("정보 입력중")
+            TestStep = TestList.DataWrite
+            TestRunningState(0, Color.Yellow)
+            If ResetData() OrElse SerialWrite(TestData.Test_Serial) OrElse FreqWrite(Val(TDDataSet(TD_Data.Freq)), Val(TDDataSet(TD_Data.power))) Then
+                TestRunningState(1, Color.Red)
+                TestError = False
+            Else
+                TestRunningState(2, Color.Green)
+            End If
+            txbWindow.AppendText("TD Data Write Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
+        End If
+Save:
+        If formType = 5 Then
+            dbHFSave()
+        ElseIf formType = 6 Then
+            dbRFSave()
+        End If
+        TestStep = TestList.COUNT
+        If CountChanage() Then
+            TestRunningState(2, Color.Green)
+        Else
+            TestRunningState(1, Color.Red)
+            TestError = False
+        End If
+        Dim HF As String = String.Join(",", TestData.Test_HFData)
+        Dim RF As String = TestData.Test_RFVRMS(0) & "," & TestData.Test_RFFreq(0) & "," & TestData.Test_RFVRMS(1) & "," & TestData.Test_RFFreq(1) & "," & TestData.Test_RFVRMS(2) & "," & TestData.Test_RFFreq(2)
+        Dim EP As String = ""
+        For n As Integer = 0 To 2
+            EP &= "," & TestData.Test_EPVpp(n) & "," & TestData.Test_EPFreq(n) & "," & TestData.Test_EPPWidth(n) & "," & TestData.Test_EPNWidth(n)
+        Next
+        Dim recoder As String
+        Select Case formType
+            Case 1
+                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & HF & "," & RF & EP
+            Case 2
+                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & HF
+            Case 5
+                recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & HF
+            Case 6
+                recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & RF
+                For n As Integer = 0 To 1
+                    recoder &= "," & TestData.Test_MCWidth(n) & "," & TestData.Test_MCVpp(n) & "," & TestData.Test_MCFreq(n)
+                Next
+                recoder &= EP
+            Case Else
+                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & HF
+        End Select
+        If Save_Csv(recoder & "," & TestError) Then
+            txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
+            FailMain()
+        ElseIf TestError = False Then
+            FailMain()
+        Else
+            SuccessMain()
+        End If
+NextLine:
+        Jig_End()
+EndLine:
+        myscope?.IO?.Clear()
+        txbWindow.AppendText("[" & CStr(MeasureTimeAll(False)) & "ms] Test Play" & vbCrLf)
+    End Sub
+
+    ''' <summary>
+    ''' PD data before the tests: the unit's serial (model code, date, jig number and the day's next
+    ''' count), its step so far from the NonTD table ("11" when it has no row yet) and whether it was
+    ''' already recorded today. True ends the run.
+    ''' </summary>
     Private Function AltoDataSetting() As Boolean
+        TestData.Test_Serial = ModelCode & Format(Now, "yyMMdd") & Format(nudJigNum.Value, "00") & Format(Val(txbDayCount.Text) + 1, "0000")
+        txbWindow.AppendText("Serial : " & TestData.Test_Serial & vbCrLf)
+        If NonTDExist() Then
+            TDDataSet(0) = "11"
+        ElseIf StepSearch() Then
+            Return True
+        End If
+        TDCompare()
+        Return False
     End Function
 
+    ''' <summary>
+    ''' Writes the unit's data to the device (wrsconf1: serial, model, date, jig, firmware, and for a
+    ''' two-letter model code the cartridge type and battery) and checks the echo. True = fail.
+    ''' </summary>
     Private Function DataWriteAL() As Boolean
+        MeasureTimeFunc(True)
+        MainTextChange("정보 입력중")
+        TestStep = TestList.DataWrite
+        TestRunningState(0, Color.Yellow)
+        Dim fields As String = TestData.Test_Serial & "," & ModelCode & "," & NowDate & "," & nudJigNum.Value & "," & TestData.Test_Firmware
+        If ModelCode.Length = 2 Then fields &= "," & CartTypeName & "," & TestData.Test_Battery
+        tmpCmdMessage = "wrsconf1"
+        cmdMessage = "[" & tmpCmdMessage & " " & fields & "]"
+        If SendData(cmdMessage) = False AndAlso PollingReceiveData(JIGDT_Timeout) = fields Then
+            TestRunningState(2, Color.Green)
+            txbWindow.AppendText("Data Write Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
+            Return False
+        End If
+        TestRunningState(1, Color.Red)
+        txbWindow.AppendText("Data Write FAIL : " & MeasureTimeFunc(False) & vbCrLf)
+        Return True
     End Function
 
+    ''' <summary>
+    ''' Moves the day's counters on screen (RFReCount for the RF records, IQCReCount for the rest) and
+    ''' saves them. True = saved.
+    ''' </summary>
     Private Function CountChanage() As Boolean
+        If formType = 6 Or formType = 7 Then
+            RFReCount()
+        Else
+            IQCReCount()
+        End If
+        Return Not CountUpdate()
     End Function
 
+    ''' <summary>
+    ''' Sounds the jig's buzzer (0, 1 or 2). True = fail.
+    ''' </summary>
     Private Function BuzzerTestFunc(buzzNum As Short) As Boolean
+        tmpCmdMessage = "runbuzz"
+        cmdMessage = "[" & tmpCmdMessage & " " & buzzNum & "]"
+        If SendData(cmdMessage) = True Then
+            Return True
+        End If
+        Return PollingReceiveData(JIGDT_Timeout) <> "sucess"
     End Function
 #End Region
 End Class

@@ -65,6 +65,12 @@ Partial Public Class Main_Form
         ElseIf formType = 2 Then
             DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_EFFECTTotalCnt = '" & txbDayCount.Text & "', IQC_EFFECTOkCnt = '" & txbOkCount.Text & _
                 "', IQC_EFFECTNgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
+        ElseIf formType = 8 Then
+            Return Not DBCommand("UPDATE " & pd1CntTableNow & " SET PD1_DevTotalCnt = @p0, PD1_DevOkCnt = @p1, PD1_DevNgCnt = @p2 WHERE PD1_Date = @p3",
+                                 txbDayCount.Text, txbOkCount.Text, txbNgCount.Text, NowDate)
+        Else
+            ' The other types keep no day counts in the counter tables.
+            Return False
         End If
         If DBCommand(DBCmd) = True Then
             Return False

@@ -68,12 +68,17 @@ Module MySqlMoudule
     ''' <summary>
     ''' Returns False after a message on any error. The connection is closed on both paths.
     ''' </summary>
-    Public Function DBCommand(ByVal cmdStr As String) As Boolean
+    Public Function DBCommand(ByVal cmdStr As String, ByVal ParamArray values() As Object) As Boolean
         Try
             Database_Use()
 
             sqlCmd.CommandText = cmdStr
             sqlCmd.Connection = sqlCon
+            ' Values given after the text are its parameters @p0, @p1, ...
+            sqlCmd.Parameters.Clear()
+            For i As Integer = 0 To values.Length - 1
+                sqlCmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
             sqlCmd.ExecuteNonQuery()
 
             DBClose()

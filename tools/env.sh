@@ -42,3 +42,14 @@ start_serial_line() {
   socat -d pty,raw,echo=0,link=/dev/ttyUSB90 pty,raw,echo=0,link="$RUN/jigpeer" >/dev/null 2>&1 &
   for _ in $(seq 20); do [ -e /dev/ttyUSB90 ] && [ -e "$RUN/jigpeer" ] && break; sleep 0.25; done
 }
+
+# The jig stand-in on the far end; its readings come from $JIG_SIM_FILE (read per command).
+export JIG_SIM_FILE=${JIG_SIM_FILE:-$RUN/jig.ini}
+export JIG_SIM_TRANSCRIPT=${JIG_SIM_TRANSCRIPT:-$RUN/jig.log}
+start_jig() {
+  [ -f "$JIG_SIM_FILE" ] || printf 'firmware=V1.0.3\nbattery=3.9\ntemp=25.0,26.0\ntranscript=%s\n' "$JIG_SIM_TRANSCRIPT" > "$JIG_SIM_FILE"
+  dotnet build "$ROOT/stubs/JigStandIn" -v q -nologo >/dev/null
+  pkill -f JigStandIn.exe 2>/dev/null || true
+  mono "$ROOT/stubs/JigStandIn/bin/Debug/net48/JigStandIn.exe" "$RUN/jigpeer" "$JIG_SIM_FILE" >"$RUN/jig.out" 2>&1 &
+  sleep 1
+}

@@ -6,6 +6,7 @@ source "$(dirname "$0")/env.sh"
 start_databases
 start_display
 start_serial_line
+start_jig
 cd "$ROOT"
 dotnet build src -v q -nologo
 exec mono src/bin/Debug/net48/ProductFunctionTester.exe

@@ -5,6 +5,7 @@ source "$(dirname "$0")/env.sh"
 start_databases
 start_display
 start_serial_line
+start_jig
 cd "$ROOT"
 dotnet test tests/ProductFunctionTester.Tests 2>&1 | tee "$RUN/test.log"
 test "${PIPESTATUS[0]}" -eq 0

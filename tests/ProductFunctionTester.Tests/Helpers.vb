@@ -86,3 +86,77 @@ Public Module Helpers
         File.WriteAllText(Path.Combine(BaseDir(), "Config.ini"), shipped & String.Join(vbLf, extra) & vbLf)
     End Sub
 End Module
+
+''' <summary>Drives the window as a user does.</summary>
+Public Module Window
+    Public Sub SelectModel(f As Main_Form, name As String)
+        For i = 0 To f.comboBoxModel.Items.Count - 1
+            If f.comboBoxModel.Items(i).Key = name Then f.comboBoxModel.SelectedIndex = i
+        Next
+        Pump(100)
+    End Sub
+
+    Public Function Steps(f As Main_Form) As String()
+        Return f.comboBoxVerificationStep.Items.Cast(Of DictionaryEntry)().Select(Function(d) CStr(d.Value)).ToArray()
+    End Function
+
+    Public Sub SelectStep(f As Main_Form, stepName As String)
+        f.comboBoxVerificationStep.SelectedIndex = Array.IndexOf(Steps(f), stepName)
+        Pump(100)
+    End Sub
+
+    ''' <summary>Option panel: scan the ports, choose the jig's line, connect, and return.</summary>
+    Public Sub ConnectJig(f As Main_Form)
+        f.btnSetup.PerformClick()
+        f.btnSerial.PerformClick()
+        f.cbbSerial.SelectedItem = "/dev/ttyUSB90"
+        f.btnSerial.PerformClick()
+        f.btnOpExit.PerformClick()
+        Pump(100)
+    End Sub
+
+    ''' <summary>Types the start text into the barcode box and presses Run.</summary>
+    Public Sub Run(f As Main_Form, startText As String)
+        f.chbUseBarcode.Checked = False
+        f.txbBarcode.Text = startText
+        f.btnRun.PerformClick()
+        Pump(100)
+    End Sub
+
+    Public Function JigTranscript() As String
+        Dim p As String = Environment.GetEnvironmentVariable("JIG_SIM_TRANSCRIPT")
+        Return If(File.Exists(p), File.ReadAllText(p), "")
+    End Function
+
+    Public Function InstrumentTranscript() As String
+        Dim p As String = Environment.GetEnvironmentVariable("VISA_SIM_TRANSCRIPT")
+        Return If(File.Exists(p), File.ReadAllText(p), "")
+    End Function
+
+    ''' <summary>Jig readings for the next commands (firmware, battery, temp, refuse, silent).</summary>
+    Public Sub JigSettings(ParamArray lines As String())
+        File.WriteAllText(Environment.GetEnvironmentVariable("JIG_SIM_FILE"),
+            String.Join(vbLf, lines) & vbLf & "transcript=" & Environment.GetEnvironmentVariable("JIG_SIM_TRANSCRIPT") & vbLf)
+    End Sub
+
+    ''' <summary>The instrument answers: the shipped file with the given query lines put first.</summary>
+    Public Sub InstrumentAnswers(ParamArray lines As String())
+        Dim shipped As String() = File.ReadAllLines(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "..", "stubs", "instruments.ini"))
+        Dim scope As Integer = Array.FindIndex(shipped, Function(l) l.StartsWith("[USB0::0x2A8D"))
+        Dim spec As Integer = Array.FindIndex(shipped, Function(l) l.StartsWith("[USB0::0x0699"))
+        Dim result As New List(Of String)(shipped)
+        result.InsertRange(spec + 1, lines.Where(Function(l) l.StartsWith(":CALC")))
+        result.InsertRange(scope + 1, lines.Where(Function(l) Not l.StartsWith(":CALC")))
+        Dim target As String = Environment.GetEnvironmentVariable("VISA_SIM_FILE")
+        File.WriteAllLines(target, result)
+        File.SetLastWriteTimeUtc(target, DateTime.UtcNow)
+    End Sub
+
+    ''' <summary>The last line of today's CSV of that kind, split, with the header's field count.</summary>
+    Public Function CsvLast(kind As String, ByRef headerFields As Integer) As String()
+        Dim p As String = Path.Combine(BaseDir(), "LogData", Now.Year & "_" & Now.Month & "_" & Now.Day & "_" & kind & ".csv")
+        Dim lines As String() = File.ReadAllLines(p)
+        headerFields = lines(0).Split(","c).Length
+        Return lines(lines.Length - 1).Split(","c)
+    End Function
+End Module
