@@ -315,47 +315,89 @@ Partial Class Main_Form
         Me.lbALTO = New System.Windows.Forms.Label()
         Me.rdbStdAl = New System.Windows.Forms.RadioButton()
         Me.pnStandard_Max = New System.Windows.Forms.Panel()
+        Me.lbFirmVer = New System.Windows.Forms.Label()
         Me.txbFirmVer = New System.Windows.Forms.TextBox()
+        Me.lbBatMin = New System.Windows.Forms.Label()
         Me.txbBatMin = New System.Windows.Forms.TextBox()
+        Me.lbBatMax = New System.Windows.Forms.Label()
         Me.txbBatMax = New System.Windows.Forms.TextBox()
+        Me.lbTpDevMin = New System.Windows.Forms.Label()
         Me.txbTpDevMin = New System.Windows.Forms.TextBox()
+        Me.lbTpDevMax = New System.Windows.Forms.Label()
         Me.txbTpDevMax = New System.Windows.Forms.TextBox()
+        Me.lbTpCartMin = New System.Windows.Forms.Label()
         Me.txbTpCartMin = New System.Windows.Forms.TextBox()
+        Me.lbTpCartMax = New System.Windows.Forms.Label()
         Me.txbTpCartMax = New System.Windows.Forms.TextBox()
+        Me.lbHFOutMin = New System.Windows.Forms.Label()
         Me.txbHFOutMin = New System.Windows.Forms.TextBox()
+        Me.lbHFOutMax = New System.Windows.Forms.Label()
         Me.txbHFOutMax = New System.Windows.Forms.TextBox()
+        Me.lbHFMin = New System.Windows.Forms.Label()
         Me.txbHFMin = New System.Windows.Forms.TextBox()
+        Me.lbRFVRmin1 = New System.Windows.Forms.Label()
         Me.txbRFVRmin1 = New System.Windows.Forms.TextBox()
+        Me.lbRFVRmax1 = New System.Windows.Forms.Label()
         Me.txbRFVRmax1 = New System.Windows.Forms.TextBox()
+        Me.lbRFVRmin2 = New System.Windows.Forms.Label()
         Me.txbRFVRmin2 = New System.Windows.Forms.TextBox()
+        Me.lbRFVRmax2 = New System.Windows.Forms.Label()
         Me.txbRFVRmax2 = New System.Windows.Forms.TextBox()
+        Me.lbRFVRmin3 = New System.Windows.Forms.Label()
         Me.txbRFVRmin3 = New System.Windows.Forms.TextBox()
+        Me.lbRFVRmax3 = New System.Windows.Forms.Label()
         Me.txbRFVRmax3 = New System.Windows.Forms.TextBox()
+        Me.lbMCVPmin = New System.Windows.Forms.Label()
         Me.txbMCVPmin = New System.Windows.Forms.TextBox()
+        Me.lbMCVPmax = New System.Windows.Forms.Label()
         Me.txbMCVPmax = New System.Windows.Forms.TextBox()
+        Me.lbMCDYmin = New System.Windows.Forms.Label()
         Me.txbMCDYmin = New System.Windows.Forms.TextBox()
+        Me.lbMCDYmax = New System.Windows.Forms.Label()
         Me.txbMCDYmax = New System.Windows.Forms.TextBox()
+        Me.lbMCFrmin = New System.Windows.Forms.Label()
         Me.txbMCFrmin = New System.Windows.Forms.TextBox()
+        Me.lbMCFrmax = New System.Windows.Forms.Label()
         Me.txbMCFrmax = New System.Windows.Forms.TextBox()
+        Me.lbEPVPmin = New System.Windows.Forms.Label()
         Me.txbEPVPmin = New System.Windows.Forms.TextBox()
+        Me.lbEPVPmax = New System.Windows.Forms.Label()
         Me.txbEPVPmax = New System.Windows.Forms.TextBox()
+        Me.lbEPDYmin1 = New System.Windows.Forms.Label()
         Me.txbEPDYmin1 = New System.Windows.Forms.TextBox()
+        Me.lbEPDYmax1 = New System.Windows.Forms.Label()
         Me.txbEPDYmax1 = New System.Windows.Forms.TextBox()
+        Me.lbEPDYmin2 = New System.Windows.Forms.Label()
         Me.txbEPDYmin2 = New System.Windows.Forms.TextBox()
+        Me.lbEPDYmax2 = New System.Windows.Forms.Label()
         Me.txbEPDYmax2 = New System.Windows.Forms.TextBox()
+        Me.lbEPDYmin3 = New System.Windows.Forms.Label()
         Me.txbEPDYmin3 = New System.Windows.Forms.TextBox()
+        Me.lbEPDYmax3 = New System.Windows.Forms.Label()
         Me.txbEPDYmax3 = New System.Windows.Forms.TextBox()
+        Me.lbRHueMin = New System.Windows.Forms.Label()
         Me.txbRHueMin = New System.Windows.Forms.TextBox()
+        Me.lbRHueMax = New System.Windows.Forms.Label()
         Me.txbRHueMax = New System.Windows.Forms.TextBox()
+        Me.lbRSatMin = New System.Windows.Forms.Label()
         Me.txbRSatMin = New System.Windows.Forms.TextBox()
+        Me.lbRSatMax = New System.Windows.Forms.Label()
         Me.txbRSatMax = New System.Windows.Forms.TextBox()
+        Me.lbRBgtMin = New System.Windows.Forms.Label()
         Me.txbRBgtMin = New System.Windows.Forms.TextBox()
+        Me.lbRBgtMax = New System.Windows.Forms.Label()
         Me.txbRBgtMax = New System.Windows.Forms.TextBox()
+        Me.lbYHueMin1 = New System.Windows.Forms.Label()
         Me.txbYHueMin1 = New System.Windows.Forms.TextBox()
+        Me.lbYHueMax1 = New System.Windows.Forms.Label()
         Me.txbYHueMax1 = New System.Windows.Forms.TextBox()
+        Me.lbYSatMin1 = New System.Windows.Forms.Label()
         Me.txbYSatMin1 = New System.Windows.Forms.TextBox()
+        Me.lbYSatMax1 = New System.Windows.Forms.Label()
         Me.txbYSatMax1 = New System.Windows.Forms.TextBox()
+        Me.lbYBgtMin1 = New System.Windows.Forms.Label()
         Me.txbYBgtMin1 = New System.Windows.Forms.TextBox()
+        Me.lbYBgtMax1 = New System.Windows.Forms.Label()
         Me.txbYBgtMax1 = New System.Windows.Forms.TextBox()
         Me.pnStandard_Al = New System.Windows.Forms.Panel()
         Me.gbFirmVer_AL = New System.Windows.Forms.GroupBox()
@@ -509,19 +551,28 @@ Partial Class Main_Form
         Me.lbDSDelay = New System.Windows.Forms.Label()
         Me.txbDSDelay = New System.Windows.Forms.TextBox()
         Me.gbScopeOption = New System.Windows.Forms.GroupBox()
+        Me.lbScTimeout = New System.Windows.Forms.Label()
         Me.nudScTimeout = New System.Windows.Forms.NumericUpDown()
         Me.gbRFOption = New System.Windows.Forms.GroupBox()
+        Me.lbRFTrig = New System.Windows.Forms.Label()
         Me.pnRFTrig = New System.Windows.Forms.Panel()
         Me.rdbRFTrAuto = New System.Windows.Forms.RadioButton()
         Me.rdbRFtrNormal = New System.Windows.Forms.RadioButton()
+        Me.lbRFtime = New System.Windows.Forms.Label()
         Me.txbRFtime = New System.Windows.Forms.TextBox()
+        Me.lbRFUnit = New System.Windows.Forms.Label()
         Me.pnRFUnit = New System.Windows.Forms.Panel()
         Me.rdbRFUnitV = New System.Windows.Forms.RadioButton()
         Me.rdbRFUnitA = New System.Windows.Forms.RadioButton()
+        Me.lbRFScale = New System.Windows.Forms.Label()
         Me.nudRFScale = New System.Windows.Forms.NumericUpDown()
+        Me.lbRFDelay = New System.Windows.Forms.Label()
         Me.txbRFDelay = New System.Windows.Forms.TextBox()
+        Me.lbRFRun = New System.Windows.Forms.Label()
         Me.nudRFRun = New System.Windows.Forms.NumericUpDown()
+        Me.lbRFCh = New System.Windows.Forms.Label()
         Me.nudRFCh = New System.Windows.Forms.NumericUpDown()
+        Me.lbRFTrgLv = New System.Windows.Forms.Label()
         Me.nudRFTrgLv = New System.Windows.Forms.NumericUpDown()
         Me.gbRFWidth = New System.Windows.Forms.GroupBox()
         Me.gbRFWdtime = New System.Windows.Forms.GroupBox()
@@ -541,46 +592,74 @@ Partial Class Main_Form
         Me.lbRFWdRun = New System.Windows.Forms.Label()
         Me.nudRFWdRun = New System.Windows.Forms.NumericUpDown()
         Me.gbMCoption = New System.Windows.Forms.GroupBox()
+        Me.lbMCTrig = New System.Windows.Forms.Label()
         Me.pnMCTrig = New System.Windows.Forms.Panel()
         Me.rdbMCTrAuto = New System.Windows.Forms.RadioButton()
         Me.rdbMCtrNormal = New System.Windows.Forms.RadioButton()
+        Me.lbMCFVtime = New System.Windows.Forms.Label()
         Me.txbMCFVtime = New System.Windows.Forms.TextBox()
+        Me.lbMCUnit = New System.Windows.Forms.Label()
         Me.pnMCUnit = New System.Windows.Forms.Panel()
         Me.rdbMCUnitV = New System.Windows.Forms.RadioButton()
         Me.rdbMCUnitA = New System.Windows.Forms.RadioButton()
+        Me.lbMCScale = New System.Windows.Forms.Label()
         Me.nudMCScale = New System.Windows.Forms.NumericUpDown()
+        Me.lbMCFVDelay = New System.Windows.Forms.Label()
         Me.txbMCFVDelay = New System.Windows.Forms.TextBox()
+        Me.lbMCFVRun = New System.Windows.Forms.Label()
         Me.nudMCFVRun = New System.Windows.Forms.NumericUpDown()
+        Me.lbMCCh = New System.Windows.Forms.Label()
         Me.nudMCCh = New System.Windows.Forms.NumericUpDown()
+        Me.lbMCFVTrgLv = New System.Windows.Forms.Label()
         Me.nudMCFVTrgLv = New System.Windows.Forms.NumericUpDown()
+        Me.lbMCWdtime = New System.Windows.Forms.Label()
         Me.txbMCWdtime = New System.Windows.Forms.TextBox()
+        Me.lbMCWdDelay = New System.Windows.Forms.Label()
         Me.txbMCWdDelay = New System.Windows.Forms.TextBox()
+        Me.lbMCWdTrgLv = New System.Windows.Forms.Label()
         Me.nudMCWdTrgLv = New System.Windows.Forms.NumericUpDown()
+        Me.lbMCWdRun = New System.Windows.Forms.Label()
         Me.nudMCWdRun = New System.Windows.Forms.NumericUpDown()
+        Me.lbEPTrig = New System.Windows.Forms.Label()
         Me.pnEPTrig = New System.Windows.Forms.Panel()
         Me.rdbEPTrAuto = New System.Windows.Forms.RadioButton()
         Me.rdbEPtrNormal = New System.Windows.Forms.RadioButton()
+        Me.lbEPFVtime = New System.Windows.Forms.Label()
         Me.txbEPFVtime = New System.Windows.Forms.TextBox()
+        Me.lbEPUnit = New System.Windows.Forms.Label()
         Me.pnEPUnit = New System.Windows.Forms.Panel()
         Me.rdbEPUnitV = New System.Windows.Forms.RadioButton()
         Me.rdbEPUnitA = New System.Windows.Forms.RadioButton()
+        Me.lbEPScale = New System.Windows.Forms.Label()
         Me.nudEPScale = New System.Windows.Forms.NumericUpDown()
+        Me.lbEPFVDelay = New System.Windows.Forms.Label()
         Me.txbEPFVDelay = New System.Windows.Forms.TextBox()
+        Me.lbEPFVRun = New System.Windows.Forms.Label()
         Me.nudEPFVRun = New System.Windows.Forms.NumericUpDown()
+        Me.lbEPFreq1 = New System.Windows.Forms.Label()
         Me.txbEPFreq1 = New System.Windows.Forms.TextBox()
+        Me.lbEPFreq2 = New System.Windows.Forms.Label()
         Me.txbEPFreq2 = New System.Windows.Forms.TextBox()
+        Me.lbEPFreq3 = New System.Windows.Forms.Label()
         Me.txbEPFreq3 = New System.Windows.Forms.TextBox()
+        Me.lbEPCh = New System.Windows.Forms.Label()
         Me.nudEPCh = New System.Windows.Forms.NumericUpDown()
+        Me.lbEPFVTrgLv = New System.Windows.Forms.Label()
         Me.nudEPFVTrgLv = New System.Windows.Forms.NumericUpDown()
         Me.gbEPRe = New System.Windows.Forms.GroupBox()
         Me.pnEPRe = New System.Windows.Forms.Panel()
         Me.lbEPRe = New System.Windows.Forms.Label()
         Me.nudEPRe = New System.Windows.Forms.NumericUpDown()
         Me.gbETC = New System.Windows.Forms.GroupBox()
+        Me.lbJgTimeout = New System.Windows.Forms.Label()
         Me.txbJgTimeout = New System.Windows.Forms.TextBox()
+        Me.lbJgDelay = New System.Windows.Forms.Label()
         Me.txbJgDelay = New System.Windows.Forms.TextBox()
+        Me.lbDTTimeout = New System.Windows.Forms.Label()
         Me.txbDTTimeout = New System.Windows.Forms.TextBox()
+        Me.lbStepDelay = New System.Windows.Forms.Label()
         Me.nudStepDelay = New System.Windows.Forms.NumericUpDown()
+        Me.lbSaveCk = New System.Windows.Forms.Label()
         Me.nudSaveCk = New System.Windows.Forms.NumericUpDown()
         Me.gbOnRe = New System.Windows.Forms.GroupBox()
         Me.pnOnRe = New System.Windows.Forms.Panel()
@@ -591,24 +670,39 @@ Partial Class Main_Form
         Me.ckbPostgre = New System.Windows.Forms.CheckBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.gbLedOp = New System.Windows.Forms.GroupBox()
+        Me.lbWebCam = New System.Windows.Forms.Label()
         Me.cbbWebCam = New System.Windows.Forms.ComboBox()
         Me.btnWebCam = New System.Windows.Forms.Button()
         Me.lbOLEDCam = New System.Windows.Forms.Label()
         Me.cbbOLEDCam = New System.Windows.Forms.ComboBox()
         Me.btnOLEDCam = New System.Windows.Forms.Button()
+        Me.lbCamDelay = New System.Windows.Forms.Label()
         Me.txbCamDelay = New System.Windows.Forms.TextBox()
+        Me.lbRedCdn_X1 = New System.Windows.Forms.Label()
         Me.txbRedCdn_X1 = New System.Windows.Forms.TextBox()
+        Me.lbRedCdn_Y1 = New System.Windows.Forms.Label()
         Me.txbRedCdn_Y1 = New System.Windows.Forms.TextBox()
+        Me.lbRedCdn_X2 = New System.Windows.Forms.Label()
         Me.txbRedCdn_X2 = New System.Windows.Forms.TextBox()
+        Me.lbRedCdn_Y2 = New System.Windows.Forms.Label()
         Me.txbRedCdn_Y2 = New System.Windows.Forms.TextBox()
+        Me.lbYelCdn_X1 = New System.Windows.Forms.Label()
         Me.txbYelCdn_X1 = New System.Windows.Forms.TextBox()
+        Me.lbYelCdn_Y1 = New System.Windows.Forms.Label()
         Me.txbYelCdn_Y1 = New System.Windows.Forms.TextBox()
+        Me.lbYelCdn_X2 = New System.Windows.Forms.Label()
         Me.txbYelCdn_X2 = New System.Windows.Forms.TextBox()
+        Me.lbYelCdn_Y2 = New System.Windows.Forms.Label()
         Me.txbYelCdn_Y2 = New System.Windows.Forms.TextBox()
+        Me.lbYelX1 = New System.Windows.Forms.Label()
         Me.txbYelX1 = New System.Windows.Forms.TextBox()
+        Me.lbYelY1 = New System.Windows.Forms.Label()
         Me.txbYelY1 = New System.Windows.Forms.TextBox()
+        Me.lbYelX2 = New System.Windows.Forms.Label()
         Me.txbYelX2 = New System.Windows.Forms.TextBox()
+        Me.lbYelY2 = New System.Windows.Forms.Label()
         Me.txbYelY2 = New System.Windows.Forms.TextBox()
+        Me.lbAround = New System.Windows.Forms.Label()
         Me.txbAround = New System.Windows.Forms.TextBox()
         Me.lbInc = New System.Windows.Forms.Label()
         Me.txbInc = New System.Windows.Forms.TextBox()
@@ -624,37 +718,58 @@ Partial Class Main_Form
         Me.lbLedRe = New System.Windows.Forms.Label()
         Me.nudLedRe = New System.Windows.Forms.NumericUpDown()
         Me.gbSpecOption = New System.Windows.Forms.GroupBox()
+        Me.lbSpTimeout = New System.Windows.Forms.Label()
         Me.nudSpTimeout = New System.Windows.Forms.NumericUpDown()
+        Me.lbSpan = New System.Windows.Forms.Label()
         Me.txbSpan = New System.Windows.Forms.TextBox()
+        Me.lbRBW = New System.Windows.Forms.Label()
         Me.txbRBW = New System.Windows.Forms.TextBox()
         Me.ckbScopeZ = New System.Windows.Forms.CheckBox()
+        Me.lbFrStep1 = New System.Windows.Forms.Label()
         Me.txbFrStep1 = New System.Windows.Forms.TextBox()
+        Me.lbFrStep2 = New System.Windows.Forms.Label()
         Me.txbFrStep2 = New System.Windows.Forms.TextBox()
+        Me.lbFrStep3 = New System.Windows.Forms.Label()
         Me.txbFrStep3 = New System.Windows.Forms.TextBox()
+        Me.lbHFRun = New System.Windows.Forms.Label()
         Me.nudHFRun = New System.Windows.Forms.NumericUpDown()
+        Me.lbHFCount = New System.Windows.Forms.Label()
         Me.nudHFCount = New System.Windows.Forms.NumericUpDown()
+        Me.lbHFwait = New System.Windows.Forms.Label()
         Me.nudHFwait = New System.Windows.Forms.NumericUpDown()
+        Me.lbHFStDelay = New System.Windows.Forms.Label()
         Me.txbHFStDelay = New System.Windows.Forms.TextBox()
+        Me.lbHFReCnt = New System.Windows.Forms.Label()
         Me.txbHFReCnt = New System.Windows.Forms.TextBox()
+        Me.lbHFeffect = New System.Windows.Forms.Label()
         Me.txbHFeffect = New System.Windows.Forms.TextBox()
+        Me.lbHFReCkCnt = New System.Windows.Forms.Label()
         Me.txbHFReCkCnt = New System.Windows.Forms.TextBox()
+        Me.lbHFLowShot = New System.Windows.Forms.Label()
         Me.txbHFLowShot = New System.Windows.Forms.TextBox()
         Me.gbRefLev = New System.Windows.Forms.GroupBox()
         Me.pnRefLev = New System.Windows.Forms.Panel()
         Me.lbRefLev = New System.Windows.Forms.Label()
         Me.txbHFRefLev = New System.Windows.Forms.TextBox()
         Me.dgvID = New System.Windows.Forms.DataGridView()
+        Me.lbRgScName = New System.Windows.Forms.Label()
         Me.txbRgScName = New System.Windows.Forms.TextBox()
+        Me.lbRgScID = New System.Windows.Forms.Label()
         Me.txbRgScID = New System.Windows.Forms.TextBox()
+        Me.lbRgScType = New System.Windows.Forms.Label()
         Me.cbbRgScType = New System.Windows.Forms.ComboBox()
         Me.btnScRg = New System.Windows.Forms.Button()
         Me.btnScDel = New System.Windows.Forms.Button()
+        Me.lbScopeID = New System.Windows.Forms.Label()
         Me.cbbScopeID = New System.Windows.Forms.ComboBox()
         Me.txbScopeID = New System.Windows.Forms.TextBox()
+        Me.lbSpecID = New System.Windows.Forms.Label()
         Me.cbbSpecID = New System.Windows.Forms.ComboBox()
         Me.txbSpecID = New System.Windows.Forms.TextBox()
+        Me.lbSerial = New System.Windows.Forms.Label()
         Me.cbbSerial = New System.Windows.Forms.ComboBox()
         Me.btnSerial = New System.Windows.Forms.Button()
+        Me.lbJgBaudRate = New System.Windows.Forms.Label()
         Me.cbbJgBaudRate = New System.Windows.Forms.ComboBox()
         Me.chkAdmin = New System.Windows.Forms.CheckBox()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -3046,17 +3161,24 @@ Partial Class Main_Form
         Me.pnOption.Controls.Add(Me.gbLedOp)
         Me.pnOption.Controls.Add(Me.gbSpecOption)
         Me.pnOption.Controls.Add(Me.dgvID)
+        Me.pnOption.Controls.Add(Me.lbRgScName)
         Me.pnOption.Controls.Add(Me.txbRgScName)
+        Me.pnOption.Controls.Add(Me.lbRgScID)
         Me.pnOption.Controls.Add(Me.txbRgScID)
+        Me.pnOption.Controls.Add(Me.lbRgScType)
         Me.pnOption.Controls.Add(Me.cbbRgScType)
         Me.pnOption.Controls.Add(Me.btnScRg)
         Me.pnOption.Controls.Add(Me.btnScDel)
+        Me.pnOption.Controls.Add(Me.lbScopeID)
         Me.pnOption.Controls.Add(Me.cbbScopeID)
         Me.pnOption.Controls.Add(Me.txbScopeID)
+        Me.pnOption.Controls.Add(Me.lbSpecID)
         Me.pnOption.Controls.Add(Me.cbbSpecID)
         Me.pnOption.Controls.Add(Me.txbSpecID)
+        Me.pnOption.Controls.Add(Me.lbSerial)
         Me.pnOption.Controls.Add(Me.cbbSerial)
         Me.pnOption.Controls.Add(Me.btnSerial)
+        Me.pnOption.Controls.Add(Me.lbJgBaudRate)
         Me.pnOption.Controls.Add(Me.cbbJgBaudRate)
         Me.pnOption.Controls.Add(Me.chkAdmin)
         Me.pnOption.Controls.Add(Me.Button1)
@@ -3076,6 +3198,7 @@ Partial Class Main_Form
         Me.rdbSort.TabIndex = 216
         Me.rdbSort.Text = "검사 포인트"
         Me.rdbSort.UseVisualStyleBackColor = True
+        Me.rdbSort.Checked = True
         '
         'rdbRF
         '
@@ -3126,6 +3249,7 @@ Partial Class Main_Form
         Me.rdbTestMode.TabIndex = 221
         Me.rdbTestMode.Text = "테스트 모드"
         Me.rdbTestMode.UseVisualStyleBackColor = True
+        Me.rdbTestMode.Checked = True
         '
         'gbChkPoint
         '
@@ -3147,7 +3271,7 @@ Partial Class Main_Form
         Me.gbStandard.Controls.Add(Me.gbDSStandard)
         Me.gbStandard.Location = New System.Drawing.Point(8, 22)
         Me.gbStandard.Name = "gbStandard"
-        Me.gbStandard.Size = New System.Drawing.Size(1052, 989)
+        Me.gbStandard.Size = New System.Drawing.Size(1076, 865)
         Me.gbStandard.TabIndex = 223
         Me.gbStandard.Text = "판정 기준"
         '
@@ -3191,346 +3315,766 @@ Partial Class Main_Form
         '
         'pnStandard_Max
         '
+        Me.pnStandard_Max.Controls.Add(Me.lbFirmVer)
         Me.pnStandard_Max.Controls.Add(Me.txbFirmVer)
+        Me.pnStandard_Max.Controls.Add(Me.lbBatMin)
         Me.pnStandard_Max.Controls.Add(Me.txbBatMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbBatMax)
         Me.pnStandard_Max.Controls.Add(Me.txbBatMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbTpDevMin)
         Me.pnStandard_Max.Controls.Add(Me.txbTpDevMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbTpDevMax)
         Me.pnStandard_Max.Controls.Add(Me.txbTpDevMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbTpCartMin)
         Me.pnStandard_Max.Controls.Add(Me.txbTpCartMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbTpCartMax)
         Me.pnStandard_Max.Controls.Add(Me.txbTpCartMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbHFOutMin)
         Me.pnStandard_Max.Controls.Add(Me.txbHFOutMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbHFOutMax)
         Me.pnStandard_Max.Controls.Add(Me.txbHFOutMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbHFMin)
         Me.pnStandard_Max.Controls.Add(Me.txbHFMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbRFVRmin1)
         Me.pnStandard_Max.Controls.Add(Me.txbRFVRmin1)
+        Me.pnStandard_Max.Controls.Add(Me.lbRFVRmax1)
         Me.pnStandard_Max.Controls.Add(Me.txbRFVRmax1)
+        Me.pnStandard_Max.Controls.Add(Me.lbRFVRmin2)
         Me.pnStandard_Max.Controls.Add(Me.txbRFVRmin2)
+        Me.pnStandard_Max.Controls.Add(Me.lbRFVRmax2)
         Me.pnStandard_Max.Controls.Add(Me.txbRFVRmax2)
+        Me.pnStandard_Max.Controls.Add(Me.lbRFVRmin3)
         Me.pnStandard_Max.Controls.Add(Me.txbRFVRmin3)
+        Me.pnStandard_Max.Controls.Add(Me.lbRFVRmax3)
         Me.pnStandard_Max.Controls.Add(Me.txbRFVRmax3)
+        Me.pnStandard_Max.Controls.Add(Me.lbMCVPmin)
         Me.pnStandard_Max.Controls.Add(Me.txbMCVPmin)
+        Me.pnStandard_Max.Controls.Add(Me.lbMCVPmax)
         Me.pnStandard_Max.Controls.Add(Me.txbMCVPmax)
+        Me.pnStandard_Max.Controls.Add(Me.lbMCDYmin)
         Me.pnStandard_Max.Controls.Add(Me.txbMCDYmin)
+        Me.pnStandard_Max.Controls.Add(Me.lbMCDYmax)
         Me.pnStandard_Max.Controls.Add(Me.txbMCDYmax)
+        Me.pnStandard_Max.Controls.Add(Me.lbMCFrmin)
         Me.pnStandard_Max.Controls.Add(Me.txbMCFrmin)
+        Me.pnStandard_Max.Controls.Add(Me.lbMCFrmax)
         Me.pnStandard_Max.Controls.Add(Me.txbMCFrmax)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPVPmin)
         Me.pnStandard_Max.Controls.Add(Me.txbEPVPmin)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPVPmax)
         Me.pnStandard_Max.Controls.Add(Me.txbEPVPmax)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPDYmin1)
         Me.pnStandard_Max.Controls.Add(Me.txbEPDYmin1)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPDYmax1)
         Me.pnStandard_Max.Controls.Add(Me.txbEPDYmax1)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPDYmin2)
         Me.pnStandard_Max.Controls.Add(Me.txbEPDYmin2)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPDYmax2)
         Me.pnStandard_Max.Controls.Add(Me.txbEPDYmax2)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPDYmin3)
         Me.pnStandard_Max.Controls.Add(Me.txbEPDYmin3)
+        Me.pnStandard_Max.Controls.Add(Me.lbEPDYmax3)
         Me.pnStandard_Max.Controls.Add(Me.txbEPDYmax3)
+        Me.pnStandard_Max.Controls.Add(Me.lbRHueMin)
         Me.pnStandard_Max.Controls.Add(Me.txbRHueMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbRHueMax)
         Me.pnStandard_Max.Controls.Add(Me.txbRHueMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbRSatMin)
         Me.pnStandard_Max.Controls.Add(Me.txbRSatMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbRSatMax)
         Me.pnStandard_Max.Controls.Add(Me.txbRSatMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbRBgtMin)
         Me.pnStandard_Max.Controls.Add(Me.txbRBgtMin)
+        Me.pnStandard_Max.Controls.Add(Me.lbRBgtMax)
         Me.pnStandard_Max.Controls.Add(Me.txbRBgtMax)
+        Me.pnStandard_Max.Controls.Add(Me.lbYHueMin1)
         Me.pnStandard_Max.Controls.Add(Me.txbYHueMin1)
+        Me.pnStandard_Max.Controls.Add(Me.lbYHueMax1)
         Me.pnStandard_Max.Controls.Add(Me.txbYHueMax1)
+        Me.pnStandard_Max.Controls.Add(Me.lbYSatMin1)
         Me.pnStandard_Max.Controls.Add(Me.txbYSatMin1)
+        Me.pnStandard_Max.Controls.Add(Me.lbYSatMax1)
         Me.pnStandard_Max.Controls.Add(Me.txbYSatMax1)
+        Me.pnStandard_Max.Controls.Add(Me.lbYBgtMin1)
         Me.pnStandard_Max.Controls.Add(Me.txbYBgtMin1)
+        Me.pnStandard_Max.Controls.Add(Me.lbYBgtMax1)
         Me.pnStandard_Max.Controls.Add(Me.txbYBgtMax1)
         Me.pnStandard_Max.Location = New System.Drawing.Point(8, 52)
         Me.pnStandard_Max.Name = "pnStandard_Max"
-        Me.pnStandard_Max.Size = New System.Drawing.Size(1036, 118)
+        Me.pnStandard_Max.Size = New System.Drawing.Size(1060, 205)
         Me.pnStandard_Max.TabIndex = 228
+        '
+        'lbFirmVer
+        '
+        Me.lbFirmVer.Location = New System.Drawing.Point(3, 7)
+        Me.lbFirmVer.Name = "lbFirmVer"
+        Me.lbFirmVer.AutoSize = True
+        Me.lbFirmVer.Size = New System.Drawing.Size(76, 20)
+        Me.lbFirmVer.TabIndex = 229
+        Me.lbFirmVer.Text = "Firmware"
         '
         'txbFirmVer
         '
-        Me.txbFirmVer.Location = New System.Drawing.Point(3, 3)
+        Me.txbFirmVer.Location = New System.Drawing.Point(79, 3)
         Me.txbFirmVer.Name = "txbFirmVer"
         Me.txbFirmVer.Size = New System.Drawing.Size(90, 25)
-        Me.txbFirmVer.TabIndex = 229
+        Me.txbFirmVer.TabIndex = 230
+        '
+        'lbBatMin
+        '
+        Me.lbBatMin.Location = New System.Drawing.Point(173, 7)
+        Me.lbBatMin.Name = "lbBatMin"
+        Me.lbBatMin.AutoSize = True
+        Me.lbBatMin.Size = New System.Drawing.Size(90, 20)
+        Me.lbBatMin.TabIndex = 231
+        Me.lbBatMin.Text = "배터리 최소"
         '
         'txbBatMin
         '
-        Me.txbBatMin.Location = New System.Drawing.Point(97, 3)
+        Me.txbBatMin.Location = New System.Drawing.Point(263, 3)
         Me.txbBatMin.Name = "txbBatMin"
         Me.txbBatMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbBatMin.TabIndex = 230
+        Me.txbBatMin.TabIndex = 232
+        '
+        'lbBatMax
+        '
+        Me.lbBatMax.Location = New System.Drawing.Point(357, 7)
+        Me.lbBatMax.Name = "lbBatMax"
+        Me.lbBatMax.AutoSize = True
+        Me.lbBatMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbBatMax.TabIndex = 233
+        Me.lbBatMax.Text = "최대"
         '
         'txbBatMax
         '
-        Me.txbBatMax.Location = New System.Drawing.Point(191, 3)
+        Me.txbBatMax.Location = New System.Drawing.Point(397, 3)
         Me.txbBatMax.Name = "txbBatMax"
         Me.txbBatMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbBatMax.TabIndex = 231
+        Me.txbBatMax.TabIndex = 234
+        '
+        'lbTpDevMin
+        '
+        Me.lbTpDevMin.Location = New System.Drawing.Point(491, 7)
+        Me.lbTpDevMin.Name = "lbTpDevMin"
+        Me.lbTpDevMin.AutoSize = True
+        Me.lbTpDevMin.Size = New System.Drawing.Size(140, 20)
+        Me.lbTpDevMin.TabIndex = 235
+        Me.lbTpDevMin.Text = "디바이스 온도 최소"
         '
         'txbTpDevMin
         '
-        Me.txbTpDevMin.Location = New System.Drawing.Point(285, 3)
+        Me.txbTpDevMin.Location = New System.Drawing.Point(631, 3)
         Me.txbTpDevMin.Name = "txbTpDevMin"
         Me.txbTpDevMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpDevMin.TabIndex = 232
+        Me.txbTpDevMin.TabIndex = 236
+        '
+        'lbTpDevMax
+        '
+        Me.lbTpDevMax.Location = New System.Drawing.Point(725, 7)
+        Me.lbTpDevMax.Name = "lbTpDevMax"
+        Me.lbTpDevMax.AutoSize = True
+        Me.lbTpDevMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbTpDevMax.TabIndex = 237
+        Me.lbTpDevMax.Text = "최대"
         '
         'txbTpDevMax
         '
-        Me.txbTpDevMax.Location = New System.Drawing.Point(379, 3)
+        Me.txbTpDevMax.Location = New System.Drawing.Point(765, 3)
         Me.txbTpDevMax.Name = "txbTpDevMax"
         Me.txbTpDevMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpDevMax.TabIndex = 233
+        Me.txbTpDevMax.TabIndex = 238
+        '
+        'lbTpCartMin
+        '
+        Me.lbTpCartMin.Location = New System.Drawing.Point(3, 36)
+        Me.lbTpCartMin.Name = "lbTpCartMin"
+        Me.lbTpCartMin.AutoSize = True
+        Me.lbTpCartMin.Size = New System.Drawing.Size(140, 20)
+        Me.lbTpCartMin.TabIndex = 239
+        Me.lbTpCartMin.Text = "카트리지 온도 최소"
         '
         'txbTpCartMin
         '
-        Me.txbTpCartMin.Location = New System.Drawing.Point(473, 3)
+        Me.txbTpCartMin.Location = New System.Drawing.Point(143, 32)
         Me.txbTpCartMin.Name = "txbTpCartMin"
         Me.txbTpCartMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpCartMin.TabIndex = 234
+        Me.txbTpCartMin.TabIndex = 240
+        '
+        'lbTpCartMax
+        '
+        Me.lbTpCartMax.Location = New System.Drawing.Point(237, 36)
+        Me.lbTpCartMax.Name = "lbTpCartMax"
+        Me.lbTpCartMax.AutoSize = True
+        Me.lbTpCartMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbTpCartMax.TabIndex = 241
+        Me.lbTpCartMax.Text = "최대"
         '
         'txbTpCartMax
         '
-        Me.txbTpCartMax.Location = New System.Drawing.Point(567, 3)
+        Me.txbTpCartMax.Location = New System.Drawing.Point(277, 32)
         Me.txbTpCartMax.Name = "txbTpCartMax"
         Me.txbTpCartMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpCartMax.TabIndex = 235
+        Me.txbTpCartMax.TabIndex = 242
+        '
+        'lbHFOutMin
+        '
+        Me.lbHFOutMin.Location = New System.Drawing.Point(371, 36)
+        Me.lbHFOutMin.Name = "lbHFOutMin"
+        Me.lbHFOutMin.AutoSize = True
+        Me.lbHFOutMin.Size = New System.Drawing.Size(100, 20)
+        Me.lbHFOutMin.TabIndex = 243
+        Me.lbHFOutMin.Text = "HF 출력 최소"
         '
         'txbHFOutMin
         '
-        Me.txbHFOutMin.Location = New System.Drawing.Point(661, 3)
+        Me.txbHFOutMin.Location = New System.Drawing.Point(471, 32)
         Me.txbHFOutMin.Name = "txbHFOutMin"
         Me.txbHFOutMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFOutMin.TabIndex = 236
+        Me.txbHFOutMin.TabIndex = 244
+        '
+        'lbHFOutMax
+        '
+        Me.lbHFOutMax.Location = New System.Drawing.Point(565, 36)
+        Me.lbHFOutMax.Name = "lbHFOutMax"
+        Me.lbHFOutMax.AutoSize = True
+        Me.lbHFOutMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbHFOutMax.TabIndex = 245
+        Me.lbHFOutMax.Text = "최대"
         '
         'txbHFOutMax
         '
-        Me.txbHFOutMax.Location = New System.Drawing.Point(755, 3)
+        Me.txbHFOutMax.Location = New System.Drawing.Point(605, 32)
         Me.txbHFOutMax.Name = "txbHFOutMax"
         Me.txbHFOutMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFOutMax.TabIndex = 237
+        Me.txbHFOutMax.TabIndex = 246
+        '
+        'lbHFMin
+        '
+        Me.lbHFMin.Location = New System.Drawing.Point(699, 36)
+        Me.lbHFMin.Name = "lbHFMin"
+        Me.lbHFMin.AutoSize = True
+        Me.lbHFMin.Size = New System.Drawing.Size(100, 20)
+        Me.lbHFMin.TabIndex = 247
+        Me.lbHFMin.Text = "HF 단계 차이"
         '
         'txbHFMin
         '
-        Me.txbHFMin.Location = New System.Drawing.Point(849, 3)
+        Me.txbHFMin.Location = New System.Drawing.Point(799, 32)
         Me.txbHFMin.Name = "txbHFMin"
         Me.txbHFMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFMin.TabIndex = 238
+        Me.txbHFMin.TabIndex = 248
+        '
+        'lbRFVRmin1
+        '
+        Me.lbRFVRmin1.Location = New System.Drawing.Point(893, 36)
+        Me.lbRFVRmin1.Name = "lbRFVRmin1"
+        Me.lbRFVRmin1.AutoSize = True
+        Me.lbRFVRmin1.Size = New System.Drawing.Size(72, 20)
+        Me.lbRFVRmin1.TabIndex = 249
+        Me.lbRFVRmin1.Text = "RF1 최소"
         '
         'txbRFVRmin1
         '
-        Me.txbRFVRmin1.Location = New System.Drawing.Point(943, 3)
+        Me.txbRFVRmin1.Location = New System.Drawing.Point(965, 32)
         Me.txbRFVRmin1.Name = "txbRFVRmin1"
         Me.txbRFVRmin1.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmin1.TabIndex = 239
+        Me.txbRFVRmin1.TabIndex = 250
+        '
+        'lbRFVRmax1
+        '
+        Me.lbRFVRmax1.Location = New System.Drawing.Point(3, 65)
+        Me.lbRFVRmax1.Name = "lbRFVRmax1"
+        Me.lbRFVRmax1.AutoSize = True
+        Me.lbRFVRmax1.Size = New System.Drawing.Size(40, 20)
+        Me.lbRFVRmax1.TabIndex = 251
+        Me.lbRFVRmax1.Text = "최대"
         '
         'txbRFVRmax1
         '
-        Me.txbRFVRmax1.Location = New System.Drawing.Point(3, 32)
+        Me.txbRFVRmax1.Location = New System.Drawing.Point(43, 61)
         Me.txbRFVRmax1.Name = "txbRFVRmax1"
         Me.txbRFVRmax1.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmax1.TabIndex = 240
+        Me.txbRFVRmax1.TabIndex = 252
+        '
+        'lbRFVRmin2
+        '
+        Me.lbRFVRmin2.Location = New System.Drawing.Point(137, 65)
+        Me.lbRFVRmin2.Name = "lbRFVRmin2"
+        Me.lbRFVRmin2.AutoSize = True
+        Me.lbRFVRmin2.Size = New System.Drawing.Size(72, 20)
+        Me.lbRFVRmin2.TabIndex = 253
+        Me.lbRFVRmin2.Text = "RF2 최소"
         '
         'txbRFVRmin2
         '
-        Me.txbRFVRmin2.Location = New System.Drawing.Point(97, 32)
+        Me.txbRFVRmin2.Location = New System.Drawing.Point(209, 61)
         Me.txbRFVRmin2.Name = "txbRFVRmin2"
         Me.txbRFVRmin2.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmin2.TabIndex = 241
+        Me.txbRFVRmin2.TabIndex = 254
+        '
+        'lbRFVRmax2
+        '
+        Me.lbRFVRmax2.Location = New System.Drawing.Point(303, 65)
+        Me.lbRFVRmax2.Name = "lbRFVRmax2"
+        Me.lbRFVRmax2.AutoSize = True
+        Me.lbRFVRmax2.Size = New System.Drawing.Size(40, 20)
+        Me.lbRFVRmax2.TabIndex = 255
+        Me.lbRFVRmax2.Text = "최대"
         '
         'txbRFVRmax2
         '
-        Me.txbRFVRmax2.Location = New System.Drawing.Point(191, 32)
+        Me.txbRFVRmax2.Location = New System.Drawing.Point(343, 61)
         Me.txbRFVRmax2.Name = "txbRFVRmax2"
         Me.txbRFVRmax2.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmax2.TabIndex = 242
+        Me.txbRFVRmax2.TabIndex = 256
+        '
+        'lbRFVRmin3
+        '
+        Me.lbRFVRmin3.Location = New System.Drawing.Point(437, 65)
+        Me.lbRFVRmin3.Name = "lbRFVRmin3"
+        Me.lbRFVRmin3.AutoSize = True
+        Me.lbRFVRmin3.Size = New System.Drawing.Size(72, 20)
+        Me.lbRFVRmin3.TabIndex = 257
+        Me.lbRFVRmin3.Text = "RF3 최소"
         '
         'txbRFVRmin3
         '
-        Me.txbRFVRmin3.Location = New System.Drawing.Point(285, 32)
+        Me.txbRFVRmin3.Location = New System.Drawing.Point(509, 61)
         Me.txbRFVRmin3.Name = "txbRFVRmin3"
         Me.txbRFVRmin3.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmin3.TabIndex = 243
+        Me.txbRFVRmin3.TabIndex = 258
+        '
+        'lbRFVRmax3
+        '
+        Me.lbRFVRmax3.Location = New System.Drawing.Point(603, 65)
+        Me.lbRFVRmax3.Name = "lbRFVRmax3"
+        Me.lbRFVRmax3.AutoSize = True
+        Me.lbRFVRmax3.Size = New System.Drawing.Size(40, 20)
+        Me.lbRFVRmax3.TabIndex = 259
+        Me.lbRFVRmax3.Text = "최대"
         '
         'txbRFVRmax3
         '
-        Me.txbRFVRmax3.Location = New System.Drawing.Point(379, 32)
+        Me.txbRFVRmax3.Location = New System.Drawing.Point(643, 61)
         Me.txbRFVRmax3.Name = "txbRFVRmax3"
         Me.txbRFVRmax3.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmax3.TabIndex = 244
+        Me.txbRFVRmax3.TabIndex = 260
+        '
+        'lbMCVPmin
+        '
+        Me.lbMCVPmin.Location = New System.Drawing.Point(737, 65)
+        Me.lbMCVPmin.Name = "lbMCVPmin"
+        Me.lbMCVPmin.AutoSize = True
+        Me.lbMCVPmin.Size = New System.Drawing.Size(96, 20)
+        Me.lbMCVPmin.TabIndex = 261
+        Me.lbMCVPmin.Text = "MC Vpp 최소"
         '
         'txbMCVPmin
         '
-        Me.txbMCVPmin.Location = New System.Drawing.Point(473, 32)
+        Me.txbMCVPmin.Location = New System.Drawing.Point(833, 61)
         Me.txbMCVPmin.Name = "txbMCVPmin"
         Me.txbMCVPmin.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCVPmin.TabIndex = 245
+        Me.txbMCVPmin.TabIndex = 262
+        '
+        'lbMCVPmax
+        '
+        Me.lbMCVPmax.Location = New System.Drawing.Point(927, 65)
+        Me.lbMCVPmax.Name = "lbMCVPmax"
+        Me.lbMCVPmax.AutoSize = True
+        Me.lbMCVPmax.Size = New System.Drawing.Size(40, 20)
+        Me.lbMCVPmax.TabIndex = 263
+        Me.lbMCVPmax.Text = "최대"
         '
         'txbMCVPmax
         '
-        Me.txbMCVPmax.Location = New System.Drawing.Point(567, 32)
+        Me.txbMCVPmax.Location = New System.Drawing.Point(967, 61)
         Me.txbMCVPmax.Name = "txbMCVPmax"
         Me.txbMCVPmax.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCVPmax.TabIndex = 246
+        Me.txbMCVPmax.TabIndex = 264
+        '
+        'lbMCDYmin
+        '
+        Me.lbMCDYmin.Location = New System.Drawing.Point(3, 94)
+        Me.lbMCDYmin.Name = "lbMCDYmin"
+        Me.lbMCDYmin.AutoSize = True
+        Me.lbMCDYmin.Size = New System.Drawing.Size(118, 20)
+        Me.lbMCDYmin.TabIndex = 265
+        Me.lbMCDYmin.Text = "MC 폭(ms) 최소"
         '
         'txbMCDYmin
         '
-        Me.txbMCDYmin.Location = New System.Drawing.Point(661, 32)
+        Me.txbMCDYmin.Location = New System.Drawing.Point(121, 90)
         Me.txbMCDYmin.Name = "txbMCDYmin"
         Me.txbMCDYmin.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCDYmin.TabIndex = 247
+        Me.txbMCDYmin.TabIndex = 266
+        '
+        'lbMCDYmax
+        '
+        Me.lbMCDYmax.Location = New System.Drawing.Point(215, 94)
+        Me.lbMCDYmax.Name = "lbMCDYmax"
+        Me.lbMCDYmax.AutoSize = True
+        Me.lbMCDYmax.Size = New System.Drawing.Size(40, 20)
+        Me.lbMCDYmax.TabIndex = 267
+        Me.lbMCDYmax.Text = "최대"
         '
         'txbMCDYmax
         '
-        Me.txbMCDYmax.Location = New System.Drawing.Point(755, 32)
+        Me.txbMCDYmax.Location = New System.Drawing.Point(255, 90)
         Me.txbMCDYmax.Name = "txbMCDYmax"
         Me.txbMCDYmax.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCDYmax.TabIndex = 248
+        Me.txbMCDYmax.TabIndex = 268
+        '
+        'lbMCFrmin
+        '
+        Me.lbMCFrmin.Location = New System.Drawing.Point(349, 94)
+        Me.lbMCFrmin.Name = "lbMCFrmin"
+        Me.lbMCFrmin.AutoSize = True
+        Me.lbMCFrmin.Size = New System.Drawing.Size(114, 20)
+        Me.lbMCFrmin.TabIndex = 269
+        Me.lbMCFrmin.Text = "MC 주파수 최소"
         '
         'txbMCFrmin
         '
-        Me.txbMCFrmin.Location = New System.Drawing.Point(849, 32)
+        Me.txbMCFrmin.Location = New System.Drawing.Point(463, 90)
         Me.txbMCFrmin.Name = "txbMCFrmin"
         Me.txbMCFrmin.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCFrmin.TabIndex = 249
+        Me.txbMCFrmin.TabIndex = 270
+        '
+        'lbMCFrmax
+        '
+        Me.lbMCFrmax.Location = New System.Drawing.Point(557, 94)
+        Me.lbMCFrmax.Name = "lbMCFrmax"
+        Me.lbMCFrmax.AutoSize = True
+        Me.lbMCFrmax.Size = New System.Drawing.Size(40, 20)
+        Me.lbMCFrmax.TabIndex = 271
+        Me.lbMCFrmax.Text = "최대"
         '
         'txbMCFrmax
         '
-        Me.txbMCFrmax.Location = New System.Drawing.Point(943, 32)
+        Me.txbMCFrmax.Location = New System.Drawing.Point(597, 90)
         Me.txbMCFrmax.Name = "txbMCFrmax"
         Me.txbMCFrmax.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCFrmax.TabIndex = 250
+        Me.txbMCFrmax.TabIndex = 272
+        '
+        'lbEPVPmin
+        '
+        Me.lbEPVPmin.Location = New System.Drawing.Point(691, 94)
+        Me.lbEPVPmin.Name = "lbEPVPmin"
+        Me.lbEPVPmin.AutoSize = True
+        Me.lbEPVPmin.Size = New System.Drawing.Size(96, 20)
+        Me.lbEPVPmin.TabIndex = 273
+        Me.lbEPVPmin.Text = "EP Vpp 최소"
         '
         'txbEPVPmin
         '
-        Me.txbEPVPmin.Location = New System.Drawing.Point(3, 61)
+        Me.txbEPVPmin.Location = New System.Drawing.Point(787, 90)
         Me.txbEPVPmin.Name = "txbEPVPmin"
         Me.txbEPVPmin.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPVPmin.TabIndex = 251
+        Me.txbEPVPmin.TabIndex = 274
+        '
+        'lbEPVPmax
+        '
+        Me.lbEPVPmax.Location = New System.Drawing.Point(881, 94)
+        Me.lbEPVPmax.Name = "lbEPVPmax"
+        Me.lbEPVPmax.AutoSize = True
+        Me.lbEPVPmax.Size = New System.Drawing.Size(40, 20)
+        Me.lbEPVPmax.TabIndex = 275
+        Me.lbEPVPmax.Text = "최대"
         '
         'txbEPVPmax
         '
-        Me.txbEPVPmax.Location = New System.Drawing.Point(97, 61)
+        Me.txbEPVPmax.Location = New System.Drawing.Point(921, 90)
         Me.txbEPVPmax.Name = "txbEPVPmax"
         Me.txbEPVPmax.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPVPmax.TabIndex = 252
+        Me.txbEPVPmax.TabIndex = 276
+        '
+        'lbEPDYmin1
+        '
+        Me.lbEPDYmin1.Location = New System.Drawing.Point(3, 123)
+        Me.lbEPDYmin1.Name = "lbEPDYmin1"
+        Me.lbEPDYmin1.AutoSize = True
+        Me.lbEPDYmin1.Size = New System.Drawing.Size(108, 20)
+        Me.lbEPDYmin1.TabIndex = 277
+        Me.lbEPDYmin1.Text = "EP1 폭차 최소"
         '
         'txbEPDYmin1
         '
-        Me.txbEPDYmin1.Location = New System.Drawing.Point(191, 61)
+        Me.txbEPDYmin1.Location = New System.Drawing.Point(111, 119)
         Me.txbEPDYmin1.Name = "txbEPDYmin1"
         Me.txbEPDYmin1.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmin1.TabIndex = 253
+        Me.txbEPDYmin1.TabIndex = 278
+        '
+        'lbEPDYmax1
+        '
+        Me.lbEPDYmax1.Location = New System.Drawing.Point(205, 123)
+        Me.lbEPDYmax1.Name = "lbEPDYmax1"
+        Me.lbEPDYmax1.AutoSize = True
+        Me.lbEPDYmax1.Size = New System.Drawing.Size(40, 20)
+        Me.lbEPDYmax1.TabIndex = 279
+        Me.lbEPDYmax1.Text = "최대"
         '
         'txbEPDYmax1
         '
-        Me.txbEPDYmax1.Location = New System.Drawing.Point(285, 61)
+        Me.txbEPDYmax1.Location = New System.Drawing.Point(245, 119)
         Me.txbEPDYmax1.Name = "txbEPDYmax1"
         Me.txbEPDYmax1.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmax1.TabIndex = 254
+        Me.txbEPDYmax1.TabIndex = 280
+        '
+        'lbEPDYmin2
+        '
+        Me.lbEPDYmin2.Location = New System.Drawing.Point(339, 123)
+        Me.lbEPDYmin2.Name = "lbEPDYmin2"
+        Me.lbEPDYmin2.AutoSize = True
+        Me.lbEPDYmin2.Size = New System.Drawing.Size(108, 20)
+        Me.lbEPDYmin2.TabIndex = 281
+        Me.lbEPDYmin2.Text = "EP2 폭차 최소"
         '
         'txbEPDYmin2
         '
-        Me.txbEPDYmin2.Location = New System.Drawing.Point(379, 61)
+        Me.txbEPDYmin2.Location = New System.Drawing.Point(447, 119)
         Me.txbEPDYmin2.Name = "txbEPDYmin2"
         Me.txbEPDYmin2.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmin2.TabIndex = 255
+        Me.txbEPDYmin2.TabIndex = 282
+        '
+        'lbEPDYmax2
+        '
+        Me.lbEPDYmax2.Location = New System.Drawing.Point(541, 123)
+        Me.lbEPDYmax2.Name = "lbEPDYmax2"
+        Me.lbEPDYmax2.AutoSize = True
+        Me.lbEPDYmax2.Size = New System.Drawing.Size(40, 20)
+        Me.lbEPDYmax2.TabIndex = 283
+        Me.lbEPDYmax2.Text = "최대"
         '
         'txbEPDYmax2
         '
-        Me.txbEPDYmax2.Location = New System.Drawing.Point(473, 61)
+        Me.txbEPDYmax2.Location = New System.Drawing.Point(581, 119)
         Me.txbEPDYmax2.Name = "txbEPDYmax2"
         Me.txbEPDYmax2.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmax2.TabIndex = 256
+        Me.txbEPDYmax2.TabIndex = 284
+        '
+        'lbEPDYmin3
+        '
+        Me.lbEPDYmin3.Location = New System.Drawing.Point(675, 123)
+        Me.lbEPDYmin3.Name = "lbEPDYmin3"
+        Me.lbEPDYmin3.AutoSize = True
+        Me.lbEPDYmin3.Size = New System.Drawing.Size(108, 20)
+        Me.lbEPDYmin3.TabIndex = 285
+        Me.lbEPDYmin3.Text = "EP3 폭차 최소"
         '
         'txbEPDYmin3
         '
-        Me.txbEPDYmin3.Location = New System.Drawing.Point(567, 61)
+        Me.txbEPDYmin3.Location = New System.Drawing.Point(783, 119)
         Me.txbEPDYmin3.Name = "txbEPDYmin3"
         Me.txbEPDYmin3.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmin3.TabIndex = 257
+        Me.txbEPDYmin3.TabIndex = 286
+        '
+        'lbEPDYmax3
+        '
+        Me.lbEPDYmax3.Location = New System.Drawing.Point(877, 123)
+        Me.lbEPDYmax3.Name = "lbEPDYmax3"
+        Me.lbEPDYmax3.AutoSize = True
+        Me.lbEPDYmax3.Size = New System.Drawing.Size(40, 20)
+        Me.lbEPDYmax3.TabIndex = 287
+        Me.lbEPDYmax3.Text = "최대"
         '
         'txbEPDYmax3
         '
-        Me.txbEPDYmax3.Location = New System.Drawing.Point(661, 61)
+        Me.txbEPDYmax3.Location = New System.Drawing.Point(917, 119)
         Me.txbEPDYmax3.Name = "txbEPDYmax3"
         Me.txbEPDYmax3.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmax3.TabIndex = 258
+        Me.txbEPDYmax3.TabIndex = 288
+        '
+        'lbRHueMin
+        '
+        Me.lbRHueMin.Location = New System.Drawing.Point(3, 152)
+        Me.lbRHueMin.Name = "lbRHueMin"
+        Me.lbRHueMin.AutoSize = True
+        Me.lbRHueMin.Size = New System.Drawing.Size(104, 20)
+        Me.lbRHueMin.TabIndex = 289
+        Me.lbRHueMin.Text = "Red Hue 최소"
         '
         'txbRHueMin
         '
-        Me.txbRHueMin.Location = New System.Drawing.Point(755, 61)
+        Me.txbRHueMin.Location = New System.Drawing.Point(107, 148)
         Me.txbRHueMin.Name = "txbRHueMin"
         Me.txbRHueMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbRHueMin.TabIndex = 259
+        Me.txbRHueMin.TabIndex = 290
+        '
+        'lbRHueMax
+        '
+        Me.lbRHueMax.Location = New System.Drawing.Point(201, 152)
+        Me.lbRHueMax.Name = "lbRHueMax"
+        Me.lbRHueMax.AutoSize = True
+        Me.lbRHueMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbRHueMax.TabIndex = 291
+        Me.lbRHueMax.Text = "최대"
         '
         'txbRHueMax
         '
-        Me.txbRHueMax.Location = New System.Drawing.Point(849, 61)
+        Me.txbRHueMax.Location = New System.Drawing.Point(241, 148)
         Me.txbRHueMax.Name = "txbRHueMax"
         Me.txbRHueMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbRHueMax.TabIndex = 260
+        Me.txbRHueMax.TabIndex = 292
+        '
+        'lbRSatMin
+        '
+        Me.lbRSatMin.Location = New System.Drawing.Point(335, 152)
+        Me.lbRSatMin.Name = "lbRSatMin"
+        Me.lbRSatMin.AutoSize = True
+        Me.lbRSatMin.Size = New System.Drawing.Size(104, 20)
+        Me.lbRSatMin.TabIndex = 293
+        Me.lbRSatMin.Text = "Red Sat 최소"
         '
         'txbRSatMin
         '
-        Me.txbRSatMin.Location = New System.Drawing.Point(943, 61)
+        Me.txbRSatMin.Location = New System.Drawing.Point(439, 148)
         Me.txbRSatMin.Name = "txbRSatMin"
         Me.txbRSatMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbRSatMin.TabIndex = 261
+        Me.txbRSatMin.TabIndex = 294
+        '
+        'lbRSatMax
+        '
+        Me.lbRSatMax.Location = New System.Drawing.Point(533, 152)
+        Me.lbRSatMax.Name = "lbRSatMax"
+        Me.lbRSatMax.AutoSize = True
+        Me.lbRSatMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbRSatMax.TabIndex = 295
+        Me.lbRSatMax.Text = "최대"
         '
         'txbRSatMax
         '
-        Me.txbRSatMax.Location = New System.Drawing.Point(3, 90)
+        Me.txbRSatMax.Location = New System.Drawing.Point(573, 148)
         Me.txbRSatMax.Name = "txbRSatMax"
         Me.txbRSatMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbRSatMax.TabIndex = 262
+        Me.txbRSatMax.TabIndex = 296
+        '
+        'lbRBgtMin
+        '
+        Me.lbRBgtMin.Location = New System.Drawing.Point(667, 152)
+        Me.lbRBgtMin.Name = "lbRBgtMin"
+        Me.lbRBgtMin.AutoSize = True
+        Me.lbRBgtMin.Size = New System.Drawing.Size(104, 20)
+        Me.lbRBgtMin.TabIndex = 297
+        Me.lbRBgtMin.Text = "Red Bgt 최소"
         '
         'txbRBgtMin
         '
-        Me.txbRBgtMin.Location = New System.Drawing.Point(97, 90)
+        Me.txbRBgtMin.Location = New System.Drawing.Point(771, 148)
         Me.txbRBgtMin.Name = "txbRBgtMin"
         Me.txbRBgtMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbRBgtMin.TabIndex = 263
+        Me.txbRBgtMin.TabIndex = 298
+        '
+        'lbRBgtMax
+        '
+        Me.lbRBgtMax.Location = New System.Drawing.Point(865, 152)
+        Me.lbRBgtMax.Name = "lbRBgtMax"
+        Me.lbRBgtMax.AutoSize = True
+        Me.lbRBgtMax.Size = New System.Drawing.Size(40, 20)
+        Me.lbRBgtMax.TabIndex = 299
+        Me.lbRBgtMax.Text = "최대"
         '
         'txbRBgtMax
         '
-        Me.txbRBgtMax.Location = New System.Drawing.Point(191, 90)
+        Me.txbRBgtMax.Location = New System.Drawing.Point(905, 148)
         Me.txbRBgtMax.Name = "txbRBgtMax"
         Me.txbRBgtMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbRBgtMax.TabIndex = 264
+        Me.txbRBgtMax.TabIndex = 300
+        '
+        'lbYHueMin1
+        '
+        Me.lbYHueMin1.Location = New System.Drawing.Point(3, 181)
+        Me.lbYHueMin1.Name = "lbYHueMin1"
+        Me.lbYHueMin1.AutoSize = True
+        Me.lbYHueMin1.Size = New System.Drawing.Size(104, 20)
+        Me.lbYHueMin1.TabIndex = 301
+        Me.lbYHueMin1.Text = "Yel Hue 최소"
         '
         'txbYHueMin1
         '
-        Me.txbYHueMin1.Location = New System.Drawing.Point(285, 90)
+        Me.txbYHueMin1.Location = New System.Drawing.Point(107, 177)
         Me.txbYHueMin1.Name = "txbYHueMin1"
         Me.txbYHueMin1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYHueMin1.TabIndex = 265
+        Me.txbYHueMin1.TabIndex = 302
+        '
+        'lbYHueMax1
+        '
+        Me.lbYHueMax1.Location = New System.Drawing.Point(201, 181)
+        Me.lbYHueMax1.Name = "lbYHueMax1"
+        Me.lbYHueMax1.AutoSize = True
+        Me.lbYHueMax1.Size = New System.Drawing.Size(40, 20)
+        Me.lbYHueMax1.TabIndex = 303
+        Me.lbYHueMax1.Text = "최대"
         '
         'txbYHueMax1
         '
-        Me.txbYHueMax1.Location = New System.Drawing.Point(379, 90)
+        Me.txbYHueMax1.Location = New System.Drawing.Point(241, 177)
         Me.txbYHueMax1.Name = "txbYHueMax1"
         Me.txbYHueMax1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYHueMax1.TabIndex = 266
+        Me.txbYHueMax1.TabIndex = 304
+        '
+        'lbYSatMin1
+        '
+        Me.lbYSatMin1.Location = New System.Drawing.Point(335, 181)
+        Me.lbYSatMin1.Name = "lbYSatMin1"
+        Me.lbYSatMin1.AutoSize = True
+        Me.lbYSatMin1.Size = New System.Drawing.Size(104, 20)
+        Me.lbYSatMin1.TabIndex = 305
+        Me.lbYSatMin1.Text = "Yel Sat 최소"
         '
         'txbYSatMin1
         '
-        Me.txbYSatMin1.Location = New System.Drawing.Point(473, 90)
+        Me.txbYSatMin1.Location = New System.Drawing.Point(439, 177)
         Me.txbYSatMin1.Name = "txbYSatMin1"
         Me.txbYSatMin1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYSatMin1.TabIndex = 267
+        Me.txbYSatMin1.TabIndex = 306
+        '
+        'lbYSatMax1
+        '
+        Me.lbYSatMax1.Location = New System.Drawing.Point(533, 181)
+        Me.lbYSatMax1.Name = "lbYSatMax1"
+        Me.lbYSatMax1.AutoSize = True
+        Me.lbYSatMax1.Size = New System.Drawing.Size(40, 20)
+        Me.lbYSatMax1.TabIndex = 307
+        Me.lbYSatMax1.Text = "최대"
         '
         'txbYSatMax1
         '
-        Me.txbYSatMax1.Location = New System.Drawing.Point(567, 90)
+        Me.txbYSatMax1.Location = New System.Drawing.Point(573, 177)
         Me.txbYSatMax1.Name = "txbYSatMax1"
         Me.txbYSatMax1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYSatMax1.TabIndex = 268
+        Me.txbYSatMax1.TabIndex = 308
+        '
+        'lbYBgtMin1
+        '
+        Me.lbYBgtMin1.Location = New System.Drawing.Point(667, 181)
+        Me.lbYBgtMin1.Name = "lbYBgtMin1"
+        Me.lbYBgtMin1.AutoSize = True
+        Me.lbYBgtMin1.Size = New System.Drawing.Size(104, 20)
+        Me.lbYBgtMin1.TabIndex = 309
+        Me.lbYBgtMin1.Text = "Yel Bgt 최소"
         '
         'txbYBgtMin1
         '
-        Me.txbYBgtMin1.Location = New System.Drawing.Point(661, 90)
+        Me.txbYBgtMin1.Location = New System.Drawing.Point(771, 177)
         Me.txbYBgtMin1.Name = "txbYBgtMin1"
         Me.txbYBgtMin1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYBgtMin1.TabIndex = 269
+        Me.txbYBgtMin1.TabIndex = 310
+        '
+        'lbYBgtMax1
+        '
+        Me.lbYBgtMax1.Location = New System.Drawing.Point(865, 181)
+        Me.lbYBgtMax1.Name = "lbYBgtMax1"
+        Me.lbYBgtMax1.AutoSize = True
+        Me.lbYBgtMax1.Size = New System.Drawing.Size(40, 20)
+        Me.lbYBgtMax1.TabIndex = 311
+        Me.lbYBgtMax1.Text = "최대"
         '
         'txbYBgtMax1
         '
-        Me.txbYBgtMax1.Location = New System.Drawing.Point(755, 90)
+        Me.txbYBgtMax1.Location = New System.Drawing.Point(905, 177)
         Me.txbYBgtMax1.Name = "txbYBgtMax1"
         Me.txbYBgtMax1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYBgtMax1.TabIndex = 270
+        Me.txbYBgtMax1.TabIndex = 312
         '
         'pnStandard_Al
         '
@@ -3540,10 +4084,10 @@ Partial Class Main_Form
         Me.pnStandard_Al.Controls.Add(Me.gbRFsort_AL)
         Me.pnStandard_Al.Controls.Add(Me.gbEPsort_AL)
         Me.pnStandard_Al.Controls.Add(Me.gbBodysort)
-        Me.pnStandard_Al.Location = New System.Drawing.Point(8, 176)
+        Me.pnStandard_Al.Location = New System.Drawing.Point(8, 52)
         Me.pnStandard_Al.Name = "pnStandard_Al"
         Me.pnStandard_Al.Size = New System.Drawing.Size(928, 514)
-        Me.pnStandard_Al.TabIndex = 271
+        Me.pnStandard_Al.TabIndex = 313
         Me.pnStandard_Al.Visible = False
         '
         'gbFirmVer_AL
@@ -3552,7 +4096,7 @@ Partial Class Main_Form
         Me.gbFirmVer_AL.Location = New System.Drawing.Point(3, 3)
         Me.gbFirmVer_AL.Name = "gbFirmVer_AL"
         Me.gbFirmVer_AL.Size = New System.Drawing.Size(154, 61)
-        Me.gbFirmVer_AL.TabIndex = 272
+        Me.gbFirmVer_AL.TabIndex = 314
         Me.gbFirmVer_AL.Text = "Firmware"
         '
         'pnFirmVer_AL
@@ -3562,7 +4106,7 @@ Partial Class Main_Form
         Me.pnFirmVer_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnFirmVer_AL.Name = "pnFirmVer_AL"
         Me.pnFirmVer_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnFirmVer_AL.TabIndex = 273
+        Me.pnFirmVer_AL.TabIndex = 315
         '
         'lbFirmVer_AL
         '
@@ -3570,7 +4114,7 @@ Partial Class Main_Form
         Me.lbFirmVer_AL.Name = "lbFirmVer_AL"
         Me.lbFirmVer_AL.AutoSize = True
         Me.lbFirmVer_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbFirmVer_AL.TabIndex = 274
+        Me.lbFirmVer_AL.TabIndex = 316
         Me.lbFirmVer_AL.Text = "버전"
         '
         'txbFirmVer_AL
@@ -3578,7 +4122,7 @@ Partial Class Main_Form
         Me.txbFirmVer_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbFirmVer_AL.Name = "txbFirmVer_AL"
         Me.txbFirmVer_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbFirmVer_AL.TabIndex = 275
+        Me.txbFirmVer_AL.TabIndex = 317
         '
         'gbOpTmp_AL
         '
@@ -3587,7 +4131,7 @@ Partial Class Main_Form
         Me.gbOpTmp_AL.Location = New System.Drawing.Point(161, 3)
         Me.gbOpTmp_AL.Name = "gbOpTmp_AL"
         Me.gbOpTmp_AL.Size = New System.Drawing.Size(618, 91)
-        Me.gbOpTmp_AL.TabIndex = 276
+        Me.gbOpTmp_AL.TabIndex = 318
         Me.gbOpTmp_AL.Text = "온도(℃)"
         '
         'gbTmpDev_AL
@@ -3597,7 +4141,7 @@ Partial Class Main_Form
         Me.gbTmpDev_AL.Location = New System.Drawing.Point(8, 22)
         Me.gbTmpDev_AL.Name = "gbTmpDev_AL"
         Me.gbTmpDev_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbTmpDev_AL.TabIndex = 277
+        Me.gbTmpDev_AL.TabIndex = 319
         Me.gbTmpDev_AL.Text = "디바이스"
         '
         'pnTpDevMin_AL
@@ -3607,7 +4151,7 @@ Partial Class Main_Form
         Me.pnTpDevMin_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnTpDevMin_AL.Name = "pnTpDevMin_AL"
         Me.pnTpDevMin_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnTpDevMin_AL.TabIndex = 278
+        Me.pnTpDevMin_AL.TabIndex = 320
         '
         'lbTpDevMin_AL
         '
@@ -3615,7 +4159,7 @@ Partial Class Main_Form
         Me.lbTpDevMin_AL.Name = "lbTpDevMin_AL"
         Me.lbTpDevMin_AL.AutoSize = True
         Me.lbTpDevMin_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbTpDevMin_AL.TabIndex = 279
+        Me.lbTpDevMin_AL.TabIndex = 321
         Me.lbTpDevMin_AL.Text = "최소"
         '
         'txbTpDevMin_AL
@@ -3623,7 +4167,7 @@ Partial Class Main_Form
         Me.txbTpDevMin_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbTpDevMin_AL.Name = "txbTpDevMin_AL"
         Me.txbTpDevMin_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpDevMin_AL.TabIndex = 280
+        Me.txbTpDevMin_AL.TabIndex = 322
         '
         'pnTpDevMax_AL
         '
@@ -3632,7 +4176,7 @@ Partial Class Main_Form
         Me.pnTpDevMax_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnTpDevMax_AL.Name = "pnTpDevMax_AL"
         Me.pnTpDevMax_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnTpDevMax_AL.TabIndex = 281
+        Me.pnTpDevMax_AL.TabIndex = 323
         '
         'lbTpDevMax_AL
         '
@@ -3640,7 +4184,7 @@ Partial Class Main_Form
         Me.lbTpDevMax_AL.Name = "lbTpDevMax_AL"
         Me.lbTpDevMax_AL.AutoSize = True
         Me.lbTpDevMax_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbTpDevMax_AL.TabIndex = 282
+        Me.lbTpDevMax_AL.TabIndex = 324
         Me.lbTpDevMax_AL.Text = "최대"
         '
         'txbTpDevMax_AL
@@ -3648,7 +4192,7 @@ Partial Class Main_Form
         Me.txbTpDevMax_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbTpDevMax_AL.Name = "txbTpDevMax_AL"
         Me.txbTpDevMax_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpDevMax_AL.TabIndex = 283
+        Me.txbTpDevMax_AL.TabIndex = 325
         '
         'gbTmpCart_AL
         '
@@ -3657,7 +4201,7 @@ Partial Class Main_Form
         Me.gbTmpCart_AL.Location = New System.Drawing.Point(312, 22)
         Me.gbTmpCart_AL.Name = "gbTmpCart_AL"
         Me.gbTmpCart_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbTmpCart_AL.TabIndex = 284
+        Me.gbTmpCart_AL.TabIndex = 326
         Me.gbTmpCart_AL.Text = "카트리지"
         '
         'pnTpCartMin_AL
@@ -3667,7 +4211,7 @@ Partial Class Main_Form
         Me.pnTpCartMin_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnTpCartMin_AL.Name = "pnTpCartMin_AL"
         Me.pnTpCartMin_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnTpCartMin_AL.TabIndex = 285
+        Me.pnTpCartMin_AL.TabIndex = 327
         '
         'lbTpCartMin_AL
         '
@@ -3675,7 +4219,7 @@ Partial Class Main_Form
         Me.lbTpCartMin_AL.Name = "lbTpCartMin_AL"
         Me.lbTpCartMin_AL.AutoSize = True
         Me.lbTpCartMin_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbTpCartMin_AL.TabIndex = 286
+        Me.lbTpCartMin_AL.TabIndex = 328
         Me.lbTpCartMin_AL.Text = "최소"
         '
         'txbTpCartMin_AL
@@ -3683,7 +4227,7 @@ Partial Class Main_Form
         Me.txbTpCartMin_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbTpCartMin_AL.Name = "txbTpCartMin_AL"
         Me.txbTpCartMin_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpCartMin_AL.TabIndex = 287
+        Me.txbTpCartMin_AL.TabIndex = 329
         '
         'pnTpCartMax_AL
         '
@@ -3692,7 +4236,7 @@ Partial Class Main_Form
         Me.pnTpCartMax_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnTpCartMax_AL.Name = "pnTpCartMax_AL"
         Me.pnTpCartMax_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnTpCartMax_AL.TabIndex = 288
+        Me.pnTpCartMax_AL.TabIndex = 330
         '
         'lbTpCartMax_AL
         '
@@ -3700,7 +4244,7 @@ Partial Class Main_Form
         Me.lbTpCartMax_AL.Name = "lbTpCartMax_AL"
         Me.lbTpCartMax_AL.AutoSize = True
         Me.lbTpCartMax_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbTpCartMax_AL.TabIndex = 289
+        Me.lbTpCartMax_AL.TabIndex = 331
         Me.lbTpCartMax_AL.Text = "최대"
         '
         'txbTpCartMax_AL
@@ -3708,7 +4252,7 @@ Partial Class Main_Form
         Me.txbTpCartMax_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbTpCartMax_AL.Name = "txbTpCartMax_AL"
         Me.txbTpCartMax_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbTpCartMax_AL.TabIndex = 290
+        Me.txbTpCartMax_AL.TabIndex = 332
         '
         'gbOpBat_AL
         '
@@ -3717,7 +4261,7 @@ Partial Class Main_Form
         Me.gbOpBat_AL.Location = New System.Drawing.Point(3, 98)
         Me.gbOpBat_AL.Name = "gbOpBat_AL"
         Me.gbOpBat_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbOpBat_AL.TabIndex = 291
+        Me.gbOpBat_AL.TabIndex = 333
         Me.gbOpBat_AL.Text = "배터리(V)"
         '
         'pnBatMin_AL
@@ -3727,7 +4271,7 @@ Partial Class Main_Form
         Me.pnBatMin_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnBatMin_AL.Name = "pnBatMin_AL"
         Me.pnBatMin_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBatMin_AL.TabIndex = 292
+        Me.pnBatMin_AL.TabIndex = 334
         '
         'lbBatMin_AL
         '
@@ -3735,7 +4279,7 @@ Partial Class Main_Form
         Me.lbBatMin_AL.Name = "lbBatMin_AL"
         Me.lbBatMin_AL.AutoSize = True
         Me.lbBatMin_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBatMin_AL.TabIndex = 293
+        Me.lbBatMin_AL.TabIndex = 335
         Me.lbBatMin_AL.Text = "최소"
         '
         'txbBatMin_AL
@@ -3743,7 +4287,7 @@ Partial Class Main_Form
         Me.txbBatMin_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBatMin_AL.Name = "txbBatMin_AL"
         Me.txbBatMin_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBatMin_AL.TabIndex = 294
+        Me.txbBatMin_AL.TabIndex = 336
         '
         'pnBatMax_AL
         '
@@ -3752,7 +4296,7 @@ Partial Class Main_Form
         Me.pnBatMax_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnBatMax_AL.Name = "pnBatMax_AL"
         Me.pnBatMax_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBatMax_AL.TabIndex = 295
+        Me.pnBatMax_AL.TabIndex = 337
         '
         'lbBatMax_AL
         '
@@ -3760,7 +4304,7 @@ Partial Class Main_Form
         Me.lbBatMax_AL.Name = "lbBatMax_AL"
         Me.lbBatMax_AL.AutoSize = True
         Me.lbBatMax_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBatMax_AL.TabIndex = 296
+        Me.lbBatMax_AL.TabIndex = 338
         Me.lbBatMax_AL.Text = "최대"
         '
         'txbBatMax_AL
@@ -3768,7 +4312,7 @@ Partial Class Main_Form
         Me.txbBatMax_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBatMax_AL.Name = "txbBatMax_AL"
         Me.txbBatMax_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBatMax_AL.TabIndex = 297
+        Me.txbBatMax_AL.TabIndex = 339
         '
         'gbRFsort_AL
         '
@@ -3778,7 +4322,7 @@ Partial Class Main_Form
         Me.gbRFsort_AL.Location = New System.Drawing.Point(3, 163)
         Me.gbRFsort_AL.Name = "gbRFsort_AL"
         Me.gbRFsort_AL.Size = New System.Drawing.Size(922, 91)
-        Me.gbRFsort_AL.TabIndex = 298
+        Me.gbRFsort_AL.TabIndex = 340
         Me.gbRFsort_AL.Text = "RF Coil Volt(V)"
         '
         'gbRFVrms1_AL
@@ -3788,7 +4332,7 @@ Partial Class Main_Form
         Me.gbRFVrms1_AL.Location = New System.Drawing.Point(8, 22)
         Me.gbRFVrms1_AL.Name = "gbRFVrms1_AL"
         Me.gbRFVrms1_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbRFVrms1_AL.TabIndex = 299
+        Me.gbRFVrms1_AL.TabIndex = 341
         Me.gbRFVrms1_AL.Text = "RF 1"
         '
         'pnRFVRmin1_AL
@@ -3798,7 +4342,7 @@ Partial Class Main_Form
         Me.pnRFVRmin1_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnRFVRmin1_AL.Name = "pnRFVRmin1_AL"
         Me.pnRFVRmin1_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFVRmin1_AL.TabIndex = 300
+        Me.pnRFVRmin1_AL.TabIndex = 342
         '
         'lbRFVRmin1_AL
         '
@@ -3806,7 +4350,7 @@ Partial Class Main_Form
         Me.lbRFVRmin1_AL.Name = "lbRFVRmin1_AL"
         Me.lbRFVRmin1_AL.AutoSize = True
         Me.lbRFVRmin1_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFVRmin1_AL.TabIndex = 301
+        Me.lbRFVRmin1_AL.TabIndex = 343
         Me.lbRFVRmin1_AL.Text = "최소"
         '
         'txbRFVRmin1_AL
@@ -3814,7 +4358,7 @@ Partial Class Main_Form
         Me.txbRFVRmin1_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbRFVRmin1_AL.Name = "txbRFVRmin1_AL"
         Me.txbRFVRmin1_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmin1_AL.TabIndex = 302
+        Me.txbRFVRmin1_AL.TabIndex = 344
         '
         'pnRFVRmax1_AL
         '
@@ -3823,7 +4367,7 @@ Partial Class Main_Form
         Me.pnRFVRmax1_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnRFVRmax1_AL.Name = "pnRFVRmax1_AL"
         Me.pnRFVRmax1_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFVRmax1_AL.TabIndex = 303
+        Me.pnRFVRmax1_AL.TabIndex = 345
         '
         'lbRFVRmax1_AL
         '
@@ -3831,7 +4375,7 @@ Partial Class Main_Form
         Me.lbRFVRmax1_AL.Name = "lbRFVRmax1_AL"
         Me.lbRFVRmax1_AL.AutoSize = True
         Me.lbRFVRmax1_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFVRmax1_AL.TabIndex = 304
+        Me.lbRFVRmax1_AL.TabIndex = 346
         Me.lbRFVRmax1_AL.Text = "최대"
         '
         'txbRFVRmax1_AL
@@ -3839,7 +4383,7 @@ Partial Class Main_Form
         Me.txbRFVRmax1_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbRFVRmax1_AL.Name = "txbRFVRmax1_AL"
         Me.txbRFVRmax1_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmax1_AL.TabIndex = 305
+        Me.txbRFVRmax1_AL.TabIndex = 347
         '
         'gbRFVrms2_AL
         '
@@ -3848,7 +4392,7 @@ Partial Class Main_Form
         Me.gbRFVrms2_AL.Location = New System.Drawing.Point(312, 22)
         Me.gbRFVrms2_AL.Name = "gbRFVrms2_AL"
         Me.gbRFVrms2_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbRFVrms2_AL.TabIndex = 306
+        Me.gbRFVrms2_AL.TabIndex = 348
         Me.gbRFVrms2_AL.Text = "RF 2"
         '
         'pnRFVRmin2_AL
@@ -3858,7 +4402,7 @@ Partial Class Main_Form
         Me.pnRFVRmin2_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnRFVRmin2_AL.Name = "pnRFVRmin2_AL"
         Me.pnRFVRmin2_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFVRmin2_AL.TabIndex = 307
+        Me.pnRFVRmin2_AL.TabIndex = 349
         '
         'lbRFVRmin2_AL
         '
@@ -3866,7 +4410,7 @@ Partial Class Main_Form
         Me.lbRFVRmin2_AL.Name = "lbRFVRmin2_AL"
         Me.lbRFVRmin2_AL.AutoSize = True
         Me.lbRFVRmin2_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFVRmin2_AL.TabIndex = 308
+        Me.lbRFVRmin2_AL.TabIndex = 350
         Me.lbRFVRmin2_AL.Text = "최소"
         '
         'txbRFVRmin2_AL
@@ -3874,7 +4418,7 @@ Partial Class Main_Form
         Me.txbRFVRmin2_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbRFVRmin2_AL.Name = "txbRFVRmin2_AL"
         Me.txbRFVRmin2_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmin2_AL.TabIndex = 309
+        Me.txbRFVRmin2_AL.TabIndex = 351
         '
         'pnRFVRmax2_AL
         '
@@ -3883,7 +4427,7 @@ Partial Class Main_Form
         Me.pnRFVRmax2_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnRFVRmax2_AL.Name = "pnRFVRmax2_AL"
         Me.pnRFVRmax2_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFVRmax2_AL.TabIndex = 310
+        Me.pnRFVRmax2_AL.TabIndex = 352
         '
         'lbRFVRmax2_AL
         '
@@ -3891,7 +4435,7 @@ Partial Class Main_Form
         Me.lbRFVRmax2_AL.Name = "lbRFVRmax2_AL"
         Me.lbRFVRmax2_AL.AutoSize = True
         Me.lbRFVRmax2_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFVRmax2_AL.TabIndex = 311
+        Me.lbRFVRmax2_AL.TabIndex = 353
         Me.lbRFVRmax2_AL.Text = "최대"
         '
         'txbRFVRmax2_AL
@@ -3899,7 +4443,7 @@ Partial Class Main_Form
         Me.txbRFVRmax2_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbRFVRmax2_AL.Name = "txbRFVRmax2_AL"
         Me.txbRFVRmax2_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmax2_AL.TabIndex = 312
+        Me.txbRFVRmax2_AL.TabIndex = 354
         '
         'gbRFVrms3_AL
         '
@@ -3908,7 +4452,7 @@ Partial Class Main_Form
         Me.gbRFVrms3_AL.Location = New System.Drawing.Point(616, 22)
         Me.gbRFVrms3_AL.Name = "gbRFVrms3_AL"
         Me.gbRFVrms3_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbRFVrms3_AL.TabIndex = 313
+        Me.gbRFVrms3_AL.TabIndex = 355
         Me.gbRFVrms3_AL.Text = "RF 3"
         '
         'pnRFVRmin3_AL
@@ -3918,7 +4462,7 @@ Partial Class Main_Form
         Me.pnRFVRmin3_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnRFVRmin3_AL.Name = "pnRFVRmin3_AL"
         Me.pnRFVRmin3_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFVRmin3_AL.TabIndex = 314
+        Me.pnRFVRmin3_AL.TabIndex = 356
         '
         'lbRFVRmin3_AL
         '
@@ -3926,7 +4470,7 @@ Partial Class Main_Form
         Me.lbRFVRmin3_AL.Name = "lbRFVRmin3_AL"
         Me.lbRFVRmin3_AL.AutoSize = True
         Me.lbRFVRmin3_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFVRmin3_AL.TabIndex = 315
+        Me.lbRFVRmin3_AL.TabIndex = 357
         Me.lbRFVRmin3_AL.Text = "최소"
         '
         'txbRFVRmin3_AL
@@ -3934,7 +4478,7 @@ Partial Class Main_Form
         Me.txbRFVRmin3_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbRFVRmin3_AL.Name = "txbRFVRmin3_AL"
         Me.txbRFVRmin3_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmin3_AL.TabIndex = 316
+        Me.txbRFVRmin3_AL.TabIndex = 358
         '
         'pnRFVRmax3_AL
         '
@@ -3943,7 +4487,7 @@ Partial Class Main_Form
         Me.pnRFVRmax3_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnRFVRmax3_AL.Name = "pnRFVRmax3_AL"
         Me.pnRFVRmax3_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFVRmax3_AL.TabIndex = 317
+        Me.pnRFVRmax3_AL.TabIndex = 359
         '
         'lbRFVRmax3_AL
         '
@@ -3951,7 +4495,7 @@ Partial Class Main_Form
         Me.lbRFVRmax3_AL.Name = "lbRFVRmax3_AL"
         Me.lbRFVRmax3_AL.AutoSize = True
         Me.lbRFVRmax3_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFVRmax3_AL.TabIndex = 318
+        Me.lbRFVRmax3_AL.TabIndex = 360
         Me.lbRFVRmax3_AL.Text = "최대"
         '
         'txbRFVRmax3_AL
@@ -3959,7 +4503,7 @@ Partial Class Main_Form
         Me.txbRFVRmax3_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbRFVRmax3_AL.Name = "txbRFVRmax3_AL"
         Me.txbRFVRmax3_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFVRmax3_AL.TabIndex = 319
+        Me.txbRFVRmax3_AL.TabIndex = 361
         '
         'gbEPsort_AL
         '
@@ -3970,7 +4514,7 @@ Partial Class Main_Form
         Me.gbEPsort_AL.Location = New System.Drawing.Point(3, 258)
         Me.gbEPsort_AL.Name = "gbEPsort_AL"
         Me.gbEPsort_AL.Size = New System.Drawing.Size(922, 158)
-        Me.gbEPsort_AL.TabIndex = 320
+        Me.gbEPsort_AL.TabIndex = 362
         Me.gbEPsort_AL.Text = "EP Coil"
         '
         'gbEPVpp_AL
@@ -3980,7 +4524,7 @@ Partial Class Main_Form
         Me.gbEPVpp_AL.Location = New System.Drawing.Point(8, 22)
         Me.gbEPVpp_AL.Name = "gbEPVpp_AL"
         Me.gbEPVpp_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbEPVpp_AL.TabIndex = 321
+        Me.gbEPVpp_AL.TabIndex = 363
         Me.gbEPVpp_AL.Text = "Vpp(V)"
         '
         'pnEPVPmin_AL
@@ -3990,7 +4534,7 @@ Partial Class Main_Form
         Me.pnEPVPmin_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnEPVPmin_AL.Name = "pnEPVPmin_AL"
         Me.pnEPVPmin_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPVPmin_AL.TabIndex = 322
+        Me.pnEPVPmin_AL.TabIndex = 364
         '
         'lbEPVPmin_AL
         '
@@ -3998,7 +4542,7 @@ Partial Class Main_Form
         Me.lbEPVPmin_AL.Name = "lbEPVPmin_AL"
         Me.lbEPVPmin_AL.AutoSize = True
         Me.lbEPVPmin_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPVPmin_AL.TabIndex = 323
+        Me.lbEPVPmin_AL.TabIndex = 365
         Me.lbEPVPmin_AL.Text = "최소"
         '
         'txbEPVPmin_AL
@@ -4006,7 +4550,7 @@ Partial Class Main_Form
         Me.txbEPVPmin_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPVPmin_AL.Name = "txbEPVPmin_AL"
         Me.txbEPVPmin_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPVPmin_AL.TabIndex = 324
+        Me.txbEPVPmin_AL.TabIndex = 366
         '
         'pnEPVPmax_AL
         '
@@ -4015,7 +4559,7 @@ Partial Class Main_Form
         Me.pnEPVPmax_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnEPVPmax_AL.Name = "pnEPVPmax_AL"
         Me.pnEPVPmax_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPVPmax_AL.TabIndex = 325
+        Me.pnEPVPmax_AL.TabIndex = 367
         '
         'lbEPVPmax_AL
         '
@@ -4023,7 +4567,7 @@ Partial Class Main_Form
         Me.lbEPVPmax_AL.Name = "lbEPVPmax_AL"
         Me.lbEPVPmax_AL.AutoSize = True
         Me.lbEPVPmax_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPVPmax_AL.TabIndex = 326
+        Me.lbEPVPmax_AL.TabIndex = 368
         Me.lbEPVPmax_AL.Text = "최대"
         '
         'txbEPVPmax_AL
@@ -4031,7 +4575,7 @@ Partial Class Main_Form
         Me.txbEPVPmax_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPVPmax_AL.Name = "txbEPVPmax_AL"
         Me.txbEPVPmax_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPVPmax_AL.TabIndex = 327
+        Me.txbEPVPmax_AL.TabIndex = 369
         '
         'gbEPDuty1_AL
         '
@@ -4040,7 +4584,7 @@ Partial Class Main_Form
         Me.gbEPDuty1_AL.Location = New System.Drawing.Point(312, 22)
         Me.gbEPDuty1_AL.Name = "gbEPDuty1_AL"
         Me.gbEPDuty1_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbEPDuty1_AL.TabIndex = 328
+        Me.gbEPDuty1_AL.TabIndex = 370
         Me.gbEPDuty1_AL.Text = "Width 1"
         '
         'pnEPDYmin1_AL
@@ -4050,7 +4594,7 @@ Partial Class Main_Form
         Me.pnEPDYmin1_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnEPDYmin1_AL.Name = "pnEPDYmin1_AL"
         Me.pnEPDYmin1_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPDYmin1_AL.TabIndex = 329
+        Me.pnEPDYmin1_AL.TabIndex = 371
         '
         'lbEPDYmin1_AL
         '
@@ -4058,7 +4602,7 @@ Partial Class Main_Form
         Me.lbEPDYmin1_AL.Name = "lbEPDYmin1_AL"
         Me.lbEPDYmin1_AL.AutoSize = True
         Me.lbEPDYmin1_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPDYmin1_AL.TabIndex = 330
+        Me.lbEPDYmin1_AL.TabIndex = 372
         Me.lbEPDYmin1_AL.Text = "최소"
         '
         'txbEPDYmin1_AL
@@ -4066,7 +4610,7 @@ Partial Class Main_Form
         Me.txbEPDYmin1_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPDYmin1_AL.Name = "txbEPDYmin1_AL"
         Me.txbEPDYmin1_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmin1_AL.TabIndex = 331
+        Me.txbEPDYmin1_AL.TabIndex = 373
         '
         'pnEPDYmax1_AL
         '
@@ -4075,7 +4619,7 @@ Partial Class Main_Form
         Me.pnEPDYmax1_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnEPDYmax1_AL.Name = "pnEPDYmax1_AL"
         Me.pnEPDYmax1_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPDYmax1_AL.TabIndex = 332
+        Me.pnEPDYmax1_AL.TabIndex = 374
         '
         'lbEPDYmax1_AL
         '
@@ -4083,7 +4627,7 @@ Partial Class Main_Form
         Me.lbEPDYmax1_AL.Name = "lbEPDYmax1_AL"
         Me.lbEPDYmax1_AL.AutoSize = True
         Me.lbEPDYmax1_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPDYmax1_AL.TabIndex = 333
+        Me.lbEPDYmax1_AL.TabIndex = 375
         Me.lbEPDYmax1_AL.Text = "최대"
         '
         'txbEPDYmax1_AL
@@ -4091,7 +4635,7 @@ Partial Class Main_Form
         Me.txbEPDYmax1_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPDYmax1_AL.Name = "txbEPDYmax1_AL"
         Me.txbEPDYmax1_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmax1_AL.TabIndex = 334
+        Me.txbEPDYmax1_AL.TabIndex = 376
         '
         'gbEPDuty2_AL
         '
@@ -4100,7 +4644,7 @@ Partial Class Main_Form
         Me.gbEPDuty2_AL.Location = New System.Drawing.Point(616, 22)
         Me.gbEPDuty2_AL.Name = "gbEPDuty2_AL"
         Me.gbEPDuty2_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbEPDuty2_AL.TabIndex = 335
+        Me.gbEPDuty2_AL.TabIndex = 377
         Me.gbEPDuty2_AL.Text = "Width 2"
         '
         'pnEPDYmin2_AL
@@ -4110,7 +4654,7 @@ Partial Class Main_Form
         Me.pnEPDYmin2_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnEPDYmin2_AL.Name = "pnEPDYmin2_AL"
         Me.pnEPDYmin2_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPDYmin2_AL.TabIndex = 336
+        Me.pnEPDYmin2_AL.TabIndex = 378
         '
         'lbEPDYmin2_AL
         '
@@ -4118,7 +4662,7 @@ Partial Class Main_Form
         Me.lbEPDYmin2_AL.Name = "lbEPDYmin2_AL"
         Me.lbEPDYmin2_AL.AutoSize = True
         Me.lbEPDYmin2_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPDYmin2_AL.TabIndex = 337
+        Me.lbEPDYmin2_AL.TabIndex = 379
         Me.lbEPDYmin2_AL.Text = "최소"
         '
         'txbEPDYmin2_AL
@@ -4126,7 +4670,7 @@ Partial Class Main_Form
         Me.txbEPDYmin2_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPDYmin2_AL.Name = "txbEPDYmin2_AL"
         Me.txbEPDYmin2_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmin2_AL.TabIndex = 338
+        Me.txbEPDYmin2_AL.TabIndex = 380
         '
         'pnEPDYmax2_AL
         '
@@ -4135,7 +4679,7 @@ Partial Class Main_Form
         Me.pnEPDYmax2_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnEPDYmax2_AL.Name = "pnEPDYmax2_AL"
         Me.pnEPDYmax2_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPDYmax2_AL.TabIndex = 339
+        Me.pnEPDYmax2_AL.TabIndex = 381
         '
         'lbEPDYmax2_AL
         '
@@ -4143,7 +4687,7 @@ Partial Class Main_Form
         Me.lbEPDYmax2_AL.Name = "lbEPDYmax2_AL"
         Me.lbEPDYmax2_AL.AutoSize = True
         Me.lbEPDYmax2_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPDYmax2_AL.TabIndex = 340
+        Me.lbEPDYmax2_AL.TabIndex = 382
         Me.lbEPDYmax2_AL.Text = "최대"
         '
         'txbEPDYmax2_AL
@@ -4151,7 +4695,7 @@ Partial Class Main_Form
         Me.txbEPDYmax2_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPDYmax2_AL.Name = "txbEPDYmax2_AL"
         Me.txbEPDYmax2_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmax2_AL.TabIndex = 341
+        Me.txbEPDYmax2_AL.TabIndex = 383
         '
         'gbEPDuty3_AL
         '
@@ -4160,7 +4704,7 @@ Partial Class Main_Form
         Me.gbEPDuty3_AL.Location = New System.Drawing.Point(8, 89)
         Me.gbEPDuty3_AL.Name = "gbEPDuty3_AL"
         Me.gbEPDuty3_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbEPDuty3_AL.TabIndex = 342
+        Me.gbEPDuty3_AL.TabIndex = 384
         Me.gbEPDuty3_AL.Text = "Width 3"
         '
         'pnEPDYmin3_AL
@@ -4170,7 +4714,7 @@ Partial Class Main_Form
         Me.pnEPDYmin3_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnEPDYmin3_AL.Name = "pnEPDYmin3_AL"
         Me.pnEPDYmin3_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPDYmin3_AL.TabIndex = 343
+        Me.pnEPDYmin3_AL.TabIndex = 385
         '
         'lbEPDYmin3_AL
         '
@@ -4178,7 +4722,7 @@ Partial Class Main_Form
         Me.lbEPDYmin3_AL.Name = "lbEPDYmin3_AL"
         Me.lbEPDYmin3_AL.AutoSize = True
         Me.lbEPDYmin3_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPDYmin3_AL.TabIndex = 344
+        Me.lbEPDYmin3_AL.TabIndex = 386
         Me.lbEPDYmin3_AL.Text = "최소"
         '
         'txbEPDYmin3_AL
@@ -4186,7 +4730,7 @@ Partial Class Main_Form
         Me.txbEPDYmin3_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPDYmin3_AL.Name = "txbEPDYmin3_AL"
         Me.txbEPDYmin3_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmin3_AL.TabIndex = 345
+        Me.txbEPDYmin3_AL.TabIndex = 387
         '
         'pnEPDYmax3_AL
         '
@@ -4195,7 +4739,7 @@ Partial Class Main_Form
         Me.pnEPDYmax3_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnEPDYmax3_AL.Name = "pnEPDYmax3_AL"
         Me.pnEPDYmax3_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnEPDYmax3_AL.TabIndex = 346
+        Me.pnEPDYmax3_AL.TabIndex = 388
         '
         'lbEPDYmax3_AL
         '
@@ -4203,7 +4747,7 @@ Partial Class Main_Form
         Me.lbEPDYmax3_AL.Name = "lbEPDYmax3_AL"
         Me.lbEPDYmax3_AL.AutoSize = True
         Me.lbEPDYmax3_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPDYmax3_AL.TabIndex = 347
+        Me.lbEPDYmax3_AL.TabIndex = 389
         Me.lbEPDYmax3_AL.Text = "최대"
         '
         'txbEPDYmax3_AL
@@ -4211,7 +4755,7 @@ Partial Class Main_Form
         Me.txbEPDYmax3_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbEPDYmax3_AL.Name = "txbEPDYmax3_AL"
         Me.txbEPDYmax3_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPDYmax3_AL.TabIndex = 348
+        Me.txbEPDYmax3_AL.TabIndex = 390
         '
         'gbBodysort
         '
@@ -4221,7 +4765,7 @@ Partial Class Main_Form
         Me.gbBodysort.Location = New System.Drawing.Point(3, 420)
         Me.gbBodysort.Name = "gbBodysort"
         Me.gbBodysort.Size = New System.Drawing.Size(922, 91)
-        Me.gbBodysort.TabIndex = 349
+        Me.gbBodysort.TabIndex = 391
         Me.gbBodysort.Text = "BD Coil Volt(V)"
         '
         'gbBDVrms1_AL
@@ -4231,7 +4775,7 @@ Partial Class Main_Form
         Me.gbBDVrms1_AL.Location = New System.Drawing.Point(8, 22)
         Me.gbBDVrms1_AL.Name = "gbBDVrms1_AL"
         Me.gbBDVrms1_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbBDVrms1_AL.TabIndex = 350
+        Me.gbBDVrms1_AL.TabIndex = 392
         Me.gbBDVrms1_AL.Text = "BD 1"
         '
         'pnBDVRmin1_AL
@@ -4241,7 +4785,7 @@ Partial Class Main_Form
         Me.pnBDVRmin1_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnBDVRmin1_AL.Name = "pnBDVRmin1_AL"
         Me.pnBDVRmin1_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBDVRmin1_AL.TabIndex = 351
+        Me.pnBDVRmin1_AL.TabIndex = 393
         '
         'lbBDVRmin1_AL
         '
@@ -4249,7 +4793,7 @@ Partial Class Main_Form
         Me.lbBDVRmin1_AL.Name = "lbBDVRmin1_AL"
         Me.lbBDVRmin1_AL.AutoSize = True
         Me.lbBDVRmin1_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBDVRmin1_AL.TabIndex = 352
+        Me.lbBDVRmin1_AL.TabIndex = 394
         Me.lbBDVRmin1_AL.Text = "최소"
         '
         'txbBDVRmin1_AL
@@ -4257,7 +4801,7 @@ Partial Class Main_Form
         Me.txbBDVRmin1_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBDVRmin1_AL.Name = "txbBDVRmin1_AL"
         Me.txbBDVRmin1_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBDVRmin1_AL.TabIndex = 353
+        Me.txbBDVRmin1_AL.TabIndex = 395
         '
         'pnBDVRmax1_AL
         '
@@ -4266,7 +4810,7 @@ Partial Class Main_Form
         Me.pnBDVRmax1_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnBDVRmax1_AL.Name = "pnBDVRmax1_AL"
         Me.pnBDVRmax1_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBDVRmax1_AL.TabIndex = 354
+        Me.pnBDVRmax1_AL.TabIndex = 396
         '
         'lbBDVRmax1_AL
         '
@@ -4274,7 +4818,7 @@ Partial Class Main_Form
         Me.lbBDVRmax1_AL.Name = "lbBDVRmax1_AL"
         Me.lbBDVRmax1_AL.AutoSize = True
         Me.lbBDVRmax1_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBDVRmax1_AL.TabIndex = 355
+        Me.lbBDVRmax1_AL.TabIndex = 397
         Me.lbBDVRmax1_AL.Text = "최대"
         '
         'txbBDVRmax1_AL
@@ -4282,7 +4826,7 @@ Partial Class Main_Form
         Me.txbBDVRmax1_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBDVRmax1_AL.Name = "txbBDVRmax1_AL"
         Me.txbBDVRmax1_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBDVRmax1_AL.TabIndex = 356
+        Me.txbBDVRmax1_AL.TabIndex = 398
         '
         'gbBDVrms2_AL
         '
@@ -4291,7 +4835,7 @@ Partial Class Main_Form
         Me.gbBDVrms2_AL.Location = New System.Drawing.Point(312, 22)
         Me.gbBDVrms2_AL.Name = "gbBDVrms2_AL"
         Me.gbBDVrms2_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbBDVrms2_AL.TabIndex = 357
+        Me.gbBDVrms2_AL.TabIndex = 399
         Me.gbBDVrms2_AL.Text = "BD 2"
         '
         'pnBDVRmin2_AL
@@ -4301,7 +4845,7 @@ Partial Class Main_Form
         Me.pnBDVRmin2_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnBDVRmin2_AL.Name = "pnBDVRmin2_AL"
         Me.pnBDVRmin2_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBDVRmin2_AL.TabIndex = 358
+        Me.pnBDVRmin2_AL.TabIndex = 400
         '
         'lbBDVRmin2_AL
         '
@@ -4309,7 +4853,7 @@ Partial Class Main_Form
         Me.lbBDVRmin2_AL.Name = "lbBDVRmin2_AL"
         Me.lbBDVRmin2_AL.AutoSize = True
         Me.lbBDVRmin2_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBDVRmin2_AL.TabIndex = 359
+        Me.lbBDVRmin2_AL.TabIndex = 401
         Me.lbBDVRmin2_AL.Text = "최소"
         '
         'txbBDVRmin2_AL
@@ -4317,7 +4861,7 @@ Partial Class Main_Form
         Me.txbBDVRmin2_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBDVRmin2_AL.Name = "txbBDVRmin2_AL"
         Me.txbBDVRmin2_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBDVRmin2_AL.TabIndex = 360
+        Me.txbBDVRmin2_AL.TabIndex = 402
         '
         'pnBDVRmax2_AL
         '
@@ -4326,7 +4870,7 @@ Partial Class Main_Form
         Me.pnBDVRmax2_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnBDVRmax2_AL.Name = "pnBDVRmax2_AL"
         Me.pnBDVRmax2_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBDVRmax2_AL.TabIndex = 361
+        Me.pnBDVRmax2_AL.TabIndex = 403
         '
         'lbBDVRmax2_AL
         '
@@ -4334,7 +4878,7 @@ Partial Class Main_Form
         Me.lbBDVRmax2_AL.Name = "lbBDVRmax2_AL"
         Me.lbBDVRmax2_AL.AutoSize = True
         Me.lbBDVRmax2_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBDVRmax2_AL.TabIndex = 362
+        Me.lbBDVRmax2_AL.TabIndex = 404
         Me.lbBDVRmax2_AL.Text = "최대"
         '
         'txbBDVRmax2_AL
@@ -4342,7 +4886,7 @@ Partial Class Main_Form
         Me.txbBDVRmax2_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBDVRmax2_AL.Name = "txbBDVRmax2_AL"
         Me.txbBDVRmax2_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBDVRmax2_AL.TabIndex = 363
+        Me.txbBDVRmax2_AL.TabIndex = 405
         '
         'gbBDVrms3_AL
         '
@@ -4351,7 +4895,7 @@ Partial Class Main_Form
         Me.gbBDVrms3_AL.Location = New System.Drawing.Point(616, 22)
         Me.gbBDVrms3_AL.Name = "gbBDVrms3_AL"
         Me.gbBDVrms3_AL.Size = New System.Drawing.Size(298, 61)
-        Me.gbBDVrms3_AL.TabIndex = 364
+        Me.gbBDVrms3_AL.TabIndex = 406
         Me.gbBDVrms3_AL.Text = "BD 3"
         '
         'pnBDVRmin3_AL
@@ -4361,7 +4905,7 @@ Partial Class Main_Form
         Me.pnBDVRmin3_AL.Location = New System.Drawing.Point(8, 22)
         Me.pnBDVRmin3_AL.Name = "pnBDVRmin3_AL"
         Me.pnBDVRmin3_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBDVRmin3_AL.TabIndex = 365
+        Me.pnBDVRmin3_AL.TabIndex = 407
         '
         'lbBDVRmin3_AL
         '
@@ -4369,7 +4913,7 @@ Partial Class Main_Form
         Me.lbBDVRmin3_AL.Name = "lbBDVRmin3_AL"
         Me.lbBDVRmin3_AL.AutoSize = True
         Me.lbBDVRmin3_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBDVRmin3_AL.TabIndex = 366
+        Me.lbBDVRmin3_AL.TabIndex = 408
         Me.lbBDVRmin3_AL.Text = "최소"
         '
         'txbBDVRmin3_AL
@@ -4377,7 +4921,7 @@ Partial Class Main_Form
         Me.txbBDVRmin3_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBDVRmin3_AL.Name = "txbBDVRmin3_AL"
         Me.txbBDVRmin3_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBDVRmin3_AL.TabIndex = 367
+        Me.txbBDVRmin3_AL.TabIndex = 409
         '
         'pnBDVRmax3_AL
         '
@@ -4386,7 +4930,7 @@ Partial Class Main_Form
         Me.pnBDVRmax3_AL.Location = New System.Drawing.Point(152, 22)
         Me.pnBDVRmax3_AL.Name = "pnBDVRmax3_AL"
         Me.pnBDVRmax3_AL.Size = New System.Drawing.Size(138, 31)
-        Me.pnBDVRmax3_AL.TabIndex = 368
+        Me.pnBDVRmax3_AL.TabIndex = 410
         '
         'lbBDVRmax3_AL
         '
@@ -4394,7 +4938,7 @@ Partial Class Main_Form
         Me.lbBDVRmax3_AL.Name = "lbBDVRmax3_AL"
         Me.lbBDVRmax3_AL.AutoSize = True
         Me.lbBDVRmax3_AL.Size = New System.Drawing.Size(38, 20)
-        Me.lbBDVRmax3_AL.TabIndex = 369
+        Me.lbBDVRmax3_AL.TabIndex = 411
         Me.lbBDVRmax3_AL.Text = "최대"
         '
         'txbBDVRmax3_AL
@@ -4402,7 +4946,7 @@ Partial Class Main_Form
         Me.txbBDVRmax3_AL.Location = New System.Drawing.Point(45, 3)
         Me.txbBDVRmax3_AL.Name = "txbBDVRmax3_AL"
         Me.txbBDVRmax3_AL.Size = New System.Drawing.Size(90, 25)
-        Me.txbBDVRmax3_AL.TabIndex = 370
+        Me.txbBDVRmax3_AL.TabIndex = 412
         '
         'gbDSStandard
         '
@@ -4412,10 +4956,10 @@ Partial Class Main_Form
         Me.gbDSStandard.Controls.Add(Me.gbDShf_st)
         Me.gbDSStandard.Controls.Add(Me.gbDSSub)
         Me.gbDSStandard.Controls.Add(Me.gbDSDelay)
-        Me.gbDSStandard.Location = New System.Drawing.Point(8, 696)
+        Me.gbDSStandard.Location = New System.Drawing.Point(8, 572)
         Me.gbDSStandard.Name = "gbDSStandard"
         Me.gbDSStandard.Size = New System.Drawing.Size(996, 285)
-        Me.gbDSStandard.TabIndex = 371
+        Me.gbDSStandard.TabIndex = 413
         Me.gbDSStandard.Text = "DS 기준"
         '
         'gbDSfw_st
@@ -4424,7 +4968,7 @@ Partial Class Main_Form
         Me.gbDSfw_st.Location = New System.Drawing.Point(8, 22)
         Me.gbDSfw_st.Name = "gbDSfw_st"
         Me.gbDSfw_st.Size = New System.Drawing.Size(154, 61)
-        Me.gbDSfw_st.TabIndex = 372
+        Me.gbDSfw_st.TabIndex = 414
         Me.gbDSfw_st.Text = "Firmware"
         '
         'pnDSfw_st
@@ -4434,7 +4978,7 @@ Partial Class Main_Form
         Me.pnDSfw_st.Location = New System.Drawing.Point(8, 22)
         Me.pnDSfw_st.Name = "pnDSfw_st"
         Me.pnDSfw_st.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSfw_st.TabIndex = 373
+        Me.pnDSfw_st.TabIndex = 415
         '
         'lbDSfw_st
         '
@@ -4442,7 +4986,7 @@ Partial Class Main_Form
         Me.lbDSfw_st.Name = "lbDSfw_st"
         Me.lbDSfw_st.AutoSize = True
         Me.lbDSfw_st.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSfw_st.TabIndex = 374
+        Me.lbDSfw_st.TabIndex = 416
         Me.lbDSfw_st.Text = "버전"
         '
         'txbDSfw_st
@@ -4450,7 +4994,7 @@ Partial Class Main_Form
         Me.txbDSfw_st.Location = New System.Drawing.Point(45, 3)
         Me.txbDSfw_st.Name = "txbDSfw_st"
         Me.txbDSfw_st.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSfw_st.TabIndex = 375
+        Me.txbDSfw_st.TabIndex = 417
         '
         'gbDSbat_st
         '
@@ -4459,7 +5003,7 @@ Partial Class Main_Form
         Me.gbDSbat_st.Location = New System.Drawing.Point(168, 22)
         Me.gbDSbat_st.Name = "gbDSbat_st"
         Me.gbDSbat_st.Size = New System.Drawing.Size(298, 61)
-        Me.gbDSbat_st.TabIndex = 376
+        Me.gbDSbat_st.TabIndex = 418
         Me.gbDSbat_st.Text = "배터리(V)"
         '
         'pnDSbat_stMin
@@ -4469,7 +5013,7 @@ Partial Class Main_Form
         Me.pnDSbat_stMin.Location = New System.Drawing.Point(8, 22)
         Me.pnDSbat_stMin.Name = "pnDSbat_stMin"
         Me.pnDSbat_stMin.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSbat_stMin.TabIndex = 377
+        Me.pnDSbat_stMin.TabIndex = 419
         '
         'lbDSbat_stMin
         '
@@ -4477,7 +5021,7 @@ Partial Class Main_Form
         Me.lbDSbat_stMin.Name = "lbDSbat_stMin"
         Me.lbDSbat_stMin.AutoSize = True
         Me.lbDSbat_stMin.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSbat_stMin.TabIndex = 378
+        Me.lbDSbat_stMin.TabIndex = 420
         Me.lbDSbat_stMin.Text = "최소"
         '
         'txbDSbat_stMin
@@ -4485,7 +5029,7 @@ Partial Class Main_Form
         Me.txbDSbat_stMin.Location = New System.Drawing.Point(45, 3)
         Me.txbDSbat_stMin.Name = "txbDSbat_stMin"
         Me.txbDSbat_stMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSbat_stMin.TabIndex = 379
+        Me.txbDSbat_stMin.TabIndex = 421
         '
         'pnDSbat_stMax
         '
@@ -4494,7 +5038,7 @@ Partial Class Main_Form
         Me.pnDSbat_stMax.Location = New System.Drawing.Point(152, 22)
         Me.pnDSbat_stMax.Name = "pnDSbat_stMax"
         Me.pnDSbat_stMax.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSbat_stMax.TabIndex = 380
+        Me.pnDSbat_stMax.TabIndex = 422
         '
         'lbDSbat_stMax
         '
@@ -4502,7 +5046,7 @@ Partial Class Main_Form
         Me.lbDSbat_stMax.Name = "lbDSbat_stMax"
         Me.lbDSbat_stMax.AutoSize = True
         Me.lbDSbat_stMax.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSbat_stMax.TabIndex = 381
+        Me.lbDSbat_stMax.TabIndex = 423
         Me.lbDSbat_stMax.Text = "최대"
         '
         'txbDSbat_stMax
@@ -4510,7 +5054,7 @@ Partial Class Main_Form
         Me.txbDSbat_stMax.Location = New System.Drawing.Point(45, 3)
         Me.txbDSbat_stMax.Name = "txbDSbat_stMax"
         Me.txbDSbat_stMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSbat_stMax.TabIndex = 382
+        Me.txbDSbat_stMax.TabIndex = 424
         '
         'gbDSTmp_st
         '
@@ -4519,7 +5063,7 @@ Partial Class Main_Form
         Me.gbDSTmp_st.Location = New System.Drawing.Point(8, 89)
         Me.gbDSTmp_st.Name = "gbDSTmp_st"
         Me.gbDSTmp_st.Size = New System.Drawing.Size(618, 91)
-        Me.gbDSTmp_st.TabIndex = 383
+        Me.gbDSTmp_st.TabIndex = 425
         Me.gbDSTmp_st.Text = "온도(℃)"
         '
         'gbDSTmpDe_st
@@ -4529,7 +5073,7 @@ Partial Class Main_Form
         Me.gbDSTmpDe_st.Location = New System.Drawing.Point(8, 22)
         Me.gbDSTmpDe_st.Name = "gbDSTmpDe_st"
         Me.gbDSTmpDe_st.Size = New System.Drawing.Size(298, 61)
-        Me.gbDSTmpDe_st.TabIndex = 384
+        Me.gbDSTmpDe_st.TabIndex = 426
         Me.gbDSTmpDe_st.Text = "디바이스"
         '
         'pnDSTmpDe_stMin
@@ -4539,7 +5083,7 @@ Partial Class Main_Form
         Me.pnDSTmpDe_stMin.Location = New System.Drawing.Point(8, 22)
         Me.pnDSTmpDe_stMin.Name = "pnDSTmpDe_stMin"
         Me.pnDSTmpDe_stMin.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSTmpDe_stMin.TabIndex = 385
+        Me.pnDSTmpDe_stMin.TabIndex = 427
         '
         'lbDSTmpDe_stMin
         '
@@ -4547,7 +5091,7 @@ Partial Class Main_Form
         Me.lbDSTmpDe_stMin.Name = "lbDSTmpDe_stMin"
         Me.lbDSTmpDe_stMin.AutoSize = True
         Me.lbDSTmpDe_stMin.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSTmpDe_stMin.TabIndex = 386
+        Me.lbDSTmpDe_stMin.TabIndex = 428
         Me.lbDSTmpDe_stMin.Text = "최소"
         '
         'txbDSTmpDe_stMin
@@ -4555,7 +5099,7 @@ Partial Class Main_Form
         Me.txbDSTmpDe_stMin.Location = New System.Drawing.Point(45, 3)
         Me.txbDSTmpDe_stMin.Name = "txbDSTmpDe_stMin"
         Me.txbDSTmpDe_stMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSTmpDe_stMin.TabIndex = 387
+        Me.txbDSTmpDe_stMin.TabIndex = 429
         '
         'pnDSTmpDe_stMax
         '
@@ -4564,7 +5108,7 @@ Partial Class Main_Form
         Me.pnDSTmpDe_stMax.Location = New System.Drawing.Point(152, 22)
         Me.pnDSTmpDe_stMax.Name = "pnDSTmpDe_stMax"
         Me.pnDSTmpDe_stMax.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSTmpDe_stMax.TabIndex = 388
+        Me.pnDSTmpDe_stMax.TabIndex = 430
         '
         'lbDSTmpDe_stMax
         '
@@ -4572,7 +5116,7 @@ Partial Class Main_Form
         Me.lbDSTmpDe_stMax.Name = "lbDSTmpDe_stMax"
         Me.lbDSTmpDe_stMax.AutoSize = True
         Me.lbDSTmpDe_stMax.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSTmpDe_stMax.TabIndex = 389
+        Me.lbDSTmpDe_stMax.TabIndex = 431
         Me.lbDSTmpDe_stMax.Text = "최대"
         '
         'txbDSTmpDe_stMax
@@ -4580,7 +5124,7 @@ Partial Class Main_Form
         Me.txbDSTmpDe_stMax.Location = New System.Drawing.Point(45, 3)
         Me.txbDSTmpDe_stMax.Name = "txbDSTmpDe_stMax"
         Me.txbDSTmpDe_stMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSTmpDe_stMax.TabIndex = 390
+        Me.txbDSTmpDe_stMax.TabIndex = 432
         '
         'gbDSTmpCa_st
         '
@@ -4589,7 +5133,7 @@ Partial Class Main_Form
         Me.gbDSTmpCa_st.Location = New System.Drawing.Point(312, 22)
         Me.gbDSTmpCa_st.Name = "gbDSTmpCa_st"
         Me.gbDSTmpCa_st.Size = New System.Drawing.Size(298, 61)
-        Me.gbDSTmpCa_st.TabIndex = 391
+        Me.gbDSTmpCa_st.TabIndex = 433
         Me.gbDSTmpCa_st.Text = "카트리지"
         '
         'pnDSTmpCa_stMin
@@ -4599,7 +5143,7 @@ Partial Class Main_Form
         Me.pnDSTmpCa_stMin.Location = New System.Drawing.Point(8, 22)
         Me.pnDSTmpCa_stMin.Name = "pnDSTmpCa_stMin"
         Me.pnDSTmpCa_stMin.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSTmpCa_stMin.TabIndex = 392
+        Me.pnDSTmpCa_stMin.TabIndex = 434
         '
         'lbDSTmpCa_stMin
         '
@@ -4607,7 +5151,7 @@ Partial Class Main_Form
         Me.lbDSTmpCa_stMin.Name = "lbDSTmpCa_stMin"
         Me.lbDSTmpCa_stMin.AutoSize = True
         Me.lbDSTmpCa_stMin.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSTmpCa_stMin.TabIndex = 393
+        Me.lbDSTmpCa_stMin.TabIndex = 435
         Me.lbDSTmpCa_stMin.Text = "최소"
         '
         'txbDSTmpCa_stMin
@@ -4615,7 +5159,7 @@ Partial Class Main_Form
         Me.txbDSTmpCa_stMin.Location = New System.Drawing.Point(45, 3)
         Me.txbDSTmpCa_stMin.Name = "txbDSTmpCa_stMin"
         Me.txbDSTmpCa_stMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSTmpCa_stMin.TabIndex = 394
+        Me.txbDSTmpCa_stMin.TabIndex = 436
         '
         'pnDSTmpCa_stMax
         '
@@ -4624,7 +5168,7 @@ Partial Class Main_Form
         Me.pnDSTmpCa_stMax.Location = New System.Drawing.Point(152, 22)
         Me.pnDSTmpCa_stMax.Name = "pnDSTmpCa_stMax"
         Me.pnDSTmpCa_stMax.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSTmpCa_stMax.TabIndex = 395
+        Me.pnDSTmpCa_stMax.TabIndex = 437
         '
         'lbDSTmpCa_stMax
         '
@@ -4632,7 +5176,7 @@ Partial Class Main_Form
         Me.lbDSTmpCa_stMax.Name = "lbDSTmpCa_stMax"
         Me.lbDSTmpCa_stMax.AutoSize = True
         Me.lbDSTmpCa_stMax.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSTmpCa_stMax.TabIndex = 396
+        Me.lbDSTmpCa_stMax.TabIndex = 438
         Me.lbDSTmpCa_stMax.Text = "최대"
         '
         'txbDSTmpCa_stMax
@@ -4640,7 +5184,7 @@ Partial Class Main_Form
         Me.txbDSTmpCa_stMax.Location = New System.Drawing.Point(45, 3)
         Me.txbDSTmpCa_stMax.Name = "txbDSTmpCa_stMax"
         Me.txbDSTmpCa_stMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSTmpCa_stMax.TabIndex = 397
+        Me.txbDSTmpCa_stMax.TabIndex = 439
         '
         'gbDShf_st
         '
@@ -4649,7 +5193,7 @@ Partial Class Main_Form
         Me.gbDShf_st.Location = New System.Drawing.Point(8, 186)
         Me.gbDShf_st.Name = "gbDShf_st"
         Me.gbDShf_st.Size = New System.Drawing.Size(516, 91)
-        Me.gbDShf_st.TabIndex = 398
+        Me.gbDShf_st.TabIndex = 440
         Me.gbDShf_st.Text = "HF 출력"
         '
         'gbDShfOut_st
@@ -4659,7 +5203,7 @@ Partial Class Main_Form
         Me.gbDShfOut_st.Location = New System.Drawing.Point(8, 22)
         Me.gbDShfOut_st.Name = "gbDShfOut_st"
         Me.gbDShfOut_st.Size = New System.Drawing.Size(298, 61)
-        Me.gbDShfOut_st.TabIndex = 399
+        Me.gbDShfOut_st.TabIndex = 441
         Me.gbDShfOut_st.Text = "2단계 출력"
         '
         'pnDShfOut_stMin
@@ -4669,7 +5213,7 @@ Partial Class Main_Form
         Me.pnDShfOut_stMin.Location = New System.Drawing.Point(8, 22)
         Me.pnDShfOut_stMin.Name = "pnDShfOut_stMin"
         Me.pnDShfOut_stMin.Size = New System.Drawing.Size(138, 31)
-        Me.pnDShfOut_stMin.TabIndex = 400
+        Me.pnDShfOut_stMin.TabIndex = 442
         '
         'lbDShfOut_stMin
         '
@@ -4677,7 +5221,7 @@ Partial Class Main_Form
         Me.lbDShfOut_stMin.Name = "lbDShfOut_stMin"
         Me.lbDShfOut_stMin.AutoSize = True
         Me.lbDShfOut_stMin.Size = New System.Drawing.Size(38, 20)
-        Me.lbDShfOut_stMin.TabIndex = 401
+        Me.lbDShfOut_stMin.TabIndex = 443
         Me.lbDShfOut_stMin.Text = "최소"
         '
         'txbDShfOut_stMin
@@ -4685,7 +5229,7 @@ Partial Class Main_Form
         Me.txbDShfOut_stMin.Location = New System.Drawing.Point(45, 3)
         Me.txbDShfOut_stMin.Name = "txbDShfOut_stMin"
         Me.txbDShfOut_stMin.Size = New System.Drawing.Size(90, 25)
-        Me.txbDShfOut_stMin.TabIndex = 402
+        Me.txbDShfOut_stMin.TabIndex = 444
         '
         'pnDShfOut_stMax
         '
@@ -4694,7 +5238,7 @@ Partial Class Main_Form
         Me.pnDShfOut_stMax.Location = New System.Drawing.Point(152, 22)
         Me.pnDShfOut_stMax.Name = "pnDShfOut_stMax"
         Me.pnDShfOut_stMax.Size = New System.Drawing.Size(138, 31)
-        Me.pnDShfOut_stMax.TabIndex = 403
+        Me.pnDShfOut_stMax.TabIndex = 445
         '
         'lbDShfOut_stMax
         '
@@ -4702,7 +5246,7 @@ Partial Class Main_Form
         Me.lbDShfOut_stMax.Name = "lbDShfOut_stMax"
         Me.lbDShfOut_stMax.AutoSize = True
         Me.lbDShfOut_stMax.Size = New System.Drawing.Size(38, 20)
-        Me.lbDShfOut_stMax.TabIndex = 404
+        Me.lbDShfOut_stMax.TabIndex = 446
         Me.lbDShfOut_stMax.Text = "최대"
         '
         'txbDShfOut_stMax
@@ -4710,7 +5254,7 @@ Partial Class Main_Form
         Me.txbDShfOut_stMax.Location = New System.Drawing.Point(45, 3)
         Me.txbDShfOut_stMax.Name = "txbDShfOut_stMax"
         Me.txbDShfOut_stMax.Size = New System.Drawing.Size(90, 25)
-        Me.txbDShfOut_stMax.TabIndex = 405
+        Me.txbDShfOut_stMax.TabIndex = 447
         '
         'gbDShfDif_st
         '
@@ -4718,7 +5262,7 @@ Partial Class Main_Form
         Me.gbDShfDif_st.Location = New System.Drawing.Point(312, 22)
         Me.gbDShfDif_st.Name = "gbDShfDif_st"
         Me.gbDShfDif_st.Size = New System.Drawing.Size(196, 61)
-        Me.gbDShfDif_st.TabIndex = 406
+        Me.gbDShfDif_st.TabIndex = 448
         Me.gbDShfDif_st.Text = "단계 차이"
         '
         'pnDShfDif_st
@@ -4729,7 +5273,7 @@ Partial Class Main_Form
         Me.pnDShfDif_st.Location = New System.Drawing.Point(8, 22)
         Me.pnDShfDif_st.Name = "pnDShfDif_st"
         Me.pnDShfDif_st.Size = New System.Drawing.Size(180, 31)
-        Me.pnDShfDif_st.TabIndex = 407
+        Me.pnDShfDif_st.TabIndex = 449
         '
         'lbDShfDif_st1
         '
@@ -4737,7 +5281,7 @@ Partial Class Main_Form
         Me.lbDShfDif_st1.Name = "lbDShfDif_st1"
         Me.lbDShfDif_st1.AutoSize = True
         Me.lbDShfDif_st1.Size = New System.Drawing.Size(38, 20)
-        Me.lbDShfDif_st1.TabIndex = 408
+        Me.lbDShfDif_st1.TabIndex = 450
         Me.lbDShfDif_st1.Text = "차이"
         '
         'txbDShfDif_st
@@ -4745,7 +5289,7 @@ Partial Class Main_Form
         Me.txbDShfDif_st.Location = New System.Drawing.Point(45, 3)
         Me.txbDShfDif_st.Name = "txbDShfDif_st"
         Me.txbDShfDif_st.Size = New System.Drawing.Size(90, 25)
-        Me.txbDShfDif_st.TabIndex = 409
+        Me.txbDShfDif_st.TabIndex = 451
         '
         'lbDShfDif_st2
         '
@@ -4753,7 +5297,7 @@ Partial Class Main_Form
         Me.lbDShfDif_st2.Name = "lbDShfDif_st2"
         Me.lbDShfDif_st2.AutoSize = True
         Me.lbDShfDif_st2.Size = New System.Drawing.Size(38, 20)
-        Me.lbDShfDif_st2.TabIndex = 410
+        Me.lbDShfDif_st2.TabIndex = 452
         Me.lbDShfDif_st2.Text = "미만"
         '
         'gbDSSub
@@ -4763,7 +5307,7 @@ Partial Class Main_Form
         Me.gbDSSub.Location = New System.Drawing.Point(530, 186)
         Me.gbDSSub.Name = "gbDSSub"
         Me.gbDSSub.Size = New System.Drawing.Size(298, 61)
-        Me.gbDSSub.TabIndex = 411
+        Me.gbDSSub.TabIndex = 453
         Me.gbDSSub.Text = "1·3단계 출력"
         '
         'pnDSSub_Min
@@ -4773,7 +5317,7 @@ Partial Class Main_Form
         Me.pnDSSub_Min.Location = New System.Drawing.Point(8, 22)
         Me.pnDSSub_Min.Name = "pnDSSub_Min"
         Me.pnDSSub_Min.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSSub_Min.TabIndex = 412
+        Me.pnDSSub_Min.TabIndex = 454
         '
         'lbDSSub_Min
         '
@@ -4781,7 +5325,7 @@ Partial Class Main_Form
         Me.lbDSSub_Min.Name = "lbDSSub_Min"
         Me.lbDSSub_Min.AutoSize = True
         Me.lbDSSub_Min.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSSub_Min.TabIndex = 413
+        Me.lbDSSub_Min.TabIndex = 455
         Me.lbDSSub_Min.Text = "최소"
         '
         'txbDSSub_Min
@@ -4789,7 +5333,7 @@ Partial Class Main_Form
         Me.txbDSSub_Min.Location = New System.Drawing.Point(45, 3)
         Me.txbDSSub_Min.Name = "txbDSSub_Min"
         Me.txbDSSub_Min.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSSub_Min.TabIndex = 414
+        Me.txbDSSub_Min.TabIndex = 456
         '
         'pnDSSub_Max
         '
@@ -4798,7 +5342,7 @@ Partial Class Main_Form
         Me.pnDSSub_Max.Location = New System.Drawing.Point(152, 22)
         Me.pnDSSub_Max.Name = "pnDSSub_Max"
         Me.pnDSSub_Max.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSSub_Max.TabIndex = 415
+        Me.pnDSSub_Max.TabIndex = 457
         '
         'lbDSSub_Max
         '
@@ -4806,7 +5350,7 @@ Partial Class Main_Form
         Me.lbDSSub_Max.Name = "lbDSSub_Max"
         Me.lbDSSub_Max.AutoSize = True
         Me.lbDSSub_Max.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSSub_Max.TabIndex = 416
+        Me.lbDSSub_Max.TabIndex = 458
         Me.lbDSSub_Max.Text = "최대"
         '
         'txbDSSub_Max
@@ -4814,7 +5358,7 @@ Partial Class Main_Form
         Me.txbDSSub_Max.Location = New System.Drawing.Point(45, 3)
         Me.txbDSSub_Max.Name = "txbDSSub_Max"
         Me.txbDSSub_Max.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSSub_Max.TabIndex = 417
+        Me.txbDSSub_Max.TabIndex = 459
         '
         'gbDSDelay
         '
@@ -4822,7 +5366,7 @@ Partial Class Main_Form
         Me.gbDSDelay.Location = New System.Drawing.Point(834, 186)
         Me.gbDSDelay.Name = "gbDSDelay"
         Me.gbDSDelay.Size = New System.Drawing.Size(154, 61)
-        Me.gbDSDelay.TabIndex = 418
+        Me.gbDSDelay.TabIndex = 460
         Me.gbDSDelay.Text = "지연(ms)"
         '
         'pnDSDelay
@@ -4832,7 +5376,7 @@ Partial Class Main_Form
         Me.pnDSDelay.Location = New System.Drawing.Point(8, 22)
         Me.pnDSDelay.Name = "pnDSDelay"
         Me.pnDSDelay.Size = New System.Drawing.Size(138, 31)
-        Me.pnDSDelay.TabIndex = 419
+        Me.pnDSDelay.TabIndex = 461
         '
         'lbDSDelay
         '
@@ -4840,7 +5384,7 @@ Partial Class Main_Form
         Me.lbDSDelay.Name = "lbDSDelay"
         Me.lbDSDelay.AutoSize = True
         Me.lbDSDelay.Size = New System.Drawing.Size(38, 20)
-        Me.lbDSDelay.TabIndex = 420
+        Me.lbDSDelay.TabIndex = 462
         Me.lbDSDelay.Text = "지연"
         '
         'txbDSDelay
@@ -4848,66 +5392,104 @@ Partial Class Main_Form
         Me.txbDSDelay.Location = New System.Drawing.Point(45, 3)
         Me.txbDSDelay.Name = "txbDSDelay"
         Me.txbDSDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbDSDelay.TabIndex = 421
+        Me.txbDSDelay.TabIndex = 463
         '
         'gbScopeOption
         '
+        Me.gbScopeOption.Controls.Add(Me.lbScTimeout)
         Me.gbScopeOption.Controls.Add(Me.nudScTimeout)
         Me.gbScopeOption.Controls.Add(Me.gbRFOption)
         Me.gbScopeOption.Controls.Add(Me.gbMCoption)
+        Me.gbScopeOption.Controls.Add(Me.lbEPTrig)
         Me.gbScopeOption.Controls.Add(Me.pnEPTrig)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFVtime)
         Me.gbScopeOption.Controls.Add(Me.txbEPFVtime)
+        Me.gbScopeOption.Controls.Add(Me.lbEPUnit)
         Me.gbScopeOption.Controls.Add(Me.pnEPUnit)
+        Me.gbScopeOption.Controls.Add(Me.lbEPScale)
         Me.gbScopeOption.Controls.Add(Me.nudEPScale)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFVDelay)
         Me.gbScopeOption.Controls.Add(Me.txbEPFVDelay)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFVRun)
         Me.gbScopeOption.Controls.Add(Me.nudEPFVRun)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFreq1)
         Me.gbScopeOption.Controls.Add(Me.txbEPFreq1)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFreq2)
         Me.gbScopeOption.Controls.Add(Me.txbEPFreq2)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFreq3)
         Me.gbScopeOption.Controls.Add(Me.txbEPFreq3)
+        Me.gbScopeOption.Controls.Add(Me.lbEPCh)
         Me.gbScopeOption.Controls.Add(Me.nudEPCh)
+        Me.gbScopeOption.Controls.Add(Me.lbEPFVTrgLv)
         Me.gbScopeOption.Controls.Add(Me.nudEPFVTrgLv)
         Me.gbScopeOption.Controls.Add(Me.gbEPRe)
         Me.gbScopeOption.Location = New System.Drawing.Point(5, 45)
         Me.gbScopeOption.Name = "gbScopeOption"
         Me.gbScopeOption.Size = New System.Drawing.Size(1100, 560)
-        Me.gbScopeOption.TabIndex = 422
+        Me.gbScopeOption.TabIndex = 464
         Me.gbScopeOption.Text = "Scope 설정"
         Me.gbScopeOption.Visible = False
         '
+        'lbScTimeout
+        '
+        Me.lbScTimeout.Location = New System.Drawing.Point(8, 26)
+        Me.lbScTimeout.Name = "lbScTimeout"
+        Me.lbScTimeout.AutoSize = True
+        Me.lbScTimeout.Size = New System.Drawing.Size(100, 20)
+        Me.lbScTimeout.TabIndex = 465
+        Me.lbScTimeout.Text = "Timeout(ms)"
+        '
         'nudScTimeout
         '
-        Me.nudScTimeout.Location = New System.Drawing.Point(8, 22)
+        Me.nudScTimeout.Location = New System.Drawing.Point(108, 22)
         Me.nudScTimeout.Maximum = New Decimal(New Integer() {60000, 0, 0, 0})
         Me.nudScTimeout.Value = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.nudScTimeout.Name = "nudScTimeout"
         Me.nudScTimeout.Size = New System.Drawing.Size(80, 25)
-        Me.nudScTimeout.TabIndex = 423
+        Me.nudScTimeout.TabIndex = 466
         '
         'gbRFOption
         '
+        Me.gbRFOption.Controls.Add(Me.lbRFTrig)
         Me.gbRFOption.Controls.Add(Me.pnRFTrig)
+        Me.gbRFOption.Controls.Add(Me.lbRFtime)
         Me.gbRFOption.Controls.Add(Me.txbRFtime)
+        Me.gbRFOption.Controls.Add(Me.lbRFUnit)
         Me.gbRFOption.Controls.Add(Me.pnRFUnit)
+        Me.gbRFOption.Controls.Add(Me.lbRFScale)
         Me.gbRFOption.Controls.Add(Me.nudRFScale)
+        Me.gbRFOption.Controls.Add(Me.lbRFDelay)
         Me.gbRFOption.Controls.Add(Me.txbRFDelay)
+        Me.gbRFOption.Controls.Add(Me.lbRFRun)
         Me.gbRFOption.Controls.Add(Me.nudRFRun)
+        Me.gbRFOption.Controls.Add(Me.lbRFCh)
         Me.gbRFOption.Controls.Add(Me.nudRFCh)
+        Me.gbRFOption.Controls.Add(Me.lbRFTrgLv)
         Me.gbRFOption.Controls.Add(Me.nudRFTrgLv)
         Me.gbRFOption.Controls.Add(Me.gbRFWidth)
         Me.gbRFOption.Location = New System.Drawing.Point(8, 53)
         Me.gbRFOption.Name = "gbRFOption"
-        Me.gbRFOption.Size = New System.Drawing.Size(786, 157)
-        Me.gbRFOption.TabIndex = 424
+        Me.gbRFOption.Size = New System.Drawing.Size(1010, 188)
+        Me.gbRFOption.TabIndex = 467
         Me.gbRFOption.Text = "Radio Frequency"
+        '
+        'lbRFTrig
+        '
+        Me.lbRFTrig.Location = New System.Drawing.Point(8, 26)
+        Me.lbRFTrig.Name = "lbRFTrig"
+        Me.lbRFTrig.AutoSize = True
+        Me.lbRFTrig.Size = New System.Drawing.Size(54, 20)
+        Me.lbRFTrig.TabIndex = 468
+        Me.lbRFTrig.Text = "트리거"
         '
         'pnRFTrig
         '
         Me.pnRFTrig.Controls.Add(Me.rdbRFTrAuto)
         Me.pnRFTrig.Controls.Add(Me.rdbRFtrNormal)
-        Me.pnRFTrig.Location = New System.Drawing.Point(8, 22)
+        Me.pnRFTrig.Location = New System.Drawing.Point(62, 22)
         Me.pnRFTrig.Name = "pnRFTrig"
         Me.pnRFTrig.Size = New System.Drawing.Size(146, 30)
-        Me.pnRFTrig.TabIndex = 425
+        Me.pnRFTrig.TabIndex = 469
         '
         'rdbRFTrAuto
         '
@@ -4915,7 +5497,7 @@ Partial Class Main_Form
         Me.rdbRFTrAuto.Name = "rdbRFTrAuto"
         Me.rdbRFTrAuto.AutoSize = True
         Me.rdbRFTrAuto.Size = New System.Drawing.Size(60, 24)
-        Me.rdbRFTrAuto.TabIndex = 426
+        Me.rdbRFTrAuto.TabIndex = 470
         Me.rdbRFTrAuto.Text = "Auto"
         Me.rdbRFTrAuto.UseVisualStyleBackColor = True
         '
@@ -4925,25 +5507,43 @@ Partial Class Main_Form
         Me.rdbRFtrNormal.Name = "rdbRFtrNormal"
         Me.rdbRFtrNormal.AutoSize = True
         Me.rdbRFtrNormal.Size = New System.Drawing.Size(76, 24)
-        Me.rdbRFtrNormal.TabIndex = 427
+        Me.rdbRFtrNormal.TabIndex = 471
         Me.rdbRFtrNormal.Text = "Normal"
         Me.rdbRFtrNormal.UseVisualStyleBackColor = True
         '
+        'lbRFtime
+        '
+        Me.lbRFtime.Location = New System.Drawing.Point(214, 26)
+        Me.lbRFtime.Name = "lbRFtime"
+        Me.lbRFtime.AutoSize = True
+        Me.lbRFtime.Size = New System.Drawing.Size(90, 20)
+        Me.lbRFtime.TabIndex = 472
+        Me.lbRFtime.Text = "시간 스케일"
+        '
         'txbRFtime
         '
-        Me.txbRFtime.Location = New System.Drawing.Point(160, 22)
+        Me.txbRFtime.Location = New System.Drawing.Point(304, 22)
         Me.txbRFtime.Name = "txbRFtime"
         Me.txbRFtime.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFtime.TabIndex = 428
+        Me.txbRFtime.TabIndex = 473
+        '
+        'lbRFUnit
+        '
+        Me.lbRFUnit.Location = New System.Drawing.Point(400, 26)
+        Me.lbRFUnit.Name = "lbRFUnit"
+        Me.lbRFUnit.AutoSize = True
+        Me.lbRFUnit.Size = New System.Drawing.Size(40, 20)
+        Me.lbRFUnit.TabIndex = 474
+        Me.lbRFUnit.Text = "단위"
         '
         'pnRFUnit
         '
         Me.pnRFUnit.Controls.Add(Me.rdbRFUnitV)
         Me.pnRFUnit.Controls.Add(Me.rdbRFUnitA)
-        Me.pnRFUnit.Location = New System.Drawing.Point(256, 22)
+        Me.pnRFUnit.Location = New System.Drawing.Point(440, 22)
         Me.pnRFUnit.Name = "pnRFUnit"
         Me.pnRFUnit.Size = New System.Drawing.Size(82, 30)
-        Me.pnRFUnit.TabIndex = 429
+        Me.pnRFUnit.TabIndex = 475
         '
         'rdbRFUnitV
         '
@@ -4951,7 +5551,7 @@ Partial Class Main_Form
         Me.rdbRFUnitV.Name = "rdbRFUnitV"
         Me.rdbRFUnitV.AutoSize = True
         Me.rdbRFUnitV.Size = New System.Drawing.Size(36, 24)
-        Me.rdbRFUnitV.TabIndex = 430
+        Me.rdbRFUnitV.TabIndex = 476
         Me.rdbRFUnitV.Text = "V"
         Me.rdbRFUnitV.UseVisualStyleBackColor = True
         '
@@ -4961,55 +5561,100 @@ Partial Class Main_Form
         Me.rdbRFUnitA.Name = "rdbRFUnitA"
         Me.rdbRFUnitA.AutoSize = True
         Me.rdbRFUnitA.Size = New System.Drawing.Size(36, 24)
-        Me.rdbRFUnitA.TabIndex = 431
+        Me.rdbRFUnitA.TabIndex = 477
         Me.rdbRFUnitA.Text = "A"
         Me.rdbRFUnitA.UseVisualStyleBackColor = True
         '
+        'lbRFScale
+        '
+        Me.lbRFScale.Location = New System.Drawing.Point(528, 26)
+        Me.lbRFScale.Name = "lbRFScale"
+        Me.lbRFScale.AutoSize = True
+        Me.lbRFScale.Size = New System.Drawing.Size(54, 20)
+        Me.lbRFScale.TabIndex = 478
+        Me.lbRFScale.Text = "스케일"
+        '
         'nudRFScale
         '
-        Me.nudRFScale.Location = New System.Drawing.Point(344, 22)
+        Me.nudRFScale.Location = New System.Drawing.Point(582, 22)
         Me.nudRFScale.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudRFScale.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudRFScale.DecimalPlaces = 3
         Me.nudRFScale.Name = "nudRFScale"
         Me.nudRFScale.Size = New System.Drawing.Size(80, 25)
-        Me.nudRFScale.TabIndex = 432
+        Me.nudRFScale.TabIndex = 479
+        '
+        'lbRFDelay
+        '
+        Me.lbRFDelay.Location = New System.Drawing.Point(668, 26)
+        Me.lbRFDelay.Name = "lbRFDelay"
+        Me.lbRFDelay.AutoSize = True
+        Me.lbRFDelay.Size = New System.Drawing.Size(54, 20)
+        Me.lbRFDelay.TabIndex = 480
+        Me.lbRFDelay.Text = "딜레이"
         '
         'txbRFDelay
         '
-        Me.txbRFDelay.Location = New System.Drawing.Point(430, 22)
+        Me.txbRFDelay.Location = New System.Drawing.Point(722, 22)
         Me.txbRFDelay.Name = "txbRFDelay"
         Me.txbRFDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFDelay.TabIndex = 433
+        Me.txbRFDelay.TabIndex = 481
+        '
+        'lbRFRun
+        '
+        Me.lbRFRun.Location = New System.Drawing.Point(818, 26)
+        Me.lbRFRun.Name = "lbRFRun"
+        Me.lbRFRun.AutoSize = True
+        Me.lbRFRun.Size = New System.Drawing.Size(104, 20)
+        Me.lbRFRun.TabIndex = 482
+        Me.lbRFRun.Text = "전원 여유시간"
         '
         'nudRFRun
         '
-        Me.nudRFRun.Location = New System.Drawing.Point(526, 22)
+        Me.nudRFRun.Location = New System.Drawing.Point(922, 22)
         Me.nudRFRun.Maximum = New Decimal(New Integer() {30000, 0, 0, 0})
         Me.nudRFRun.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudRFRun.Name = "nudRFRun"
         Me.nudRFRun.Size = New System.Drawing.Size(80, 25)
-        Me.nudRFRun.TabIndex = 434
+        Me.nudRFRun.TabIndex = 483
+        '
+        'lbRFCh
+        '
+        Me.lbRFCh.Location = New System.Drawing.Point(8, 62)
+        Me.lbRFCh.Name = "lbRFCh"
+        Me.lbRFCh.AutoSize = True
+        Me.lbRFCh.Size = New System.Drawing.Size(40, 20)
+        Me.lbRFCh.TabIndex = 484
+        Me.lbRFCh.Text = "채널"
         '
         'nudRFCh
         '
-        Me.nudRFCh.Location = New System.Drawing.Point(612, 22)
+        Me.nudRFCh.Location = New System.Drawing.Point(48, 58)
         Me.nudRFCh.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudRFCh.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
         Me.nudRFCh.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudRFCh.Name = "nudRFCh"
         Me.nudRFCh.Size = New System.Drawing.Size(80, 25)
-        Me.nudRFCh.TabIndex = 435
+        Me.nudRFCh.TabIndex = 485
+        '
+        'lbRFTrgLv
+        '
+        Me.lbRFTrgLv.Location = New System.Drawing.Point(134, 62)
+        Me.lbRFTrgLv.Name = "lbRFTrgLv"
+        Me.lbRFTrgLv.AutoSize = True
+        Me.lbRFTrgLv.Size = New System.Drawing.Size(90, 20)
+        Me.lbRFTrgLv.TabIndex = 486
+        Me.lbRFTrgLv.Text = "트리거 레벨"
         '
         'nudRFTrgLv
         '
-        Me.nudRFTrgLv.Location = New System.Drawing.Point(698, 22)
+        Me.nudRFTrgLv.Location = New System.Drawing.Point(224, 58)
         Me.nudRFTrgLv.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         Me.nudRFTrgLv.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudRFTrgLv.DecimalPlaces = 3
         Me.nudRFTrgLv.Name = "nudRFTrgLv"
         Me.nudRFTrgLv.Size = New System.Drawing.Size(80, 25)
-        Me.nudRFTrgLv.TabIndex = 436
+        Me.nudRFTrgLv.TabIndex = 487
         '
         'gbRFWidth
         '
@@ -5017,10 +5662,10 @@ Partial Class Main_Form
         Me.gbRFWidth.Controls.Add(Me.gbRFWdDelay)
         Me.gbRFWidth.Controls.Add(Me.gbRFWdTrgLv)
         Me.gbRFWidth.Controls.Add(Me.gbRFWdRun)
-        Me.gbRFWidth.Location = New System.Drawing.Point(8, 58)
+        Me.gbRFWidth.Location = New System.Drawing.Point(8, 89)
         Me.gbRFWidth.Name = "gbRFWidth"
         Me.gbRFWidth.Size = New System.Drawing.Size(656, 91)
-        Me.gbRFWidth.TabIndex = 437
+        Me.gbRFWidth.TabIndex = 488
         Me.gbRFWidth.Text = "순간파형"
         '
         'gbRFWdtime
@@ -5029,7 +5674,7 @@ Partial Class Main_Form
         Me.gbRFWdtime.Location = New System.Drawing.Point(8, 22)
         Me.gbRFWdtime.Name = "gbRFWdtime"
         Me.gbRFWdtime.Size = New System.Drawing.Size(154, 61)
-        Me.gbRFWdtime.TabIndex = 438
+        Me.gbRFWdtime.TabIndex = 489
         Me.gbRFWdtime.Text = "표시 시간"
         '
         'pnRFWdtime
@@ -5039,7 +5684,7 @@ Partial Class Main_Form
         Me.pnRFWdtime.Location = New System.Drawing.Point(8, 22)
         Me.pnRFWdtime.Name = "pnRFWdtime"
         Me.pnRFWdtime.Size = New System.Drawing.Size(138, 31)
-        Me.pnRFWdtime.TabIndex = 439
+        Me.pnRFWdtime.TabIndex = 490
         '
         'lbRFWdtime
         '
@@ -5047,7 +5692,7 @@ Partial Class Main_Form
         Me.lbRFWdtime.Name = "lbRFWdtime"
         Me.lbRFWdtime.AutoSize = True
         Me.lbRFWdtime.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFWdtime.TabIndex = 440
+        Me.lbRFWdtime.TabIndex = 491
         Me.lbRFWdtime.Text = "시간"
         '
         'txbRFWdtime
@@ -5055,7 +5700,7 @@ Partial Class Main_Form
         Me.txbRFWdtime.Location = New System.Drawing.Point(45, 3)
         Me.txbRFWdtime.Name = "txbRFWdtime"
         Me.txbRFWdtime.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFWdtime.TabIndex = 441
+        Me.txbRFWdtime.TabIndex = 492
         '
         'gbRFWdDelay
         '
@@ -5063,7 +5708,7 @@ Partial Class Main_Form
         Me.gbRFWdDelay.Location = New System.Drawing.Point(168, 22)
         Me.gbRFWdDelay.Name = "gbRFWdDelay"
         Me.gbRFWdDelay.Size = New System.Drawing.Size(168, 61)
-        Me.gbRFWdDelay.TabIndex = 442
+        Me.gbRFWdDelay.TabIndex = 493
         Me.gbRFWdDelay.Text = "측정 딜레이"
         '
         'pnRFWdDelay
@@ -5073,7 +5718,7 @@ Partial Class Main_Form
         Me.pnRFWdDelay.Location = New System.Drawing.Point(8, 22)
         Me.pnRFWdDelay.Name = "pnRFWdDelay"
         Me.pnRFWdDelay.Size = New System.Drawing.Size(152, 31)
-        Me.pnRFWdDelay.TabIndex = 443
+        Me.pnRFWdDelay.TabIndex = 494
         '
         'lbRFWdDelay
         '
@@ -5081,7 +5726,7 @@ Partial Class Main_Form
         Me.lbRFWdDelay.Name = "lbRFWdDelay"
         Me.lbRFWdDelay.AutoSize = True
         Me.lbRFWdDelay.Size = New System.Drawing.Size(52, 20)
-        Me.lbRFWdDelay.TabIndex = 444
+        Me.lbRFWdDelay.TabIndex = 495
         Me.lbRFWdDelay.Text = "딜레이"
         '
         'txbRFWdDelay
@@ -5089,7 +5734,7 @@ Partial Class Main_Form
         Me.txbRFWdDelay.Location = New System.Drawing.Point(59, 3)
         Me.txbRFWdDelay.Name = "txbRFWdDelay"
         Me.txbRFWdDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbRFWdDelay.TabIndex = 445
+        Me.txbRFWdDelay.TabIndex = 496
         '
         'gbRFWdTrgLv
         '
@@ -5097,7 +5742,7 @@ Partial Class Main_Form
         Me.gbRFWdTrgLv.Location = New System.Drawing.Point(342, 22)
         Me.gbRFWdTrgLv.Name = "gbRFWdTrgLv"
         Me.gbRFWdTrgLv.Size = New System.Drawing.Size(156, 61)
-        Me.gbRFWdTrgLv.TabIndex = 446
+        Me.gbRFWdTrgLv.TabIndex = 497
         Me.gbRFWdTrgLv.Text = "Trigger Level"
         '
         'pnRFWdTrgLv
@@ -5107,7 +5752,7 @@ Partial Class Main_Form
         Me.pnRFWdTrgLv.Location = New System.Drawing.Point(8, 22)
         Me.pnRFWdTrgLv.Name = "pnRFWdTrgLv"
         Me.pnRFWdTrgLv.Size = New System.Drawing.Size(140, 31)
-        Me.pnRFWdTrgLv.TabIndex = 447
+        Me.pnRFWdTrgLv.TabIndex = 498
         '
         'lbRFWdTrgLv
         '
@@ -5115,7 +5760,7 @@ Partial Class Main_Form
         Me.lbRFWdTrgLv.Name = "lbRFWdTrgLv"
         Me.lbRFWdTrgLv.AutoSize = True
         Me.lbRFWdTrgLv.Size = New System.Drawing.Size(50, 20)
-        Me.lbRFWdTrgLv.TabIndex = 448
+        Me.lbRFWdTrgLv.TabIndex = 499
         Me.lbRFWdTrgLv.Text = "Level"
         '
         'nudRFWdTrgLv
@@ -5126,7 +5771,7 @@ Partial Class Main_Form
         Me.nudRFWdTrgLv.DecimalPlaces = 3
         Me.nudRFWdTrgLv.Name = "nudRFWdTrgLv"
         Me.nudRFWdTrgLv.Size = New System.Drawing.Size(80, 25)
-        Me.nudRFWdTrgLv.TabIndex = 449
+        Me.nudRFWdTrgLv.TabIndex = 500
         '
         'gbRFWdRun
         '
@@ -5134,7 +5779,7 @@ Partial Class Main_Form
         Me.gbRFWdRun.Location = New System.Drawing.Point(504, 22)
         Me.gbRFWdRun.Name = "gbRFWdRun"
         Me.gbRFWdRun.Size = New System.Drawing.Size(144, 61)
-        Me.gbRFWdRun.TabIndex = 450
+        Me.gbRFWdRun.TabIndex = 501
         Me.gbRFWdRun.Text = "측정 시간"
         '
         'pnRFWdRun
@@ -5144,7 +5789,7 @@ Partial Class Main_Form
         Me.pnRFWdRun.Location = New System.Drawing.Point(8, 22)
         Me.pnRFWdRun.Name = "pnRFWdRun"
         Me.pnRFWdRun.Size = New System.Drawing.Size(128, 31)
-        Me.pnRFWdRun.TabIndex = 451
+        Me.pnRFWdRun.TabIndex = 502
         '
         'lbRFWdRun
         '
@@ -5152,7 +5797,7 @@ Partial Class Main_Form
         Me.lbRFWdRun.Name = "lbRFWdRun"
         Me.lbRFWdRun.AutoSize = True
         Me.lbRFWdRun.Size = New System.Drawing.Size(38, 20)
-        Me.lbRFWdRun.TabIndex = 452
+        Me.lbRFWdRun.TabIndex = 503
         Me.lbRFWdRun.Text = "시간"
         '
         'nudRFWdRun
@@ -5161,37 +5806,58 @@ Partial Class Main_Form
         Me.nudRFWdRun.Maximum = New Decimal(New Integer() {30000, 0, 0, 0})
         Me.nudRFWdRun.Name = "nudRFWdRun"
         Me.nudRFWdRun.Size = New System.Drawing.Size(80, 25)
-        Me.nudRFWdRun.TabIndex = 453
+        Me.nudRFWdRun.TabIndex = 504
         '
         'gbMCoption
         '
+        Me.gbMCoption.Controls.Add(Me.lbMCTrig)
         Me.gbMCoption.Controls.Add(Me.pnMCTrig)
+        Me.gbMCoption.Controls.Add(Me.lbMCFVtime)
         Me.gbMCoption.Controls.Add(Me.txbMCFVtime)
+        Me.gbMCoption.Controls.Add(Me.lbMCUnit)
         Me.gbMCoption.Controls.Add(Me.pnMCUnit)
+        Me.gbMCoption.Controls.Add(Me.lbMCScale)
         Me.gbMCoption.Controls.Add(Me.nudMCScale)
+        Me.gbMCoption.Controls.Add(Me.lbMCFVDelay)
         Me.gbMCoption.Controls.Add(Me.txbMCFVDelay)
+        Me.gbMCoption.Controls.Add(Me.lbMCFVRun)
         Me.gbMCoption.Controls.Add(Me.nudMCFVRun)
+        Me.gbMCoption.Controls.Add(Me.lbMCCh)
         Me.gbMCoption.Controls.Add(Me.nudMCCh)
+        Me.gbMCoption.Controls.Add(Me.lbMCFVTrgLv)
         Me.gbMCoption.Controls.Add(Me.nudMCFVTrgLv)
+        Me.gbMCoption.Controls.Add(Me.lbMCWdtime)
         Me.gbMCoption.Controls.Add(Me.txbMCWdtime)
+        Me.gbMCoption.Controls.Add(Me.lbMCWdDelay)
         Me.gbMCoption.Controls.Add(Me.txbMCWdDelay)
+        Me.gbMCoption.Controls.Add(Me.lbMCWdTrgLv)
         Me.gbMCoption.Controls.Add(Me.nudMCWdTrgLv)
+        Me.gbMCoption.Controls.Add(Me.lbMCWdRun)
         Me.gbMCoption.Controls.Add(Me.nudMCWdRun)
-        Me.gbMCoption.Location = New System.Drawing.Point(8, 216)
+        Me.gbMCoption.Location = New System.Drawing.Point(8, 53)
         Me.gbMCoption.Name = "gbMCoption"
-        Me.gbMCoption.Size = New System.Drawing.Size(1064, 91)
-        Me.gbMCoption.TabIndex = 454
+        Me.gbMCoption.Size = New System.Drawing.Size(1010, 122)
+        Me.gbMCoption.TabIndex = 505
         Me.gbMCoption.Text = "Motor Closing"
         Me.gbMCoption.Visible = False
+        '
+        'lbMCTrig
+        '
+        Me.lbMCTrig.Location = New System.Drawing.Point(8, 26)
+        Me.lbMCTrig.Name = "lbMCTrig"
+        Me.lbMCTrig.AutoSize = True
+        Me.lbMCTrig.Size = New System.Drawing.Size(54, 20)
+        Me.lbMCTrig.TabIndex = 506
+        Me.lbMCTrig.Text = "트리거"
         '
         'pnMCTrig
         '
         Me.pnMCTrig.Controls.Add(Me.rdbMCTrAuto)
         Me.pnMCTrig.Controls.Add(Me.rdbMCtrNormal)
-        Me.pnMCTrig.Location = New System.Drawing.Point(8, 22)
+        Me.pnMCTrig.Location = New System.Drawing.Point(62, 22)
         Me.pnMCTrig.Name = "pnMCTrig"
         Me.pnMCTrig.Size = New System.Drawing.Size(146, 30)
-        Me.pnMCTrig.TabIndex = 455
+        Me.pnMCTrig.TabIndex = 507
         '
         'rdbMCTrAuto
         '
@@ -5199,7 +5865,7 @@ Partial Class Main_Form
         Me.rdbMCTrAuto.Name = "rdbMCTrAuto"
         Me.rdbMCTrAuto.AutoSize = True
         Me.rdbMCTrAuto.Size = New System.Drawing.Size(60, 24)
-        Me.rdbMCTrAuto.TabIndex = 456
+        Me.rdbMCTrAuto.TabIndex = 508
         Me.rdbMCTrAuto.Text = "Auto"
         Me.rdbMCTrAuto.UseVisualStyleBackColor = True
         '
@@ -5209,25 +5875,43 @@ Partial Class Main_Form
         Me.rdbMCtrNormal.Name = "rdbMCtrNormal"
         Me.rdbMCtrNormal.AutoSize = True
         Me.rdbMCtrNormal.Size = New System.Drawing.Size(76, 24)
-        Me.rdbMCtrNormal.TabIndex = 457
+        Me.rdbMCtrNormal.TabIndex = 509
         Me.rdbMCtrNormal.Text = "Normal"
         Me.rdbMCtrNormal.UseVisualStyleBackColor = True
         '
+        'lbMCFVtime
+        '
+        Me.lbMCFVtime.Location = New System.Drawing.Point(214, 26)
+        Me.lbMCFVtime.Name = "lbMCFVtime"
+        Me.lbMCFVtime.AutoSize = True
+        Me.lbMCFVtime.Size = New System.Drawing.Size(90, 20)
+        Me.lbMCFVtime.TabIndex = 510
+        Me.lbMCFVtime.Text = "시간 스케일"
+        '
         'txbMCFVtime
         '
-        Me.txbMCFVtime.Location = New System.Drawing.Point(160, 22)
+        Me.txbMCFVtime.Location = New System.Drawing.Point(304, 22)
         Me.txbMCFVtime.Name = "txbMCFVtime"
         Me.txbMCFVtime.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCFVtime.TabIndex = 458
+        Me.txbMCFVtime.TabIndex = 511
+        '
+        'lbMCUnit
+        '
+        Me.lbMCUnit.Location = New System.Drawing.Point(400, 26)
+        Me.lbMCUnit.Name = "lbMCUnit"
+        Me.lbMCUnit.AutoSize = True
+        Me.lbMCUnit.Size = New System.Drawing.Size(40, 20)
+        Me.lbMCUnit.TabIndex = 512
+        Me.lbMCUnit.Text = "단위"
         '
         'pnMCUnit
         '
         Me.pnMCUnit.Controls.Add(Me.rdbMCUnitV)
         Me.pnMCUnit.Controls.Add(Me.rdbMCUnitA)
-        Me.pnMCUnit.Location = New System.Drawing.Point(256, 22)
+        Me.pnMCUnit.Location = New System.Drawing.Point(440, 22)
         Me.pnMCUnit.Name = "pnMCUnit"
         Me.pnMCUnit.Size = New System.Drawing.Size(82, 30)
-        Me.pnMCUnit.TabIndex = 459
+        Me.pnMCUnit.TabIndex = 513
         '
         'rdbMCUnitV
         '
@@ -5235,7 +5919,7 @@ Partial Class Main_Form
         Me.rdbMCUnitV.Name = "rdbMCUnitV"
         Me.rdbMCUnitV.AutoSize = True
         Me.rdbMCUnitV.Size = New System.Drawing.Size(36, 24)
-        Me.rdbMCUnitV.TabIndex = 460
+        Me.rdbMCUnitV.TabIndex = 514
         Me.rdbMCUnitV.Text = "V"
         Me.rdbMCUnitV.UseVisualStyleBackColor = True
         '
@@ -5245,96 +5929,186 @@ Partial Class Main_Form
         Me.rdbMCUnitA.Name = "rdbMCUnitA"
         Me.rdbMCUnitA.AutoSize = True
         Me.rdbMCUnitA.Size = New System.Drawing.Size(36, 24)
-        Me.rdbMCUnitA.TabIndex = 461
+        Me.rdbMCUnitA.TabIndex = 515
         Me.rdbMCUnitA.Text = "A"
         Me.rdbMCUnitA.UseVisualStyleBackColor = True
         '
+        'lbMCScale
+        '
+        Me.lbMCScale.Location = New System.Drawing.Point(528, 26)
+        Me.lbMCScale.Name = "lbMCScale"
+        Me.lbMCScale.AutoSize = True
+        Me.lbMCScale.Size = New System.Drawing.Size(54, 20)
+        Me.lbMCScale.TabIndex = 516
+        Me.lbMCScale.Text = "스케일"
+        '
         'nudMCScale
         '
-        Me.nudMCScale.Location = New System.Drawing.Point(344, 22)
+        Me.nudMCScale.Location = New System.Drawing.Point(582, 22)
         Me.nudMCScale.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudMCScale.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudMCScale.DecimalPlaces = 3
         Me.nudMCScale.Name = "nudMCScale"
         Me.nudMCScale.Size = New System.Drawing.Size(80, 25)
-        Me.nudMCScale.TabIndex = 462
+        Me.nudMCScale.TabIndex = 517
+        '
+        'lbMCFVDelay
+        '
+        Me.lbMCFVDelay.Location = New System.Drawing.Point(668, 26)
+        Me.lbMCFVDelay.Name = "lbMCFVDelay"
+        Me.lbMCFVDelay.AutoSize = True
+        Me.lbMCFVDelay.Size = New System.Drawing.Size(54, 20)
+        Me.lbMCFVDelay.TabIndex = 518
+        Me.lbMCFVDelay.Text = "딜레이"
         '
         'txbMCFVDelay
         '
-        Me.txbMCFVDelay.Location = New System.Drawing.Point(430, 22)
+        Me.txbMCFVDelay.Location = New System.Drawing.Point(722, 22)
         Me.txbMCFVDelay.Name = "txbMCFVDelay"
         Me.txbMCFVDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCFVDelay.TabIndex = 463
+        Me.txbMCFVDelay.TabIndex = 519
+        '
+        'lbMCFVRun
+        '
+        Me.lbMCFVRun.Location = New System.Drawing.Point(818, 26)
+        Me.lbMCFVRun.Name = "lbMCFVRun"
+        Me.lbMCFVRun.AutoSize = True
+        Me.lbMCFVRun.Size = New System.Drawing.Size(104, 20)
+        Me.lbMCFVRun.TabIndex = 520
+        Me.lbMCFVRun.Text = "전원 여유시간"
         '
         'nudMCFVRun
         '
-        Me.nudMCFVRun.Location = New System.Drawing.Point(526, 22)
+        Me.nudMCFVRun.Location = New System.Drawing.Point(922, 22)
         Me.nudMCFVRun.Maximum = New Decimal(New Integer() {30000, 0, 0, 0})
         Me.nudMCFVRun.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudMCFVRun.Name = "nudMCFVRun"
         Me.nudMCFVRun.Size = New System.Drawing.Size(80, 25)
-        Me.nudMCFVRun.TabIndex = 464
+        Me.nudMCFVRun.TabIndex = 521
+        '
+        'lbMCCh
+        '
+        Me.lbMCCh.Location = New System.Drawing.Point(8, 62)
+        Me.lbMCCh.Name = "lbMCCh"
+        Me.lbMCCh.AutoSize = True
+        Me.lbMCCh.Size = New System.Drawing.Size(40, 20)
+        Me.lbMCCh.TabIndex = 522
+        Me.lbMCCh.Text = "채널"
         '
         'nudMCCh
         '
-        Me.nudMCCh.Location = New System.Drawing.Point(612, 22)
+        Me.nudMCCh.Location = New System.Drawing.Point(48, 58)
         Me.nudMCCh.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudMCCh.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
         Me.nudMCCh.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudMCCh.Name = "nudMCCh"
         Me.nudMCCh.Size = New System.Drawing.Size(80, 25)
-        Me.nudMCCh.TabIndex = 465
+        Me.nudMCCh.TabIndex = 523
+        '
+        'lbMCFVTrgLv
+        '
+        Me.lbMCFVTrgLv.Location = New System.Drawing.Point(134, 62)
+        Me.lbMCFVTrgLv.Name = "lbMCFVTrgLv"
+        Me.lbMCFVTrgLv.AutoSize = True
+        Me.lbMCFVTrgLv.Size = New System.Drawing.Size(90, 20)
+        Me.lbMCFVTrgLv.TabIndex = 524
+        Me.lbMCFVTrgLv.Text = "트리거 레벨"
         '
         'nudMCFVTrgLv
         '
-        Me.nudMCFVTrgLv.Location = New System.Drawing.Point(698, 22)
+        Me.nudMCFVTrgLv.Location = New System.Drawing.Point(224, 58)
         Me.nudMCFVTrgLv.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         Me.nudMCFVTrgLv.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudMCFVTrgLv.DecimalPlaces = 3
         Me.nudMCFVTrgLv.Name = "nudMCFVTrgLv"
         Me.nudMCFVTrgLv.Size = New System.Drawing.Size(80, 25)
-        Me.nudMCFVTrgLv.TabIndex = 466
+        Me.nudMCFVTrgLv.TabIndex = 525
+        '
+        'lbMCWdtime
+        '
+        Me.lbMCWdtime.Location = New System.Drawing.Point(310, 62)
+        Me.lbMCWdtime.Name = "lbMCWdtime"
+        Me.lbMCWdtime.AutoSize = True
+        Me.lbMCWdtime.Size = New System.Drawing.Size(104, 20)
+        Me.lbMCWdtime.TabIndex = 526
+        Me.lbMCWdtime.Text = "순간파형 시간"
         '
         'txbMCWdtime
         '
-        Me.txbMCWdtime.Location = New System.Drawing.Point(784, 22)
+        Me.txbMCWdtime.Location = New System.Drawing.Point(414, 58)
         Me.txbMCWdtime.Name = "txbMCWdtime"
         Me.txbMCWdtime.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCWdtime.TabIndex = 467
+        Me.txbMCWdtime.TabIndex = 527
+        '
+        'lbMCWdDelay
+        '
+        Me.lbMCWdDelay.Location = New System.Drawing.Point(510, 62)
+        Me.lbMCWdDelay.Name = "lbMCWdDelay"
+        Me.lbMCWdDelay.AutoSize = True
+        Me.lbMCWdDelay.Size = New System.Drawing.Size(118, 20)
+        Me.lbMCWdDelay.TabIndex = 528
+        Me.lbMCWdDelay.Text = "순간파형 딜레이"
         '
         'txbMCWdDelay
         '
-        Me.txbMCWdDelay.Location = New System.Drawing.Point(880, 22)
+        Me.txbMCWdDelay.Location = New System.Drawing.Point(628, 58)
         Me.txbMCWdDelay.Name = "txbMCWdDelay"
         Me.txbMCWdDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbMCWdDelay.TabIndex = 468
+        Me.txbMCWdDelay.TabIndex = 529
+        '
+        'lbMCWdTrgLv
+        '
+        Me.lbMCWdTrgLv.Location = New System.Drawing.Point(724, 62)
+        Me.lbMCWdTrgLv.Name = "lbMCWdTrgLv"
+        Me.lbMCWdTrgLv.AutoSize = True
+        Me.lbMCWdTrgLv.Size = New System.Drawing.Size(104, 20)
+        Me.lbMCWdTrgLv.TabIndex = 530
+        Me.lbMCWdTrgLv.Text = "순간파형 레벨"
         '
         'nudMCWdTrgLv
         '
-        Me.nudMCWdTrgLv.Location = New System.Drawing.Point(976, 22)
+        Me.nudMCWdTrgLv.Location = New System.Drawing.Point(828, 58)
         Me.nudMCWdTrgLv.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         Me.nudMCWdTrgLv.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudMCWdTrgLv.DecimalPlaces = 3
         Me.nudMCWdTrgLv.Name = "nudMCWdTrgLv"
         Me.nudMCWdTrgLv.Size = New System.Drawing.Size(80, 25)
-        Me.nudMCWdTrgLv.TabIndex = 469
+        Me.nudMCWdTrgLv.TabIndex = 531
+        '
+        'lbMCWdRun
+        '
+        Me.lbMCWdRun.Location = New System.Drawing.Point(8, 93)
+        Me.lbMCWdRun.Name = "lbMCWdRun"
+        Me.lbMCWdRun.AutoSize = True
+        Me.lbMCWdRun.Size = New System.Drawing.Size(104, 20)
+        Me.lbMCWdRun.TabIndex = 532
+        Me.lbMCWdRun.Text = "순간파형 측정"
         '
         'nudMCWdRun
         '
-        Me.nudMCWdRun.Location = New System.Drawing.Point(8, 58)
+        Me.nudMCWdRun.Location = New System.Drawing.Point(112, 89)
         Me.nudMCWdRun.Maximum = New Decimal(New Integer() {30000, 0, 0, 0})
         Me.nudMCWdRun.Name = "nudMCWdRun"
         Me.nudMCWdRun.Size = New System.Drawing.Size(80, 25)
-        Me.nudMCWdRun.TabIndex = 470
+        Me.nudMCWdRun.TabIndex = 533
+        '
+        'lbEPTrig
+        '
+        Me.lbEPTrig.Location = New System.Drawing.Point(8, 251)
+        Me.lbEPTrig.Name = "lbEPTrig"
+        Me.lbEPTrig.AutoSize = True
+        Me.lbEPTrig.Size = New System.Drawing.Size(78, 20)
+        Me.lbEPTrig.TabIndex = 534
+        Me.lbEPTrig.Text = "EP 트리거"
         '
         'pnEPTrig
         '
         Me.pnEPTrig.Controls.Add(Me.rdbEPTrAuto)
         Me.pnEPTrig.Controls.Add(Me.rdbEPtrNormal)
-        Me.pnEPTrig.Location = New System.Drawing.Point(8, 313)
+        Me.pnEPTrig.Location = New System.Drawing.Point(86, 247)
         Me.pnEPTrig.Name = "pnEPTrig"
         Me.pnEPTrig.Size = New System.Drawing.Size(146, 30)
-        Me.pnEPTrig.TabIndex = 471
+        Me.pnEPTrig.TabIndex = 535
         '
         'rdbEPTrAuto
         '
@@ -5342,7 +6116,7 @@ Partial Class Main_Form
         Me.rdbEPTrAuto.Name = "rdbEPTrAuto"
         Me.rdbEPTrAuto.AutoSize = True
         Me.rdbEPTrAuto.Size = New System.Drawing.Size(60, 24)
-        Me.rdbEPTrAuto.TabIndex = 472
+        Me.rdbEPTrAuto.TabIndex = 536
         Me.rdbEPTrAuto.Text = "Auto"
         Me.rdbEPTrAuto.UseVisualStyleBackColor = True
         '
@@ -5352,25 +6126,43 @@ Partial Class Main_Form
         Me.rdbEPtrNormal.Name = "rdbEPtrNormal"
         Me.rdbEPtrNormal.AutoSize = True
         Me.rdbEPtrNormal.Size = New System.Drawing.Size(76, 24)
-        Me.rdbEPtrNormal.TabIndex = 473
+        Me.rdbEPtrNormal.TabIndex = 537
         Me.rdbEPtrNormal.Text = "Normal"
         Me.rdbEPtrNormal.UseVisualStyleBackColor = True
         '
+        'lbEPFVtime
+        '
+        Me.lbEPFVtime.Location = New System.Drawing.Point(238, 251)
+        Me.lbEPFVtime.Name = "lbEPFVtime"
+        Me.lbEPFVtime.AutoSize = True
+        Me.lbEPFVtime.Size = New System.Drawing.Size(90, 20)
+        Me.lbEPFVtime.TabIndex = 538
+        Me.lbEPFVtime.Text = "시간 스케일"
+        '
         'txbEPFVtime
         '
-        Me.txbEPFVtime.Location = New System.Drawing.Point(160, 313)
+        Me.txbEPFVtime.Location = New System.Drawing.Point(328, 247)
         Me.txbEPFVtime.Name = "txbEPFVtime"
         Me.txbEPFVtime.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPFVtime.TabIndex = 474
+        Me.txbEPFVtime.TabIndex = 539
+        '
+        'lbEPUnit
+        '
+        Me.lbEPUnit.Location = New System.Drawing.Point(424, 251)
+        Me.lbEPUnit.Name = "lbEPUnit"
+        Me.lbEPUnit.AutoSize = True
+        Me.lbEPUnit.Size = New System.Drawing.Size(40, 20)
+        Me.lbEPUnit.TabIndex = 540
+        Me.lbEPUnit.Text = "단위"
         '
         'pnEPUnit
         '
         Me.pnEPUnit.Controls.Add(Me.rdbEPUnitV)
         Me.pnEPUnit.Controls.Add(Me.rdbEPUnitA)
-        Me.pnEPUnit.Location = New System.Drawing.Point(256, 313)
+        Me.pnEPUnit.Location = New System.Drawing.Point(464, 247)
         Me.pnEPUnit.Name = "pnEPUnit"
         Me.pnEPUnit.Size = New System.Drawing.Size(82, 30)
-        Me.pnEPUnit.TabIndex = 475
+        Me.pnEPUnit.TabIndex = 541
         '
         'rdbEPUnitV
         '
@@ -5378,7 +6170,7 @@ Partial Class Main_Form
         Me.rdbEPUnitV.Name = "rdbEPUnitV"
         Me.rdbEPUnitV.AutoSize = True
         Me.rdbEPUnitV.Size = New System.Drawing.Size(36, 24)
-        Me.rdbEPUnitV.TabIndex = 476
+        Me.rdbEPUnitV.TabIndex = 542
         Me.rdbEPUnitV.Text = "V"
         Me.rdbEPUnitV.UseVisualStyleBackColor = True
         '
@@ -5388,84 +6180,156 @@ Partial Class Main_Form
         Me.rdbEPUnitA.Name = "rdbEPUnitA"
         Me.rdbEPUnitA.AutoSize = True
         Me.rdbEPUnitA.Size = New System.Drawing.Size(36, 24)
-        Me.rdbEPUnitA.TabIndex = 477
+        Me.rdbEPUnitA.TabIndex = 543
         Me.rdbEPUnitA.Text = "A"
         Me.rdbEPUnitA.UseVisualStyleBackColor = True
         '
+        'lbEPScale
+        '
+        Me.lbEPScale.Location = New System.Drawing.Point(552, 251)
+        Me.lbEPScale.Name = "lbEPScale"
+        Me.lbEPScale.AutoSize = True
+        Me.lbEPScale.Size = New System.Drawing.Size(54, 20)
+        Me.lbEPScale.TabIndex = 544
+        Me.lbEPScale.Text = "스케일"
+        '
         'nudEPScale
         '
-        Me.nudEPScale.Location = New System.Drawing.Point(344, 313)
+        Me.nudEPScale.Location = New System.Drawing.Point(606, 247)
         Me.nudEPScale.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudEPScale.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudEPScale.DecimalPlaces = 3
         Me.nudEPScale.Name = "nudEPScale"
         Me.nudEPScale.Size = New System.Drawing.Size(80, 25)
-        Me.nudEPScale.TabIndex = 478
+        Me.nudEPScale.TabIndex = 545
+        '
+        'lbEPFVDelay
+        '
+        Me.lbEPFVDelay.Location = New System.Drawing.Point(692, 251)
+        Me.lbEPFVDelay.Name = "lbEPFVDelay"
+        Me.lbEPFVDelay.AutoSize = True
+        Me.lbEPFVDelay.Size = New System.Drawing.Size(54, 20)
+        Me.lbEPFVDelay.TabIndex = 546
+        Me.lbEPFVDelay.Text = "딜레이"
         '
         'txbEPFVDelay
         '
-        Me.txbEPFVDelay.Location = New System.Drawing.Point(430, 313)
+        Me.txbEPFVDelay.Location = New System.Drawing.Point(746, 247)
         Me.txbEPFVDelay.Name = "txbEPFVDelay"
         Me.txbEPFVDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPFVDelay.TabIndex = 479
+        Me.txbEPFVDelay.TabIndex = 547
+        '
+        'lbEPFVRun
+        '
+        Me.lbEPFVRun.Location = New System.Drawing.Point(842, 251)
+        Me.lbEPFVRun.Name = "lbEPFVRun"
+        Me.lbEPFVRun.AutoSize = True
+        Me.lbEPFVRun.Size = New System.Drawing.Size(104, 20)
+        Me.lbEPFVRun.TabIndex = 548
+        Me.lbEPFVRun.Text = "전원 여유시간"
         '
         'nudEPFVRun
         '
-        Me.nudEPFVRun.Location = New System.Drawing.Point(526, 313)
+        Me.nudEPFVRun.Location = New System.Drawing.Point(946, 247)
         Me.nudEPFVRun.Maximum = New Decimal(New Integer() {30000, 0, 0, 0})
         Me.nudEPFVRun.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudEPFVRun.Name = "nudEPFVRun"
         Me.nudEPFVRun.Size = New System.Drawing.Size(80, 25)
-        Me.nudEPFVRun.TabIndex = 480
+        Me.nudEPFVRun.TabIndex = 549
+        '
+        'lbEPFreq1
+        '
+        Me.lbEPFreq1.Location = New System.Drawing.Point(8, 287)
+        Me.lbEPFreq1.Name = "lbEPFreq1"
+        Me.lbEPFreq1.AutoSize = True
+        Me.lbEPFreq1.Size = New System.Drawing.Size(62, 20)
+        Me.lbEPFreq1.TabIndex = 550
+        Me.lbEPFreq1.Text = "주파수1"
         '
         'txbEPFreq1
         '
-        Me.txbEPFreq1.Location = New System.Drawing.Point(612, 313)
+        Me.txbEPFreq1.Location = New System.Drawing.Point(70, 283)
         Me.txbEPFreq1.Name = "txbEPFreq1"
         Me.txbEPFreq1.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPFreq1.TabIndex = 481
+        Me.txbEPFreq1.TabIndex = 551
+        '
+        'lbEPFreq2
+        '
+        Me.lbEPFreq2.Location = New System.Drawing.Point(166, 287)
+        Me.lbEPFreq2.Name = "lbEPFreq2"
+        Me.lbEPFreq2.AutoSize = True
+        Me.lbEPFreq2.Size = New System.Drawing.Size(62, 20)
+        Me.lbEPFreq2.TabIndex = 552
+        Me.lbEPFreq2.Text = "주파수2"
         '
         'txbEPFreq2
         '
-        Me.txbEPFreq2.Location = New System.Drawing.Point(708, 313)
+        Me.txbEPFreq2.Location = New System.Drawing.Point(228, 283)
         Me.txbEPFreq2.Name = "txbEPFreq2"
         Me.txbEPFreq2.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPFreq2.TabIndex = 482
+        Me.txbEPFreq2.TabIndex = 553
+        '
+        'lbEPFreq3
+        '
+        Me.lbEPFreq3.Location = New System.Drawing.Point(324, 287)
+        Me.lbEPFreq3.Name = "lbEPFreq3"
+        Me.lbEPFreq3.AutoSize = True
+        Me.lbEPFreq3.Size = New System.Drawing.Size(62, 20)
+        Me.lbEPFreq3.TabIndex = 554
+        Me.lbEPFreq3.Text = "주파수3"
         '
         'txbEPFreq3
         '
-        Me.txbEPFreq3.Location = New System.Drawing.Point(804, 313)
+        Me.txbEPFreq3.Location = New System.Drawing.Point(386, 283)
         Me.txbEPFreq3.Name = "txbEPFreq3"
         Me.txbEPFreq3.Size = New System.Drawing.Size(90, 25)
-        Me.txbEPFreq3.TabIndex = 483
+        Me.txbEPFreq3.TabIndex = 555
+        '
+        'lbEPCh
+        '
+        Me.lbEPCh.Location = New System.Drawing.Point(482, 287)
+        Me.lbEPCh.Name = "lbEPCh"
+        Me.lbEPCh.AutoSize = True
+        Me.lbEPCh.Size = New System.Drawing.Size(40, 20)
+        Me.lbEPCh.TabIndex = 556
+        Me.lbEPCh.Text = "채널"
         '
         'nudEPCh
         '
-        Me.nudEPCh.Location = New System.Drawing.Point(900, 313)
+        Me.nudEPCh.Location = New System.Drawing.Point(522, 283)
         Me.nudEPCh.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudEPCh.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
         Me.nudEPCh.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudEPCh.Name = "nudEPCh"
         Me.nudEPCh.Size = New System.Drawing.Size(80, 25)
-        Me.nudEPCh.TabIndex = 484
+        Me.nudEPCh.TabIndex = 557
+        '
+        'lbEPFVTrgLv
+        '
+        Me.lbEPFVTrgLv.Location = New System.Drawing.Point(608, 287)
+        Me.lbEPFVTrgLv.Name = "lbEPFVTrgLv"
+        Me.lbEPFVTrgLv.AutoSize = True
+        Me.lbEPFVTrgLv.Size = New System.Drawing.Size(90, 20)
+        Me.lbEPFVTrgLv.TabIndex = 558
+        Me.lbEPFVTrgLv.Text = "트리거 레벨"
         '
         'nudEPFVTrgLv
         '
-        Me.nudEPFVTrgLv.Location = New System.Drawing.Point(986, 313)
+        Me.nudEPFVTrgLv.Location = New System.Drawing.Point(698, 283)
         Me.nudEPFVTrgLv.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         Me.nudEPFVTrgLv.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudEPFVTrgLv.DecimalPlaces = 3
         Me.nudEPFVTrgLv.Name = "nudEPFVTrgLv"
         Me.nudEPFVTrgLv.Size = New System.Drawing.Size(80, 25)
-        Me.nudEPFVTrgLv.TabIndex = 485
+        Me.nudEPFVTrgLv.TabIndex = 559
         '
         'gbEPRe
         '
         Me.gbEPRe.Controls.Add(Me.pnEPRe)
-        Me.gbEPRe.Location = New System.Drawing.Point(8, 349)
+        Me.gbEPRe.Location = New System.Drawing.Point(784, 283)
         Me.gbEPRe.Name = "gbEPRe"
         Me.gbEPRe.Size = New System.Drawing.Size(144, 61)
-        Me.gbEPRe.TabIndex = 486
+        Me.gbEPRe.TabIndex = 560
         Me.gbEPRe.Text = "EP 재시도"
         '
         'pnEPRe
@@ -5475,7 +6339,7 @@ Partial Class Main_Form
         Me.pnEPRe.Location = New System.Drawing.Point(8, 22)
         Me.pnEPRe.Name = "pnEPRe"
         Me.pnEPRe.Size = New System.Drawing.Size(128, 31)
-        Me.pnEPRe.TabIndex = 487
+        Me.pnEPRe.TabIndex = 561
         '
         'lbEPRe
         '
@@ -5483,7 +6347,7 @@ Partial Class Main_Form
         Me.lbEPRe.Name = "lbEPRe"
         Me.lbEPRe.AutoSize = True
         Me.lbEPRe.Size = New System.Drawing.Size(38, 20)
-        Me.lbEPRe.TabIndex = 488
+        Me.lbEPRe.TabIndex = 562
         Me.lbEPRe.Text = "횟수"
         '
         'nudEPRe
@@ -5493,14 +6357,19 @@ Partial Class Main_Form
         Me.nudEPRe.Value = New Decimal(New Integer() {2, 0, 0, 0})
         Me.nudEPRe.Name = "nudEPRe"
         Me.nudEPRe.Size = New System.Drawing.Size(80, 25)
-        Me.nudEPRe.TabIndex = 489
+        Me.nudEPRe.TabIndex = 563
         '
         'gbETC
         '
+        Me.gbETC.Controls.Add(Me.lbJgTimeout)
         Me.gbETC.Controls.Add(Me.txbJgTimeout)
+        Me.gbETC.Controls.Add(Me.lbJgDelay)
         Me.gbETC.Controls.Add(Me.txbJgDelay)
+        Me.gbETC.Controls.Add(Me.lbDTTimeout)
         Me.gbETC.Controls.Add(Me.txbDTTimeout)
+        Me.gbETC.Controls.Add(Me.lbStepDelay)
         Me.gbETC.Controls.Add(Me.nudStepDelay)
+        Me.gbETC.Controls.Add(Me.lbSaveCk)
         Me.gbETC.Controls.Add(Me.nudSaveCk)
         Me.gbETC.Controls.Add(Me.gbOnRe)
         Me.gbETC.Controls.Add(Me.gbJigNum)
@@ -5509,60 +6378,105 @@ Partial Class Main_Form
         Me.gbETC.Location = New System.Drawing.Point(5, 610)
         Me.gbETC.Name = "gbETC"
         Me.gbETC.Size = New System.Drawing.Size(1100, 300)
-        Me.gbETC.TabIndex = 490
+        Me.gbETC.TabIndex = 564
         Me.gbETC.Text = "기타 설정"
         Me.gbETC.Visible = False
         '
+        'lbJgTimeout
+        '
+        Me.lbJgTimeout.Location = New System.Drawing.Point(8, 26)
+        Me.lbJgTimeout.Name = "lbJgTimeout"
+        Me.lbJgTimeout.AutoSize = True
+        Me.lbJgTimeout.Size = New System.Drawing.Size(132, 20)
+        Me.lbJgTimeout.TabIndex = 565
+        Me.lbJgTimeout.Text = "지그 ON 대기(ms)"
+        '
         'txbJgTimeout
         '
-        Me.txbJgTimeout.Location = New System.Drawing.Point(8, 22)
+        Me.txbJgTimeout.Location = New System.Drawing.Point(140, 22)
         Me.txbJgTimeout.Name = "txbJgTimeout"
         Me.txbJgTimeout.Size = New System.Drawing.Size(90, 25)
-        Me.txbJgTimeout.TabIndex = 491
+        Me.txbJgTimeout.TabIndex = 566
         Me.txbJgTimeout.Text = "3000"
+        '
+        'lbJgDelay
+        '
+        Me.lbJgDelay.Location = New System.Drawing.Point(236, 26)
+        Me.lbJgDelay.Name = "lbJgDelay"
+        Me.lbJgDelay.AutoSize = True
+        Me.lbJgDelay.Size = New System.Drawing.Size(146, 20)
+        Me.lbJgDelay.TabIndex = 567
+        Me.lbJgDelay.Text = "지그 ON 딜레이(ms)"
         '
         'txbJgDelay
         '
-        Me.txbJgDelay.Location = New System.Drawing.Point(104, 22)
+        Me.txbJgDelay.Location = New System.Drawing.Point(382, 22)
         Me.txbJgDelay.Name = "txbJgDelay"
         Me.txbJgDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbJgDelay.TabIndex = 492
+        Me.txbJgDelay.TabIndex = 568
         Me.txbJgDelay.Text = "500"
+        '
+        'lbDTTimeout
+        '
+        Me.lbDTTimeout.Location = New System.Drawing.Point(478, 26)
+        Me.lbDTTimeout.Name = "lbDTTimeout"
+        Me.lbDTTimeout.AutoSize = True
+        Me.lbDTTimeout.Size = New System.Drawing.Size(144, 20)
+        Me.lbDTTimeout.TabIndex = 569
+        Me.lbDTTimeout.Text = "지그 응답 대기(ms)"
         '
         'txbDTTimeout
         '
-        Me.txbDTTimeout.Location = New System.Drawing.Point(200, 22)
+        Me.txbDTTimeout.Location = New System.Drawing.Point(622, 22)
         Me.txbDTTimeout.Name = "txbDTTimeout"
         Me.txbDTTimeout.Size = New System.Drawing.Size(90, 25)
-        Me.txbDTTimeout.TabIndex = 493
+        Me.txbDTTimeout.TabIndex = 570
         Me.txbDTTimeout.Text = "3000"
+        '
+        'lbStepDelay
+        '
+        Me.lbStepDelay.Location = New System.Drawing.Point(718, 26)
+        Me.lbStepDelay.Name = "lbStepDelay"
+        Me.lbStepDelay.AutoSize = True
+        Me.lbStepDelay.Size = New System.Drawing.Size(122, 20)
+        Me.lbStepDelay.TabIndex = 571
+        Me.lbStepDelay.Text = "단계 딜레이(ms)"
         '
         'nudStepDelay
         '
-        Me.nudStepDelay.Location = New System.Drawing.Point(296, 22)
+        Me.nudStepDelay.Location = New System.Drawing.Point(840, 22)
         Me.nudStepDelay.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.nudStepDelay.Value = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudStepDelay.Name = "nudStepDelay"
         Me.nudStepDelay.Size = New System.Drawing.Size(80, 25)
-        Me.nudStepDelay.TabIndex = 494
+        Me.nudStepDelay.TabIndex = 572
+        '
+        'lbSaveCk
+        '
+        Me.lbSaveCk.Location = New System.Drawing.Point(926, 26)
+        Me.lbSaveCk.Name = "lbSaveCk"
+        Me.lbSaveCk.AutoSize = True
+        Me.lbSaveCk.Size = New System.Drawing.Size(76, 20)
+        Me.lbSaveCk.TabIndex = 573
+        Me.lbSaveCk.Text = "저장 확인"
         '
         'nudSaveCk
         '
-        Me.nudSaveCk.Location = New System.Drawing.Point(382, 22)
+        Me.nudSaveCk.Location = New System.Drawing.Point(1002, 22)
         Me.nudSaveCk.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudSaveCk.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.nudSaveCk.Value = New Decimal(New Integer() {3, 0, 0, 0})
         Me.nudSaveCk.Name = "nudSaveCk"
         Me.nudSaveCk.Size = New System.Drawing.Size(80, 25)
-        Me.nudSaveCk.TabIndex = 495
+        Me.nudSaveCk.TabIndex = 574
         '
         'gbOnRe
         '
         Me.gbOnRe.Controls.Add(Me.pnOnRe)
-        Me.gbOnRe.Location = New System.Drawing.Point(468, 22)
+        Me.gbOnRe.Location = New System.Drawing.Point(8, 53)
         Me.gbOnRe.Name = "gbOnRe"
         Me.gbOnRe.Size = New System.Drawing.Size(144, 61)
-        Me.gbOnRe.TabIndex = 496
+        Me.gbOnRe.TabIndex = 575
         Me.gbOnRe.Text = "전원 ON 재시도"
         '
         'pnOnRe
@@ -5572,7 +6486,7 @@ Partial Class Main_Form
         Me.pnOnRe.Location = New System.Drawing.Point(8, 22)
         Me.pnOnRe.Name = "pnOnRe"
         Me.pnOnRe.Size = New System.Drawing.Size(128, 31)
-        Me.pnOnRe.TabIndex = 497
+        Me.pnOnRe.TabIndex = 576
         '
         'lbOnRe
         '
@@ -5580,7 +6494,7 @@ Partial Class Main_Form
         Me.lbOnRe.Name = "lbOnRe"
         Me.lbOnRe.AutoSize = True
         Me.lbOnRe.Size = New System.Drawing.Size(38, 20)
-        Me.lbOnRe.TabIndex = 498
+        Me.lbOnRe.TabIndex = 577
         Me.lbOnRe.Text = "횟수"
         '
         'nudOnRe
@@ -5590,15 +6504,15 @@ Partial Class Main_Form
         Me.nudOnRe.Value = New Decimal(New Integer() {2, 0, 0, 0})
         Me.nudOnRe.Name = "nudOnRe"
         Me.nudOnRe.Size = New System.Drawing.Size(80, 25)
-        Me.nudOnRe.TabIndex = 499
+        Me.nudOnRe.TabIndex = 578
         '
         'gbJigNum
         '
         Me.gbJigNum.Controls.Add(Me.nudJigNum)
-        Me.gbJigNum.Location = New System.Drawing.Point(618, 22)
+        Me.gbJigNum.Location = New System.Drawing.Point(158, 53)
         Me.gbJigNum.Name = "gbJigNum"
         Me.gbJigNum.Size = New System.Drawing.Size(96, 55)
-        Me.gbJigNum.TabIndex = 500
+        Me.gbJigNum.TabIndex = 579
         Me.gbJigNum.Text = "지그 번호"
         '
         'nudJigNum
@@ -5609,48 +6523,63 @@ Partial Class Main_Form
         Me.nudJigNum.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudJigNum.Name = "nudJigNum"
         Me.nudJigNum.Size = New System.Drawing.Size(80, 25)
-        Me.nudJigNum.TabIndex = 501
+        Me.nudJigNum.TabIndex = 580
         '
         'ckbPostgre
         '
-        Me.ckbPostgre.Location = New System.Drawing.Point(720, 22)
+        Me.ckbPostgre.Location = New System.Drawing.Point(260, 53)
         Me.ckbPostgre.Name = "ckbPostgre"
         Me.ckbPostgre.AutoSize = True
         Me.ckbPostgre.Size = New System.Drawing.Size(144, 24)
-        Me.ckbPostgre.TabIndex = 502
+        Me.ckbPostgre.TabIndex = 581
         Me.ckbPostgre.Text = "PostgreSQL 저장"
         Me.ckbPostgre.UseVisualStyleBackColor = True
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(870, 22)
+        Me.CheckBox1.Location = New System.Drawing.Point(410, 53)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Size = New System.Drawing.Size(56, 24)
-        Me.CheckBox1.TabIndex = 503
+        Me.CheckBox1.TabIndex = 582
         Me.CheckBox1.Text = "예비"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'gbLedOp
         '
+        Me.gbLedOp.Controls.Add(Me.lbWebCam)
         Me.gbLedOp.Controls.Add(Me.cbbWebCam)
         Me.gbLedOp.Controls.Add(Me.btnWebCam)
         Me.gbLedOp.Controls.Add(Me.lbOLEDCam)
         Me.gbLedOp.Controls.Add(Me.cbbOLEDCam)
         Me.gbLedOp.Controls.Add(Me.btnOLEDCam)
+        Me.gbLedOp.Controls.Add(Me.lbCamDelay)
         Me.gbLedOp.Controls.Add(Me.txbCamDelay)
+        Me.gbLedOp.Controls.Add(Me.lbRedCdn_X1)
         Me.gbLedOp.Controls.Add(Me.txbRedCdn_X1)
+        Me.gbLedOp.Controls.Add(Me.lbRedCdn_Y1)
         Me.gbLedOp.Controls.Add(Me.txbRedCdn_Y1)
+        Me.gbLedOp.Controls.Add(Me.lbRedCdn_X2)
         Me.gbLedOp.Controls.Add(Me.txbRedCdn_X2)
+        Me.gbLedOp.Controls.Add(Me.lbRedCdn_Y2)
         Me.gbLedOp.Controls.Add(Me.txbRedCdn_Y2)
+        Me.gbLedOp.Controls.Add(Me.lbYelCdn_X1)
         Me.gbLedOp.Controls.Add(Me.txbYelCdn_X1)
+        Me.gbLedOp.Controls.Add(Me.lbYelCdn_Y1)
         Me.gbLedOp.Controls.Add(Me.txbYelCdn_Y1)
+        Me.gbLedOp.Controls.Add(Me.lbYelCdn_X2)
         Me.gbLedOp.Controls.Add(Me.txbYelCdn_X2)
+        Me.gbLedOp.Controls.Add(Me.lbYelCdn_Y2)
         Me.gbLedOp.Controls.Add(Me.txbYelCdn_Y2)
+        Me.gbLedOp.Controls.Add(Me.lbYelX1)
         Me.gbLedOp.Controls.Add(Me.txbYelX1)
+        Me.gbLedOp.Controls.Add(Me.lbYelY1)
         Me.gbLedOp.Controls.Add(Me.txbYelY1)
+        Me.gbLedOp.Controls.Add(Me.lbYelX2)
         Me.gbLedOp.Controls.Add(Me.txbYelX2)
+        Me.gbLedOp.Controls.Add(Me.lbYelY2)
         Me.gbLedOp.Controls.Add(Me.txbYelY2)
+        Me.gbLedOp.Controls.Add(Me.lbAround)
         Me.gbLedOp.Controls.Add(Me.txbAround)
         Me.gbLedOp.Controls.Add(Me.lbInc)
         Me.gbLedOp.Controls.Add(Me.txbInc)
@@ -5660,173 +6589,308 @@ Partial Class Main_Form
         Me.gbLedOp.Location = New System.Drawing.Point(1115, 45)
         Me.gbLedOp.Name = "gbLedOp"
         Me.gbLedOp.Size = New System.Drawing.Size(800, 400)
-        Me.gbLedOp.TabIndex = 504
+        Me.gbLedOp.TabIndex = 583
         Me.gbLedOp.Text = "LED 설정"
         Me.gbLedOp.Visible = False
         '
+        'lbWebCam
+        '
+        Me.lbWebCam.Location = New System.Drawing.Point(8, 26)
+        Me.lbWebCam.Name = "lbWebCam"
+        Me.lbWebCam.AutoSize = True
+        Me.lbWebCam.Size = New System.Drawing.Size(86, 20)
+        Me.lbWebCam.TabIndex = 584
+        Me.lbWebCam.Text = "LED 카메라"
+        '
         'cbbWebCam
         '
-        Me.cbbWebCam.Location = New System.Drawing.Point(8, 22)
+        Me.cbbWebCam.Location = New System.Drawing.Point(94, 22)
         Me.cbbWebCam.Name = "cbbWebCam"
         Me.cbbWebCam.Size = New System.Drawing.Size(200, 25)
-        Me.cbbWebCam.TabIndex = 505
+        Me.cbbWebCam.TabIndex = 585
         '
         'btnWebCam
         '
-        Me.btnWebCam.Location = New System.Drawing.Point(214, 22)
+        Me.btnWebCam.Location = New System.Drawing.Point(300, 22)
         Me.btnWebCam.Name = "btnWebCam"
         Me.btnWebCam.Size = New System.Drawing.Size(100, 30)
-        Me.btnWebCam.TabIndex = 506
+        Me.btnWebCam.TabIndex = 586
         Me.btnWebCam.Text = "스캔"
         Me.btnWebCam.UseVisualStyleBackColor = True
         '
         'lbOLEDCam
         '
-        Me.lbOLEDCam.Location = New System.Drawing.Point(320, 22)
+        Me.lbOLEDCam.Location = New System.Drawing.Point(406, 22)
         Me.lbOLEDCam.Name = "lbOLEDCam"
         Me.lbOLEDCam.AutoSize = True
         Me.lbOLEDCam.Size = New System.Drawing.Size(92, 20)
-        Me.lbOLEDCam.TabIndex = 507
+        Me.lbOLEDCam.TabIndex = 587
         Me.lbOLEDCam.Text = "OLED 카메라"
         '
         'cbbOLEDCam
         '
-        Me.cbbOLEDCam.Location = New System.Drawing.Point(418, 22)
+        Me.cbbOLEDCam.Location = New System.Drawing.Point(504, 22)
         Me.cbbOLEDCam.Name = "cbbOLEDCam"
         Me.cbbOLEDCam.Size = New System.Drawing.Size(200, 25)
-        Me.cbbOLEDCam.TabIndex = 508
+        Me.cbbOLEDCam.TabIndex = 588
         '
         'btnOLEDCam
         '
-        Me.btnOLEDCam.Location = New System.Drawing.Point(624, 22)
+        Me.btnOLEDCam.Location = New System.Drawing.Point(8, 58)
         Me.btnOLEDCam.Name = "btnOLEDCam"
         Me.btnOLEDCam.Size = New System.Drawing.Size(100, 30)
-        Me.btnOLEDCam.TabIndex = 509
+        Me.btnOLEDCam.TabIndex = 589
         Me.btnOLEDCam.Text = "스캔"
         Me.btnOLEDCam.UseVisualStyleBackColor = True
         '
+        'lbCamDelay
+        '
+        Me.lbCamDelay.Location = New System.Drawing.Point(8, 98)
+        Me.lbCamDelay.Name = "lbCamDelay"
+        Me.lbCamDelay.AutoSize = True
+        Me.lbCamDelay.Size = New System.Drawing.Size(86, 20)
+        Me.lbCamDelay.TabIndex = 590
+        Me.lbCamDelay.Text = "LED 딜레이"
+        '
         'txbCamDelay
         '
-        Me.txbCamDelay.Location = New System.Drawing.Point(8, 58)
+        Me.txbCamDelay.Location = New System.Drawing.Point(94, 94)
         Me.txbCamDelay.Name = "txbCamDelay"
         Me.txbCamDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbCamDelay.TabIndex = 510
+        Me.txbCamDelay.TabIndex = 591
+        '
+        'lbRedCdn_X1
+        '
+        Me.lbRedCdn_X1.Location = New System.Drawing.Point(190, 98)
+        Me.lbRedCdn_X1.Name = "lbRedCdn_X1"
+        Me.lbRedCdn_X1.AutoSize = True
+        Me.lbRedCdn_X1.Size = New System.Drawing.Size(60, 20)
+        Me.lbRedCdn_X1.TabIndex = 592
+        Me.lbRedCdn_X1.Text = "Red X1"
         '
         'txbRedCdn_X1
         '
-        Me.txbRedCdn_X1.Location = New System.Drawing.Point(104, 58)
+        Me.txbRedCdn_X1.Location = New System.Drawing.Point(250, 94)
         Me.txbRedCdn_X1.Name = "txbRedCdn_X1"
         Me.txbRedCdn_X1.Size = New System.Drawing.Size(90, 25)
-        Me.txbRedCdn_X1.TabIndex = 511
+        Me.txbRedCdn_X1.TabIndex = 593
+        '
+        'lbRedCdn_Y1
+        '
+        Me.lbRedCdn_Y1.Location = New System.Drawing.Point(346, 98)
+        Me.lbRedCdn_Y1.Name = "lbRedCdn_Y1"
+        Me.lbRedCdn_Y1.AutoSize = True
+        Me.lbRedCdn_Y1.Size = New System.Drawing.Size(28, 20)
+        Me.lbRedCdn_Y1.TabIndex = 594
+        Me.lbRedCdn_Y1.Text = "Y1"
         '
         'txbRedCdn_Y1
         '
-        Me.txbRedCdn_Y1.Location = New System.Drawing.Point(200, 58)
+        Me.txbRedCdn_Y1.Location = New System.Drawing.Point(374, 94)
         Me.txbRedCdn_Y1.Name = "txbRedCdn_Y1"
         Me.txbRedCdn_Y1.Size = New System.Drawing.Size(90, 25)
-        Me.txbRedCdn_Y1.TabIndex = 512
+        Me.txbRedCdn_Y1.TabIndex = 595
+        '
+        'lbRedCdn_X2
+        '
+        Me.lbRedCdn_X2.Location = New System.Drawing.Point(470, 98)
+        Me.lbRedCdn_X2.Name = "lbRedCdn_X2"
+        Me.lbRedCdn_X2.AutoSize = True
+        Me.lbRedCdn_X2.Size = New System.Drawing.Size(28, 20)
+        Me.lbRedCdn_X2.TabIndex = 596
+        Me.lbRedCdn_X2.Text = "X2"
         '
         'txbRedCdn_X2
         '
-        Me.txbRedCdn_X2.Location = New System.Drawing.Point(296, 58)
+        Me.txbRedCdn_X2.Location = New System.Drawing.Point(498, 94)
         Me.txbRedCdn_X2.Name = "txbRedCdn_X2"
         Me.txbRedCdn_X2.Size = New System.Drawing.Size(90, 25)
-        Me.txbRedCdn_X2.TabIndex = 513
+        Me.txbRedCdn_X2.TabIndex = 597
+        '
+        'lbRedCdn_Y2
+        '
+        Me.lbRedCdn_Y2.Location = New System.Drawing.Point(594, 98)
+        Me.lbRedCdn_Y2.Name = "lbRedCdn_Y2"
+        Me.lbRedCdn_Y2.AutoSize = True
+        Me.lbRedCdn_Y2.Size = New System.Drawing.Size(28, 20)
+        Me.lbRedCdn_Y2.TabIndex = 598
+        Me.lbRedCdn_Y2.Text = "Y2"
         '
         'txbRedCdn_Y2
         '
-        Me.txbRedCdn_Y2.Location = New System.Drawing.Point(392, 58)
+        Me.txbRedCdn_Y2.Location = New System.Drawing.Point(622, 94)
         Me.txbRedCdn_Y2.Name = "txbRedCdn_Y2"
         Me.txbRedCdn_Y2.Size = New System.Drawing.Size(90, 25)
-        Me.txbRedCdn_Y2.TabIndex = 514
+        Me.txbRedCdn_Y2.TabIndex = 599
+        '
+        'lbYelCdn_X1
+        '
+        Me.lbYelCdn_X1.Location = New System.Drawing.Point(8, 129)
+        Me.lbYelCdn_X1.Name = "lbYelCdn_X1"
+        Me.lbYelCdn_X1.AutoSize = True
+        Me.lbYelCdn_X1.Size = New System.Drawing.Size(60, 20)
+        Me.lbYelCdn_X1.TabIndex = 600
+        Me.lbYelCdn_X1.Text = "Yel X1"
         '
         'txbYelCdn_X1
         '
-        Me.txbYelCdn_X1.Location = New System.Drawing.Point(488, 58)
+        Me.txbYelCdn_X1.Location = New System.Drawing.Point(68, 125)
         Me.txbYelCdn_X1.Name = "txbYelCdn_X1"
         Me.txbYelCdn_X1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelCdn_X1.TabIndex = 515
+        Me.txbYelCdn_X1.TabIndex = 601
+        '
+        'lbYelCdn_Y1
+        '
+        Me.lbYelCdn_Y1.Location = New System.Drawing.Point(164, 129)
+        Me.lbYelCdn_Y1.Name = "lbYelCdn_Y1"
+        Me.lbYelCdn_Y1.AutoSize = True
+        Me.lbYelCdn_Y1.Size = New System.Drawing.Size(28, 20)
+        Me.lbYelCdn_Y1.TabIndex = 602
+        Me.lbYelCdn_Y1.Text = "Y1"
         '
         'txbYelCdn_Y1
         '
-        Me.txbYelCdn_Y1.Location = New System.Drawing.Point(584, 58)
+        Me.txbYelCdn_Y1.Location = New System.Drawing.Point(192, 125)
         Me.txbYelCdn_Y1.Name = "txbYelCdn_Y1"
         Me.txbYelCdn_Y1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelCdn_Y1.TabIndex = 516
+        Me.txbYelCdn_Y1.TabIndex = 603
+        '
+        'lbYelCdn_X2
+        '
+        Me.lbYelCdn_X2.Location = New System.Drawing.Point(288, 129)
+        Me.lbYelCdn_X2.Name = "lbYelCdn_X2"
+        Me.lbYelCdn_X2.AutoSize = True
+        Me.lbYelCdn_X2.Size = New System.Drawing.Size(28, 20)
+        Me.lbYelCdn_X2.TabIndex = 604
+        Me.lbYelCdn_X2.Text = "X2"
         '
         'txbYelCdn_X2
         '
-        Me.txbYelCdn_X2.Location = New System.Drawing.Point(680, 58)
+        Me.txbYelCdn_X2.Location = New System.Drawing.Point(316, 125)
         Me.txbYelCdn_X2.Name = "txbYelCdn_X2"
         Me.txbYelCdn_X2.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelCdn_X2.TabIndex = 517
+        Me.txbYelCdn_X2.TabIndex = 605
+        '
+        'lbYelCdn_Y2
+        '
+        Me.lbYelCdn_Y2.Location = New System.Drawing.Point(412, 129)
+        Me.lbYelCdn_Y2.Name = "lbYelCdn_Y2"
+        Me.lbYelCdn_Y2.AutoSize = True
+        Me.lbYelCdn_Y2.Size = New System.Drawing.Size(28, 20)
+        Me.lbYelCdn_Y2.TabIndex = 606
+        Me.lbYelCdn_Y2.Text = "Y2"
         '
         'txbYelCdn_Y2
         '
-        Me.txbYelCdn_Y2.Location = New System.Drawing.Point(8, 89)
+        Me.txbYelCdn_Y2.Location = New System.Drawing.Point(440, 125)
         Me.txbYelCdn_Y2.Name = "txbYelCdn_Y2"
         Me.txbYelCdn_Y2.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelCdn_Y2.TabIndex = 518
+        Me.txbYelCdn_Y2.TabIndex = 607
+        '
+        'lbYelX1
+        '
+        Me.lbYelX1.Location = New System.Drawing.Point(536, 129)
+        Me.lbYelX1.Name = "lbYelX1"
+        Me.lbYelX1.AutoSize = True
+        Me.lbYelX1.Size = New System.Drawing.Size(68, 20)
+        Me.lbYelX1.TabIndex = 608
+        Me.lbYelX1.Text = "Yel2 X1"
         '
         'txbYelX1
         '
-        Me.txbYelX1.Location = New System.Drawing.Point(104, 89)
+        Me.txbYelX1.Location = New System.Drawing.Point(604, 125)
         Me.txbYelX1.Name = "txbYelX1"
         Me.txbYelX1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelX1.TabIndex = 519
+        Me.txbYelX1.TabIndex = 609
+        '
+        'lbYelY1
+        '
+        Me.lbYelY1.Location = New System.Drawing.Point(8, 160)
+        Me.lbYelY1.Name = "lbYelY1"
+        Me.lbYelY1.AutoSize = True
+        Me.lbYelY1.Size = New System.Drawing.Size(28, 20)
+        Me.lbYelY1.TabIndex = 610
+        Me.lbYelY1.Text = "Y1"
         '
         'txbYelY1
         '
-        Me.txbYelY1.Location = New System.Drawing.Point(200, 89)
+        Me.txbYelY1.Location = New System.Drawing.Point(36, 156)
         Me.txbYelY1.Name = "txbYelY1"
         Me.txbYelY1.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelY1.TabIndex = 520
+        Me.txbYelY1.TabIndex = 611
+        '
+        'lbYelX2
+        '
+        Me.lbYelX2.Location = New System.Drawing.Point(132, 160)
+        Me.lbYelX2.Name = "lbYelX2"
+        Me.lbYelX2.AutoSize = True
+        Me.lbYelX2.Size = New System.Drawing.Size(28, 20)
+        Me.lbYelX2.TabIndex = 612
+        Me.lbYelX2.Text = "X2"
         '
         'txbYelX2
         '
-        Me.txbYelX2.Location = New System.Drawing.Point(296, 89)
+        Me.txbYelX2.Location = New System.Drawing.Point(160, 156)
         Me.txbYelX2.Name = "txbYelX2"
         Me.txbYelX2.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelX2.TabIndex = 521
+        Me.txbYelX2.TabIndex = 613
+        '
+        'lbYelY2
+        '
+        Me.lbYelY2.Location = New System.Drawing.Point(256, 160)
+        Me.lbYelY2.Name = "lbYelY2"
+        Me.lbYelY2.AutoSize = True
+        Me.lbYelY2.Size = New System.Drawing.Size(28, 20)
+        Me.lbYelY2.TabIndex = 614
+        Me.lbYelY2.Text = "Y2"
         '
         'txbYelY2
         '
-        Me.txbYelY2.Location = New System.Drawing.Point(392, 89)
+        Me.txbYelY2.Location = New System.Drawing.Point(284, 156)
         Me.txbYelY2.Name = "txbYelY2"
         Me.txbYelY2.Size = New System.Drawing.Size(90, 25)
-        Me.txbYelY2.TabIndex = 522
+        Me.txbYelY2.TabIndex = 615
+        '
+        'lbAround
+        '
+        Me.lbAround.Location = New System.Drawing.Point(380, 160)
+        Me.lbAround.Name = "lbAround"
+        Me.lbAround.AutoSize = True
+        Me.lbAround.Size = New System.Drawing.Size(76, 20)
+        Me.lbAround.TabIndex = 616
+        Me.lbAround.Text = "경과 시간"
         '
         'txbAround
         '
-        Me.txbAround.Location = New System.Drawing.Point(488, 89)
+        Me.txbAround.Location = New System.Drawing.Point(456, 156)
         Me.txbAround.Name = "txbAround"
         Me.txbAround.Size = New System.Drawing.Size(90, 25)
-        Me.txbAround.TabIndex = 523
+        Me.txbAround.TabIndex = 617
         '
         'lbInc
         '
-        Me.lbInc.Location = New System.Drawing.Point(584, 89)
+        Me.lbInc.Location = New System.Drawing.Point(552, 156)
         Me.lbInc.Name = "lbInc"
         Me.lbInc.AutoSize = True
         Me.lbInc.Size = New System.Drawing.Size(60, 20)
-        Me.lbInc.TabIndex = 524
+        Me.lbInc.TabIndex = 618
         Me.lbInc.Text = "조정 값"
         '
         'txbInc
         '
-        Me.txbInc.Location = New System.Drawing.Point(650, 89)
+        Me.txbInc.Location = New System.Drawing.Point(618, 156)
         Me.txbInc.Name = "txbInc"
         Me.txbInc.Size = New System.Drawing.Size(90, 25)
-        Me.txbInc.TabIndex = 525
+        Me.txbInc.TabIndex = 619
         '
         'gbLedSave
         '
         Me.gbLedSave.Controls.Add(Me.rdbimgSave)
         Me.gbLedSave.Controls.Add(Me.rdbMatCovert)
-        Me.gbLedSave.Location = New System.Drawing.Point(8, 120)
+        Me.gbLedSave.Location = New System.Drawing.Point(8, 187)
         Me.gbLedSave.Name = "gbLedSave"
         Me.gbLedSave.Size = New System.Drawing.Size(216, 54)
-        Me.gbLedSave.TabIndex = 526
+        Me.gbLedSave.TabIndex = 620
         Me.gbLedSave.Text = "이미지 처리"
         '
         'rdbimgSave
@@ -5835,7 +6899,7 @@ Partial Class Main_Form
         Me.rdbimgSave.Name = "rdbimgSave"
         Me.rdbimgSave.AutoSize = True
         Me.rdbimgSave.Size = New System.Drawing.Size(106, 24)
-        Me.rdbimgSave.TabIndex = 527
+        Me.rdbimgSave.TabIndex = 621
         Me.rdbimgSave.Text = "이미지 저장"
         Me.rdbimgSave.UseVisualStyleBackColor = True
         '
@@ -5845,17 +6909,17 @@ Partial Class Main_Form
         Me.rdbMatCovert.Name = "rdbMatCovert"
         Me.rdbMatCovert.AutoSize = True
         Me.rdbMatCovert.Size = New System.Drawing.Size(88, 24)
-        Me.rdbMatCovert.TabIndex = 528
+        Me.rdbMatCovert.TabIndex = 622
         Me.rdbMatCovert.Text = "Mat 변환"
         Me.rdbMatCovert.UseVisualStyleBackColor = True
         '
         'gbLedStart
         '
         Me.gbLedStart.Controls.Add(Me.pnLEDStart)
-        Me.gbLedStart.Location = New System.Drawing.Point(230, 120)
+        Me.gbLedStart.Location = New System.Drawing.Point(230, 187)
         Me.gbLedStart.Name = "gbLedStart"
         Me.gbLedStart.Size = New System.Drawing.Size(144, 61)
-        Me.gbLedStart.TabIndex = 529
+        Me.gbLedStart.TabIndex = 623
         Me.gbLedStart.Text = "검사 대기"
         '
         'pnLEDStart
@@ -5865,7 +6929,7 @@ Partial Class Main_Form
         Me.pnLEDStart.Location = New System.Drawing.Point(8, 22)
         Me.pnLEDStart.Name = "pnLEDStart"
         Me.pnLEDStart.Size = New System.Drawing.Size(128, 31)
-        Me.pnLEDStart.TabIndex = 530
+        Me.pnLEDStart.TabIndex = 624
         '
         'lbLEDStart
         '
@@ -5873,7 +6937,7 @@ Partial Class Main_Form
         Me.lbLEDStart.Name = "lbLEDStart"
         Me.lbLEDStart.AutoSize = True
         Me.lbLEDStart.Size = New System.Drawing.Size(38, 20)
-        Me.lbLEDStart.TabIndex = 531
+        Me.lbLEDStart.TabIndex = 625
         Me.lbLEDStart.Text = "시간"
         '
         'nudLEDStart
@@ -5882,15 +6946,15 @@ Partial Class Main_Form
         Me.nudLEDStart.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.nudLEDStart.Name = "nudLEDStart"
         Me.nudLEDStart.Size = New System.Drawing.Size(80, 25)
-        Me.nudLEDStart.TabIndex = 532
+        Me.nudLEDStart.TabIndex = 626
         '
         'gbLedRe
         '
         Me.gbLedRe.Controls.Add(Me.pnLedRe)
-        Me.gbLedRe.Location = New System.Drawing.Point(380, 120)
+        Me.gbLedRe.Location = New System.Drawing.Point(380, 187)
         Me.gbLedRe.Name = "gbLedRe"
         Me.gbLedRe.Size = New System.Drawing.Size(144, 61)
-        Me.gbLedRe.TabIndex = 533
+        Me.gbLedRe.TabIndex = 627
         Me.gbLedRe.Text = "유지 시간"
         '
         'pnLedRe
@@ -5900,7 +6964,7 @@ Partial Class Main_Form
         Me.pnLedRe.Location = New System.Drawing.Point(8, 22)
         Me.pnLedRe.Name = "pnLedRe"
         Me.pnLedRe.Size = New System.Drawing.Size(128, 31)
-        Me.pnLedRe.TabIndex = 534
+        Me.pnLedRe.TabIndex = 628
         '
         'lbLedRe
         '
@@ -5908,7 +6972,7 @@ Partial Class Main_Form
         Me.lbLedRe.Name = "lbLedRe"
         Me.lbLedRe.AutoSize = True
         Me.lbLedRe.Size = New System.Drawing.Size(38, 20)
-        Me.lbLedRe.TabIndex = 535
+        Me.lbLedRe.TabIndex = 629
         Me.lbLedRe.Text = "시간"
         '
         'nudLedRe
@@ -5917,156 +6981,296 @@ Partial Class Main_Form
         Me.nudLedRe.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.nudLedRe.Name = "nudLedRe"
         Me.nudLedRe.Size = New System.Drawing.Size(80, 25)
-        Me.nudLedRe.TabIndex = 536
+        Me.nudLedRe.TabIndex = 630
         '
         'gbSpecOption
         '
+        Me.gbSpecOption.Controls.Add(Me.lbSpTimeout)
         Me.gbSpecOption.Controls.Add(Me.nudSpTimeout)
+        Me.gbSpecOption.Controls.Add(Me.lbSpan)
         Me.gbSpecOption.Controls.Add(Me.txbSpan)
+        Me.gbSpecOption.Controls.Add(Me.lbRBW)
         Me.gbSpecOption.Controls.Add(Me.txbRBW)
         Me.gbSpecOption.Controls.Add(Me.ckbScopeZ)
+        Me.gbSpecOption.Controls.Add(Me.lbFrStep1)
         Me.gbSpecOption.Controls.Add(Me.txbFrStep1)
+        Me.gbSpecOption.Controls.Add(Me.lbFrStep2)
         Me.gbSpecOption.Controls.Add(Me.txbFrStep2)
+        Me.gbSpecOption.Controls.Add(Me.lbFrStep3)
         Me.gbSpecOption.Controls.Add(Me.txbFrStep3)
+        Me.gbSpecOption.Controls.Add(Me.lbHFRun)
         Me.gbSpecOption.Controls.Add(Me.nudHFRun)
+        Me.gbSpecOption.Controls.Add(Me.lbHFCount)
         Me.gbSpecOption.Controls.Add(Me.nudHFCount)
+        Me.gbSpecOption.Controls.Add(Me.lbHFwait)
         Me.gbSpecOption.Controls.Add(Me.nudHFwait)
+        Me.gbSpecOption.Controls.Add(Me.lbHFStDelay)
         Me.gbSpecOption.Controls.Add(Me.txbHFStDelay)
+        Me.gbSpecOption.Controls.Add(Me.lbHFReCnt)
         Me.gbSpecOption.Controls.Add(Me.txbHFReCnt)
+        Me.gbSpecOption.Controls.Add(Me.lbHFeffect)
         Me.gbSpecOption.Controls.Add(Me.txbHFeffect)
+        Me.gbSpecOption.Controls.Add(Me.lbHFReCkCnt)
         Me.gbSpecOption.Controls.Add(Me.txbHFReCkCnt)
+        Me.gbSpecOption.Controls.Add(Me.lbHFLowShot)
         Me.gbSpecOption.Controls.Add(Me.txbHFLowShot)
         Me.gbSpecOption.Controls.Add(Me.gbRefLev)
         Me.gbSpecOption.Location = New System.Drawing.Point(1115, 45)
         Me.gbSpecOption.Name = "gbSpecOption"
         Me.gbSpecOption.Size = New System.Drawing.Size(800, 400)
-        Me.gbSpecOption.TabIndex = 537
+        Me.gbSpecOption.TabIndex = 631
         Me.gbSpecOption.Text = "Spectrum 설정"
+        '
+        'lbSpTimeout
+        '
+        Me.lbSpTimeout.Location = New System.Drawing.Point(8, 26)
+        Me.lbSpTimeout.Name = "lbSpTimeout"
+        Me.lbSpTimeout.AutoSize = True
+        Me.lbSpTimeout.Size = New System.Drawing.Size(100, 20)
+        Me.lbSpTimeout.TabIndex = 632
+        Me.lbSpTimeout.Text = "Timeout(ms)"
         '
         'nudSpTimeout
         '
-        Me.nudSpTimeout.Location = New System.Drawing.Point(8, 22)
+        Me.nudSpTimeout.Location = New System.Drawing.Point(108, 22)
         Me.nudSpTimeout.Maximum = New Decimal(New Integer() {60000, 0, 0, 0})
         Me.nudSpTimeout.Value = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.nudSpTimeout.Name = "nudSpTimeout"
         Me.nudSpTimeout.Size = New System.Drawing.Size(80, 25)
-        Me.nudSpTimeout.TabIndex = 538
+        Me.nudSpTimeout.TabIndex = 633
+        '
+        'lbSpan
+        '
+        Me.lbSpan.Location = New System.Drawing.Point(194, 26)
+        Me.lbSpan.Name = "lbSpan"
+        Me.lbSpan.AutoSize = True
+        Me.lbSpan.Size = New System.Drawing.Size(84, 20)
+        Me.lbSpan.TabIndex = 634
+        Me.lbSpan.Text = "Span(MHz)"
         '
         'txbSpan
         '
-        Me.txbSpan.Location = New System.Drawing.Point(94, 22)
+        Me.txbSpan.Location = New System.Drawing.Point(278, 22)
         Me.txbSpan.Name = "txbSpan"
         Me.txbSpan.Size = New System.Drawing.Size(90, 25)
-        Me.txbSpan.TabIndex = 539
+        Me.txbSpan.TabIndex = 635
         Me.txbSpan.Text = "1"
+        '
+        'lbRBW
+        '
+        Me.lbRBW.Location = New System.Drawing.Point(374, 26)
+        Me.lbRBW.Name = "lbRBW"
+        Me.lbRBW.AutoSize = True
+        Me.lbRBW.Size = New System.Drawing.Size(76, 20)
+        Me.lbRBW.TabIndex = 636
+        Me.lbRBW.Text = "RBW(MHz)"
         '
         'txbRBW
         '
-        Me.txbRBW.Location = New System.Drawing.Point(190, 22)
+        Me.txbRBW.Location = New System.Drawing.Point(450, 22)
         Me.txbRBW.Name = "txbRBW"
         Me.txbRBW.Size = New System.Drawing.Size(90, 25)
-        Me.txbRBW.TabIndex = 540
+        Me.txbRBW.TabIndex = 637
         Me.txbRBW.Text = "0.1"
         '
         'ckbScopeZ
         '
-        Me.ckbScopeZ.Location = New System.Drawing.Point(286, 22)
+        Me.ckbScopeZ.Location = New System.Drawing.Point(546, 22)
         Me.ckbScopeZ.Name = "ckbScopeZ"
         Me.ckbScopeZ.AutoSize = True
         Me.ckbScopeZ.Size = New System.Drawing.Size(58, 24)
-        Me.ckbScopeZ.TabIndex = 541
+        Me.ckbScopeZ.TabIndex = 638
         Me.ckbScopeZ.Text = "50Ω"
         Me.ckbScopeZ.UseVisualStyleBackColor = True
         '
+        'lbFrStep1
+        '
+        Me.lbFrStep1.Location = New System.Drawing.Point(8, 57)
+        Me.lbFrStep1.Name = "lbFrStep1"
+        Me.lbFrStep1.AutoSize = True
+        Me.lbFrStep1.Size = New System.Drawing.Size(118, 20)
+        Me.lbFrStep1.TabIndex = 639
+        Me.lbFrStep1.Text = "HF 주파수(kHz)"
+        '
         'txbFrStep1
         '
-        Me.txbFrStep1.Location = New System.Drawing.Point(8, 53)
+        Me.txbFrStep1.Location = New System.Drawing.Point(126, 53)
         Me.txbFrStep1.Name = "txbFrStep1"
         Me.txbFrStep1.Size = New System.Drawing.Size(90, 25)
-        Me.txbFrStep1.TabIndex = 542
+        Me.txbFrStep1.TabIndex = 640
         Me.txbFrStep1.Text = "6850"
+        '
+        'lbFrStep2
+        '
+        Me.lbFrStep2.Location = New System.Drawing.Point(222, 57)
+        Me.lbFrStep2.Name = "lbFrStep2"
+        Me.lbFrStep2.AutoSize = True
+        Me.lbFrStep2.Size = New System.Drawing.Size(48, 20)
+        Me.lbFrStep2.TabIndex = 641
+        Me.lbFrStep2.Text = "2단계"
         '
         'txbFrStep2
         '
-        Me.txbFrStep2.Location = New System.Drawing.Point(104, 53)
+        Me.txbFrStep2.Location = New System.Drawing.Point(270, 53)
         Me.txbFrStep2.Name = "txbFrStep2"
         Me.txbFrStep2.Size = New System.Drawing.Size(90, 25)
-        Me.txbFrStep2.TabIndex = 543
+        Me.txbFrStep2.TabIndex = 642
         Me.txbFrStep2.Text = "7000"
+        '
+        'lbFrStep3
+        '
+        Me.lbFrStep3.Location = New System.Drawing.Point(366, 57)
+        Me.lbFrStep3.Name = "lbFrStep3"
+        Me.lbFrStep3.AutoSize = True
+        Me.lbFrStep3.Size = New System.Drawing.Size(48, 20)
+        Me.lbFrStep3.TabIndex = 643
+        Me.lbFrStep3.Text = "3단계"
         '
         'txbFrStep3
         '
-        Me.txbFrStep3.Location = New System.Drawing.Point(200, 53)
+        Me.txbFrStep3.Location = New System.Drawing.Point(414, 53)
         Me.txbFrStep3.Name = "txbFrStep3"
         Me.txbFrStep3.Size = New System.Drawing.Size(90, 25)
-        Me.txbFrStep3.TabIndex = 544
+        Me.txbFrStep3.TabIndex = 644
         Me.txbFrStep3.Text = "7150"
+        '
+        'lbHFRun
+        '
+        Me.lbHFRun.Location = New System.Drawing.Point(8, 88)
+        Me.lbHFRun.Name = "lbHFRun"
+        Me.lbHFRun.AutoSize = True
+        Me.lbHFRun.Size = New System.Drawing.Size(100, 20)
+        Me.lbHFRun.TabIndex = 645
+        Me.lbHFRun.Text = "HF 출력 시간"
         '
         'nudHFRun
         '
-        Me.nudHFRun.Location = New System.Drawing.Point(8, 84)
+        Me.nudHFRun.Location = New System.Drawing.Point(108, 84)
         Me.nudHFRun.Maximum = New Decimal(New Integer() {30000, 0, 0, 0})
         Me.nudHFRun.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.nudHFRun.Name = "nudHFRun"
         Me.nudHFRun.Size = New System.Drawing.Size(80, 25)
-        Me.nudHFRun.TabIndex = 545
+        Me.nudHFRun.TabIndex = 646
+        '
+        'lbHFCount
+        '
+        Me.lbHFCount.Location = New System.Drawing.Point(194, 88)
+        Me.lbHFCount.Name = "lbHFCount"
+        Me.lbHFCount.AutoSize = True
+        Me.lbHFCount.Size = New System.Drawing.Size(76, 20)
+        Me.lbHFCount.TabIndex = 647
+        Me.lbHFCount.Text = "출력 횟수"
         '
         'nudHFCount
         '
-        Me.nudHFCount.Location = New System.Drawing.Point(94, 84)
+        Me.nudHFCount.Location = New System.Drawing.Point(270, 84)
         Me.nudHFCount.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudHFCount.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudHFCount.Name = "nudHFCount"
         Me.nudHFCount.Size = New System.Drawing.Size(80, 25)
-        Me.nudHFCount.TabIndex = 546
+        Me.nudHFCount.TabIndex = 648
+        '
+        'lbHFwait
+        '
+        Me.lbHFwait.Location = New System.Drawing.Point(356, 88)
+        Me.lbHFwait.Name = "lbHFwait"
+        Me.lbHFwait.AutoSize = True
+        Me.lbHFwait.Size = New System.Drawing.Size(72, 20)
+        Me.lbHFwait.TabIndex = 649
+        Me.lbHFwait.Text = "대기(ms)"
         '
         'nudHFwait
         '
-        Me.nudHFwait.Location = New System.Drawing.Point(180, 84)
+        Me.nudHFwait.Location = New System.Drawing.Point(428, 84)
         Me.nudHFwait.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.nudHFwait.Value = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudHFwait.Name = "nudHFwait"
         Me.nudHFwait.Size = New System.Drawing.Size(80, 25)
-        Me.nudHFwait.TabIndex = 547
+        Me.nudHFwait.TabIndex = 650
+        '
+        'lbHFStDelay
+        '
+        Me.lbHFStDelay.Location = New System.Drawing.Point(514, 88)
+        Me.lbHFStDelay.Name = "lbHFStDelay"
+        Me.lbHFStDelay.AutoSize = True
+        Me.lbHFStDelay.Size = New System.Drawing.Size(90, 20)
+        Me.lbHFStDelay.TabIndex = 651
+        Me.lbHFStDelay.Text = "시작 딜레이"
         '
         'txbHFStDelay
         '
-        Me.txbHFStDelay.Location = New System.Drawing.Point(266, 84)
+        Me.txbHFStDelay.Location = New System.Drawing.Point(604, 84)
         Me.txbHFStDelay.Name = "txbHFStDelay"
         Me.txbHFStDelay.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFStDelay.TabIndex = 548
+        Me.txbHFStDelay.TabIndex = 652
         Me.txbHFStDelay.Text = "100"
+        '
+        'lbHFReCnt
+        '
+        Me.lbHFReCnt.Location = New System.Drawing.Point(8, 119)
+        Me.lbHFReCnt.Name = "lbHFReCnt"
+        Me.lbHFReCnt.AutoSize = True
+        Me.lbHFReCnt.Size = New System.Drawing.Size(78, 20)
+        Me.lbHFReCnt.TabIndex = 653
+        Me.lbHFReCnt.Text = "HF 재시도"
         '
         'txbHFReCnt
         '
-        Me.txbHFReCnt.Location = New System.Drawing.Point(8, 115)
+        Me.txbHFReCnt.Location = New System.Drawing.Point(86, 115)
         Me.txbHFReCnt.Name = "txbHFReCnt"
         Me.txbHFReCnt.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFReCnt.TabIndex = 549
+        Me.txbHFReCnt.TabIndex = 654
         Me.txbHFReCnt.Text = "3"
+        '
+        'lbHFeffect
+        '
+        Me.lbHFeffect.Location = New System.Drawing.Point(182, 119)
+        Me.lbHFeffect.Name = "lbHFeffect"
+        Me.lbHFeffect.AutoSize = True
+        Me.lbHFeffect.Size = New System.Drawing.Size(40, 20)
+        Me.lbHFeffect.TabIndex = 655
+        Me.lbHFeffect.Text = "유효"
         '
         'txbHFeffect
         '
-        Me.txbHFeffect.Location = New System.Drawing.Point(104, 115)
+        Me.txbHFeffect.Location = New System.Drawing.Point(222, 115)
         Me.txbHFeffect.Name = "txbHFeffect"
         Me.txbHFeffect.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFeffect.TabIndex = 550
+        Me.txbHFeffect.TabIndex = 656
         Me.txbHFeffect.Text = "3"
+        '
+        'lbHFReCkCnt
+        '
+        Me.lbHFReCkCnt.Location = New System.Drawing.Point(318, 119)
+        Me.lbHFReCkCnt.Name = "lbHFReCkCnt"
+        Me.lbHFReCkCnt.AutoSize = True
+        Me.lbHFReCkCnt.Size = New System.Drawing.Size(54, 20)
+        Me.lbHFReCkCnt.TabIndex = 657
+        Me.lbHFReCkCnt.Text = "재확인"
         '
         'txbHFReCkCnt
         '
-        Me.txbHFReCkCnt.Location = New System.Drawing.Point(200, 115)
+        Me.txbHFReCkCnt.Location = New System.Drawing.Point(372, 115)
         Me.txbHFReCkCnt.Name = "txbHFReCkCnt"
         Me.txbHFReCkCnt.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFReCkCnt.TabIndex = 551
+        Me.txbHFReCkCnt.TabIndex = 658
         Me.txbHFReCkCnt.Text = "3"
+        '
+        'lbHFLowShot
+        '
+        Me.lbHFLowShot.Location = New System.Drawing.Point(468, 119)
+        Me.lbHFLowShot.Name = "lbHFLowShot"
+        Me.lbHFLowShot.AutoSize = True
+        Me.lbHFLowShot.Size = New System.Drawing.Size(76, 20)
+        Me.lbHFLowShot.TabIndex = 659
+        Me.lbHFLowShot.Text = "Low Shot"
         '
         'txbHFLowShot
         '
-        Me.txbHFLowShot.Location = New System.Drawing.Point(296, 115)
+        Me.txbHFLowShot.Location = New System.Drawing.Point(544, 115)
         Me.txbHFLowShot.Name = "txbHFLowShot"
         Me.txbHFLowShot.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFLowShot.TabIndex = 552
+        Me.txbHFLowShot.TabIndex = 660
         Me.txbHFLowShot.Text = "0"
         '
         'gbRefLev
@@ -6075,7 +7279,7 @@ Partial Class Main_Form
         Me.gbRefLev.Location = New System.Drawing.Point(8, 146)
         Me.gbRefLev.Name = "gbRefLev"
         Me.gbRefLev.Size = New System.Drawing.Size(174, 61)
-        Me.gbRefLev.TabIndex = 553
+        Me.gbRefLev.TabIndex = 661
         Me.gbRefLev.Text = "Ref Level"
         '
         'pnRefLev
@@ -6085,7 +7289,7 @@ Partial Class Main_Form
         Me.pnRefLev.Location = New System.Drawing.Point(8, 22)
         Me.pnRefLev.Name = "pnRefLev"
         Me.pnRefLev.Size = New System.Drawing.Size(158, 31)
-        Me.pnRefLev.TabIndex = 554
+        Me.pnRefLev.TabIndex = 662
         '
         'lbRefLev
         '
@@ -6093,7 +7297,7 @@ Partial Class Main_Form
         Me.lbRefLev.Name = "lbRefLev"
         Me.lbRefLev.AutoSize = True
         Me.lbRefLev.Size = New System.Drawing.Size(58, 20)
-        Me.lbRefLev.TabIndex = 555
+        Me.lbRefLev.TabIndex = 663
         Me.lbRefLev.Text = "Offset"
         '
         'txbHFRefLev
@@ -6101,7 +7305,7 @@ Partial Class Main_Form
         Me.txbHFRefLev.Location = New System.Drawing.Point(65, 3)
         Me.txbHFRefLev.Name = "txbHFRefLev"
         Me.txbHFRefLev.Size = New System.Drawing.Size(90, 25)
-        Me.txbHFRefLev.TabIndex = 556
+        Me.txbHFRefLev.TabIndex = 664
         Me.txbHFRefLev.Text = "0"
         '
         'dgvID
@@ -6111,36 +7315,63 @@ Partial Class Main_Form
         Me.dgvID.Location = New System.Drawing.Point(1115, 455)
         Me.dgvID.Name = "dgvID"
         Me.dgvID.Size = New System.Drawing.Size(520, 220)
-        Me.dgvID.TabIndex = 557
+        Me.dgvID.TabIndex = 665
+        '
+        'lbRgScName
+        '
+        Me.lbRgScName.Location = New System.Drawing.Point(1650, 458)
+        Me.lbRgScName.Name = "lbRgScName"
+        Me.lbRgScName.AutoSize = True
+        Me.lbRgScName.Size = New System.Drawing.Size(52, 20)
+        Me.lbRgScName.TabIndex = 666
+        Me.lbRgScName.Text = "장비명"
         '
         'txbRgScName
         '
-        Me.txbRgScName.Location = New System.Drawing.Point(1650, 455)
+        Me.txbRgScName.Location = New System.Drawing.Point(1720, 455)
         Me.txbRgScName.Name = "txbRgScName"
-        Me.txbRgScName.Size = New System.Drawing.Size(200, 25)
-        Me.txbRgScName.TabIndex = 558
+        Me.txbRgScName.Size = New System.Drawing.Size(190, 25)
+        Me.txbRgScName.TabIndex = 667
+        '
+        'lbRgScID
+        '
+        Me.lbRgScID.Location = New System.Drawing.Point(1650, 488)
+        Me.lbRgScID.Name = "lbRgScID"
+        Me.lbRgScID.AutoSize = True
+        Me.lbRgScID.Size = New System.Drawing.Size(62, 20)
+        Me.lbRgScID.TabIndex = 668
+        Me.lbRgScID.Text = "장비 ID"
         '
         'txbRgScID
         '
-        Me.txbRgScID.Location = New System.Drawing.Point(1650, 485)
+        Me.txbRgScID.Location = New System.Drawing.Point(1720, 485)
         Me.txbRgScID.Name = "txbRgScID"
-        Me.txbRgScID.Size = New System.Drawing.Size(200, 25)
-        Me.txbRgScID.TabIndex = 559
+        Me.txbRgScID.Size = New System.Drawing.Size(190, 25)
+        Me.txbRgScID.TabIndex = 669
+        '
+        'lbRgScType
+        '
+        Me.lbRgScType.Location = New System.Drawing.Point(1650, 518)
+        Me.lbRgScType.Name = "lbRgScType"
+        Me.lbRgScType.AutoSize = True
+        Me.lbRgScType.Size = New System.Drawing.Size(38, 20)
+        Me.lbRgScType.TabIndex = 670
+        Me.lbRgScType.Text = "종류"
         '
         'cbbRgScType
         '
         Me.cbbRgScType.Items.AddRange(New Object() {"scope", "spectrum"})
-        Me.cbbRgScType.Location = New System.Drawing.Point(1650, 515)
+        Me.cbbRgScType.Location = New System.Drawing.Point(1720, 515)
         Me.cbbRgScType.Name = "cbbRgScType"
-        Me.cbbRgScType.Size = New System.Drawing.Size(200, 25)
-        Me.cbbRgScType.TabIndex = 560
+        Me.cbbRgScType.Size = New System.Drawing.Size(190, 25)
+        Me.cbbRgScType.TabIndex = 671
         '
         'btnScRg
         '
         Me.btnScRg.Location = New System.Drawing.Point(1650, 550)
         Me.btnScRg.Name = "btnScRg"
         Me.btnScRg.Size = New System.Drawing.Size(95, 35)
-        Me.btnScRg.TabIndex = 561
+        Me.btnScRg.TabIndex = 672
         Me.btnScRg.Text = "등록"
         Me.btnScRg.UseVisualStyleBackColor = True
         '
@@ -6149,66 +7380,102 @@ Partial Class Main_Form
         Me.btnScDel.Location = New System.Drawing.Point(1755, 550)
         Me.btnScDel.Name = "btnScDel"
         Me.btnScDel.Size = New System.Drawing.Size(95, 35)
-        Me.btnScDel.TabIndex = 562
+        Me.btnScDel.TabIndex = 673
         Me.btnScDel.Text = "삭제"
         Me.btnScDel.UseVisualStyleBackColor = True
+        '
+        'lbScopeID
+        '
+        Me.lbScopeID.Location = New System.Drawing.Point(1115, 693)
+        Me.lbScopeID.Name = "lbScopeID"
+        Me.lbScopeID.AutoSize = True
+        Me.lbScopeID.Size = New System.Drawing.Size(50, 20)
+        Me.lbScopeID.TabIndex = 674
+        Me.lbScopeID.Text = "Scope"
         '
         'cbbScopeID
         '
         Me.cbbScopeID.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cbbScopeID.Location = New System.Drawing.Point(1115, 690)
+        Me.cbbScopeID.Location = New System.Drawing.Point(1215, 690)
         Me.cbbScopeID.Name = "cbbScopeID"
         Me.cbbScopeID.Size = New System.Drawing.Size(250, 25)
-        Me.cbbScopeID.TabIndex = 563
+        Me.cbbScopeID.TabIndex = 675
         '
         'txbScopeID
         '
-        Me.txbScopeID.Location = New System.Drawing.Point(1375, 690)
+        Me.txbScopeID.Location = New System.Drawing.Point(1475, 690)
         Me.txbScopeID.ReadOnly = True
         Me.txbScopeID.Name = "txbScopeID"
         Me.txbScopeID.Size = New System.Drawing.Size(400, 25)
-        Me.txbScopeID.TabIndex = 564
+        Me.txbScopeID.TabIndex = 676
+        '
+        'lbSpecID
+        '
+        Me.lbSpecID.Location = New System.Drawing.Point(1115, 728)
+        Me.lbSpecID.Name = "lbSpecID"
+        Me.lbSpecID.AutoSize = True
+        Me.lbSpecID.Size = New System.Drawing.Size(74, 20)
+        Me.lbSpecID.TabIndex = 677
+        Me.lbSpecID.Text = "Spectrum"
         '
         'cbbSpecID
         '
         Me.cbbSpecID.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cbbSpecID.Location = New System.Drawing.Point(1115, 725)
+        Me.cbbSpecID.Location = New System.Drawing.Point(1215, 725)
         Me.cbbSpecID.Name = "cbbSpecID"
         Me.cbbSpecID.Size = New System.Drawing.Size(250, 25)
-        Me.cbbSpecID.TabIndex = 565
+        Me.cbbSpecID.TabIndex = 678
         '
         'txbSpecID
         '
-        Me.txbSpecID.Location = New System.Drawing.Point(1375, 725)
+        Me.txbSpecID.Location = New System.Drawing.Point(1475, 725)
         Me.txbSpecID.ReadOnly = True
         Me.txbSpecID.Name = "txbSpecID"
         Me.txbSpecID.Size = New System.Drawing.Size(400, 25)
-        Me.txbSpecID.TabIndex = 566
+        Me.txbSpecID.TabIndex = 679
+        '
+        'lbSerial
+        '
+        Me.lbSerial.Location = New System.Drawing.Point(1115, 783)
+        Me.lbSerial.Name = "lbSerial"
+        Me.lbSerial.AutoSize = True
+        Me.lbSerial.Size = New System.Drawing.Size(74, 20)
+        Me.lbSerial.TabIndex = 680
+        Me.lbSerial.Text = "지그 포트"
         '
         'cbbSerial
         '
-        Me.cbbSerial.Location = New System.Drawing.Point(1115, 780)
+        Me.cbbSerial.Location = New System.Drawing.Point(1215, 780)
         Me.cbbSerial.Name = "cbbSerial"
         Me.cbbSerial.Size = New System.Drawing.Size(250, 25)
-        Me.cbbSerial.TabIndex = 567
+        Me.cbbSerial.TabIndex = 681
         '
         'btnSerial
         '
-        Me.btnSerial.Location = New System.Drawing.Point(1375, 776)
+        Me.btnSerial.Location = New System.Drawing.Point(1475, 776)
         Me.btnSerial.Name = "btnSerial"
         Me.btnSerial.Size = New System.Drawing.Size(120, 32)
-        Me.btnSerial.TabIndex = 568
+        Me.btnSerial.TabIndex = 682
         Me.btnSerial.Text = "스캔"
         Me.btnSerial.UseVisualStyleBackColor = True
+        '
+        'lbJgBaudRate
+        '
+        Me.lbJgBaudRate.Location = New System.Drawing.Point(1605, 783)
+        Me.lbJgBaudRate.Name = "lbJgBaudRate"
+        Me.lbJgBaudRate.AutoSize = True
+        Me.lbJgBaudRate.Size = New System.Drawing.Size(38, 20)
+        Me.lbJgBaudRate.TabIndex = 683
+        Me.lbJgBaudRate.Text = "속도"
         '
         'cbbJgBaudRate
         '
         Me.cbbJgBaudRate.Items.AddRange(New Object() {"9600", "19200", "38400", "57600", "115200"})
         Me.cbbJgBaudRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cbbJgBaudRate.Location = New System.Drawing.Point(1505, 780)
+        Me.cbbJgBaudRate.Location = New System.Drawing.Point(1655, 780)
         Me.cbbJgBaudRate.Name = "cbbJgBaudRate"
         Me.cbbJgBaudRate.Size = New System.Drawing.Size(150, 25)
-        Me.cbbJgBaudRate.TabIndex = 569
+        Me.cbbJgBaudRate.TabIndex = 684
         '
         'chkAdmin
         '
@@ -6216,7 +7483,7 @@ Partial Class Main_Form
         Me.chkAdmin.Name = "chkAdmin"
         Me.chkAdmin.AutoSize = True
         Me.chkAdmin.Size = New System.Drawing.Size(70, 24)
-        Me.chkAdmin.TabIndex = 570
+        Me.chkAdmin.TabIndex = 685
         Me.chkAdmin.Text = "관리자"
         Me.chkAdmin.UseVisualStyleBackColor = True
         '
@@ -6225,7 +7492,7 @@ Partial Class Main_Form
         Me.Button1.Location = New System.Drawing.Point(1250, 835)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(150, 35)
-        Me.Button1.TabIndex = 571
+        Me.Button1.TabIndex = 686
         Me.Button1.Text = "관리자 기능"
         Me.Button1.UseVisualStyleBackColor = True
         Me.Button1.Visible = False
@@ -6235,7 +7502,7 @@ Partial Class Main_Form
         Me.btnOpExit.Location = New System.Drawing.Point(1650, 950)
         Me.btnOpExit.Name = "btnOpExit"
         Me.btnOpExit.Size = New System.Drawing.Size(260, 80)
-        Me.btnOpExit.TabIndex = 572
+        Me.btnOpExit.TabIndex = 687
         Me.btnOpExit.Text = "적용 후 돌아가기"
         Me.btnOpExit.UseVisualStyleBackColor = True
         '
@@ -6675,104 +7942,219 @@ Partial Class Main_Form
     Friend WithEvents rdbLed As System.Windows.Forms.RadioButton
     Friend WithEvents rdbTestMode As System.Windows.Forms.RadioButton
     Friend WithEvents gbChkPoint As System.Windows.Forms.GroupBox
+    Friend WithEvents lbFirmVer As System.Windows.Forms.Label
     Friend WithEvents txbFirmVer As System.Windows.Forms.TextBox
+    Friend WithEvents lbBatMin As System.Windows.Forms.Label
     Friend WithEvents txbBatMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbBatMax As System.Windows.Forms.Label
     Friend WithEvents txbBatMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbTpDevMin As System.Windows.Forms.Label
     Friend WithEvents txbTpDevMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbTpDevMax As System.Windows.Forms.Label
     Friend WithEvents txbTpDevMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbTpCartMin As System.Windows.Forms.Label
     Friend WithEvents txbTpCartMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbTpCartMax As System.Windows.Forms.Label
     Friend WithEvents txbTpCartMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFOutMin As System.Windows.Forms.Label
     Friend WithEvents txbHFOutMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFOutMax As System.Windows.Forms.Label
     Friend WithEvents txbHFOutMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFMin As System.Windows.Forms.Label
     Friend WithEvents txbHFMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbRFVRmin1 As System.Windows.Forms.Label
     Friend WithEvents txbRFVRmin1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRFVRmax1 As System.Windows.Forms.Label
     Friend WithEvents txbRFVRmax1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRFVRmin2 As System.Windows.Forms.Label
     Friend WithEvents txbRFVRmin2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRFVRmax2 As System.Windows.Forms.Label
     Friend WithEvents txbRFVRmax2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRFVRmin3 As System.Windows.Forms.Label
     Friend WithEvents txbRFVRmin3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRFVRmax3 As System.Windows.Forms.Label
     Friend WithEvents txbRFVRmax3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbMCVPmin As System.Windows.Forms.Label
+    Friend WithEvents lbMCVPmax As System.Windows.Forms.Label
+    Friend WithEvents lbMCDYmin As System.Windows.Forms.Label
+    Friend WithEvents lbMCDYmax As System.Windows.Forms.Label
+    Friend WithEvents lbMCFrmin As System.Windows.Forms.Label
+    Friend WithEvents lbMCFrmax As System.Windows.Forms.Label
+    Friend WithEvents lbEPVPmin As System.Windows.Forms.Label
     Friend WithEvents txbEPVPmin As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPVPmax As System.Windows.Forms.Label
     Friend WithEvents txbEPVPmax As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPDYmin1 As System.Windows.Forms.Label
     Friend WithEvents txbEPDYmin1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPDYmax1 As System.Windows.Forms.Label
     Friend WithEvents txbEPDYmax1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPDYmin2 As System.Windows.Forms.Label
     Friend WithEvents txbEPDYmin2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPDYmax2 As System.Windows.Forms.Label
     Friend WithEvents txbEPDYmax2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPDYmin3 As System.Windows.Forms.Label
     Friend WithEvents txbEPDYmin3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPDYmax3 As System.Windows.Forms.Label
     Friend WithEvents txbEPDYmax3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRHueMin As System.Windows.Forms.Label
     Friend WithEvents txbRHueMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbRHueMax As System.Windows.Forms.Label
     Friend WithEvents txbRHueMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbRSatMin As System.Windows.Forms.Label
     Friend WithEvents txbRSatMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbRSatMax As System.Windows.Forms.Label
     Friend WithEvents txbRSatMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbRBgtMin As System.Windows.Forms.Label
     Friend WithEvents txbRBgtMin As System.Windows.Forms.TextBox
+    Friend WithEvents lbRBgtMax As System.Windows.Forms.Label
     Friend WithEvents txbRBgtMax As System.Windows.Forms.TextBox
+    Friend WithEvents lbYHueMin1 As System.Windows.Forms.Label
     Friend WithEvents txbYHueMin1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYHueMax1 As System.Windows.Forms.Label
     Friend WithEvents txbYHueMax1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYSatMin1 As System.Windows.Forms.Label
     Friend WithEvents txbYSatMin1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYSatMax1 As System.Windows.Forms.Label
     Friend WithEvents txbYSatMax1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYBgtMin1 As System.Windows.Forms.Label
     Friend WithEvents txbYBgtMin1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYBgtMax1 As System.Windows.Forms.Label
     Friend WithEvents txbYBgtMax1 As System.Windows.Forms.TextBox
     Friend WithEvents gbScopeOption As System.Windows.Forms.GroupBox
+    Friend WithEvents lbScTimeout As System.Windows.Forms.Label
     Friend WithEvents gbRFOption As System.Windows.Forms.GroupBox
+    Friend WithEvents lbRFTrig As System.Windows.Forms.Label
     Friend WithEvents pnRFTrig As System.Windows.Forms.Panel
     Friend WithEvents rdbRFtrNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents lbRFtime As System.Windows.Forms.Label
+    Friend WithEvents lbRFUnit As System.Windows.Forms.Label
     Friend WithEvents pnRFUnit As System.Windows.Forms.Panel
     Friend WithEvents rdbRFUnitA As System.Windows.Forms.RadioButton
+    Friend WithEvents lbRFScale As System.Windows.Forms.Label
+    Friend WithEvents lbRFDelay As System.Windows.Forms.Label
+    Friend WithEvents lbRFRun As System.Windows.Forms.Label
+    Friend WithEvents lbRFCh As System.Windows.Forms.Label
+    Friend WithEvents lbRFTrgLv As System.Windows.Forms.Label
     Friend WithEvents gbMCoption As System.Windows.Forms.GroupBox
+    Friend WithEvents lbMCTrig As System.Windows.Forms.Label
     Friend WithEvents pnMCTrig As System.Windows.Forms.Panel
     Friend WithEvents rdbMCtrNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents lbMCFVtime As System.Windows.Forms.Label
+    Friend WithEvents lbMCUnit As System.Windows.Forms.Label
     Friend WithEvents pnMCUnit As System.Windows.Forms.Panel
     Friend WithEvents rdbMCUnitA As System.Windows.Forms.RadioButton
+    Friend WithEvents lbMCScale As System.Windows.Forms.Label
+    Friend WithEvents lbMCFVDelay As System.Windows.Forms.Label
+    Friend WithEvents lbMCFVRun As System.Windows.Forms.Label
+    Friend WithEvents lbMCCh As System.Windows.Forms.Label
+    Friend WithEvents lbMCFVTrgLv As System.Windows.Forms.Label
+    Friend WithEvents lbMCWdtime As System.Windows.Forms.Label
     Friend WithEvents txbMCWdtime As System.Windows.Forms.TextBox
+    Friend WithEvents lbMCWdDelay As System.Windows.Forms.Label
     Friend WithEvents txbMCWdDelay As System.Windows.Forms.TextBox
+    Friend WithEvents lbMCWdTrgLv As System.Windows.Forms.Label
     Friend WithEvents nudMCWdTrgLv As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbMCWdRun As System.Windows.Forms.Label
     Friend WithEvents nudMCWdRun As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEPTrig As System.Windows.Forms.Label
     Friend WithEvents pnEPTrig As System.Windows.Forms.Panel
     Friend WithEvents rdbEPtrNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents lbEPFVtime As System.Windows.Forms.Label
+    Friend WithEvents lbEPUnit As System.Windows.Forms.Label
     Friend WithEvents pnEPUnit As System.Windows.Forms.Panel
     Friend WithEvents rdbEPUnitA As System.Windows.Forms.RadioButton
+    Friend WithEvents lbEPScale As System.Windows.Forms.Label
+    Friend WithEvents lbEPFVDelay As System.Windows.Forms.Label
+    Friend WithEvents lbEPFVRun As System.Windows.Forms.Label
+    Friend WithEvents lbEPFreq1 As System.Windows.Forms.Label
     Friend WithEvents txbEPFreq1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPFreq2 As System.Windows.Forms.Label
     Friend WithEvents txbEPFreq2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPFreq3 As System.Windows.Forms.Label
     Friend WithEvents txbEPFreq3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbEPCh As System.Windows.Forms.Label
+    Friend WithEvents lbEPFVTrgLv As System.Windows.Forms.Label
     Friend WithEvents gbETC As System.Windows.Forms.GroupBox
+    Friend WithEvents lbJgTimeout As System.Windows.Forms.Label
     Friend WithEvents txbJgTimeout As System.Windows.Forms.TextBox
+    Friend WithEvents lbJgDelay As System.Windows.Forms.Label
     Friend WithEvents txbJgDelay As System.Windows.Forms.TextBox
+    Friend WithEvents lbDTTimeout As System.Windows.Forms.Label
     Friend WithEvents txbDTTimeout As System.Windows.Forms.TextBox
+    Friend WithEvents lbStepDelay As System.Windows.Forms.Label
     Friend WithEvents nudStepDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbSaveCk As System.Windows.Forms.Label
     Friend WithEvents gbLedOp As System.Windows.Forms.GroupBox
+    Friend WithEvents lbWebCam As System.Windows.Forms.Label
     Friend WithEvents cbbWebCam As System.Windows.Forms.ComboBox
     Friend WithEvents btnWebCam As System.Windows.Forms.Button
+    Friend WithEvents lbCamDelay As System.Windows.Forms.Label
     Friend WithEvents txbCamDelay As System.Windows.Forms.TextBox
+    Friend WithEvents lbRedCdn_X1 As System.Windows.Forms.Label
     Friend WithEvents txbRedCdn_X1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRedCdn_Y1 As System.Windows.Forms.Label
     Friend WithEvents txbRedCdn_Y1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRedCdn_X2 As System.Windows.Forms.Label
     Friend WithEvents txbRedCdn_X2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbRedCdn_Y2 As System.Windows.Forms.Label
     Friend WithEvents txbRedCdn_Y2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelCdn_X1 As System.Windows.Forms.Label
     Friend WithEvents txbYelCdn_X1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelCdn_Y1 As System.Windows.Forms.Label
     Friend WithEvents txbYelCdn_Y1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelCdn_X2 As System.Windows.Forms.Label
     Friend WithEvents txbYelCdn_X2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelCdn_Y2 As System.Windows.Forms.Label
     Friend WithEvents txbYelCdn_Y2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelX1 As System.Windows.Forms.Label
     Friend WithEvents txbYelX1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelY1 As System.Windows.Forms.Label
     Friend WithEvents txbYelY1 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelX2 As System.Windows.Forms.Label
     Friend WithEvents txbYelX2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbYelY2 As System.Windows.Forms.Label
     Friend WithEvents txbYelY2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbAround As System.Windows.Forms.Label
     Friend WithEvents txbAround As System.Windows.Forms.TextBox
     Friend WithEvents txbInc As System.Windows.Forms.TextBox
     Friend WithEvents gbSpecOption As System.Windows.Forms.GroupBox
+    Friend WithEvents lbSpTimeout As System.Windows.Forms.Label
+    Friend WithEvents lbSpan As System.Windows.Forms.Label
+    Friend WithEvents lbRBW As System.Windows.Forms.Label
+    Friend WithEvents lbFrStep1 As System.Windows.Forms.Label
+    Friend WithEvents lbFrStep2 As System.Windows.Forms.Label
     Friend WithEvents txbFrStep2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbFrStep3 As System.Windows.Forms.Label
     Friend WithEvents txbFrStep3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFRun As System.Windows.Forms.Label
+    Friend WithEvents lbHFCount As System.Windows.Forms.Label
+    Friend WithEvents lbHFwait As System.Windows.Forms.Label
+    Friend WithEvents lbHFStDelay As System.Windows.Forms.Label
+    Friend WithEvents lbHFReCnt As System.Windows.Forms.Label
     Friend WithEvents txbHFReCnt As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFeffect As System.Windows.Forms.Label
     Friend WithEvents txbHFeffect As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFReCkCnt As System.Windows.Forms.Label
     Friend WithEvents txbHFReCkCnt As System.Windows.Forms.TextBox
+    Friend WithEvents lbHFLowShot As System.Windows.Forms.Label
     Friend WithEvents txbHFLowShot As System.Windows.Forms.TextBox
     Friend WithEvents dgvID As System.Windows.Forms.DataGridView
+    Friend WithEvents lbRgScName As System.Windows.Forms.Label
     Friend WithEvents txbRgScName As System.Windows.Forms.TextBox
+    Friend WithEvents lbRgScID As System.Windows.Forms.Label
     Friend WithEvents txbRgScID As System.Windows.Forms.TextBox
+    Friend WithEvents lbRgScType As System.Windows.Forms.Label
     Friend WithEvents cbbRgScType As System.Windows.Forms.ComboBox
     Friend WithEvents btnScRg As System.Windows.Forms.Button
     Friend WithEvents btnScDel As System.Windows.Forms.Button
+    Friend WithEvents lbScopeID As System.Windows.Forms.Label
     Friend WithEvents cbbScopeID As System.Windows.Forms.ComboBox
+    Friend WithEvents lbSpecID As System.Windows.Forms.Label
     Friend WithEvents cbbSpecID As System.Windows.Forms.ComboBox
+    Friend WithEvents lbSerial As System.Windows.Forms.Label
     Friend WithEvents cbbSerial As System.Windows.Forms.ComboBox
     Friend WithEvents btnSerial As System.Windows.Forms.Button
+    Friend WithEvents lbJgBaudRate As System.Windows.Forms.Label
     Friend WithEvents cbbJgBaudRate As System.Windows.Forms.ComboBox
     Friend WithEvents chkAdmin As System.Windows.Forms.CheckBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
