@@ -442,7 +442,7 @@ Partial Public Class Main_Form
 
     ''' <summary>
     ''' Stops at Count - 2 because the grid's last row is the empty row for new entries. Each
-    ''' selected row is confirmed separately.
+    ''' selected row is confirmed separately; the combos are then rebuilt from what is left.
     ''' </summary>
     Private Sub btnScDel_Click(sender As Object, e As EventArgs) Handles btnScDel.Click
         For i = 0 To dgvID.Rows.Count - 2
@@ -454,6 +454,7 @@ Partial Public Class Main_Form
 
             End If
         Next
+        EquipCBBLoad()
     End Sub
     ''' <summary>
     ''' Rebuilds both combo lists from the grid. Rows whose type is "scope" in any letter case go to

@@ -80,11 +80,22 @@ Public Module Helpers
               "('MX','MAX-A','A','HS','Y','Y','Y','Y','Y'),('AL','ALTO','A','AL','N','N','Y','Y','N'),('DS','DUAL','D','DS','N','Y','N','N','N')")
     End Sub
 
-    ''' <summary>Writes the program's Config.ini: the shipped one with the given lines added.</summary>
-    Public Sub WriteConfig(ParamArray extra As String())
-        Dim shipped As String = File.ReadAllText(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "..", "src", "Config.ini"))
-        File.WriteAllText(Path.Combine(BaseDir(), "Config.ini"), shipped & String.Join(vbLf, extra) & vbLf)
+    Public Function ShippedConfig() As String
+        Return File.ReadAllText(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "..", "src", "Config.ini"))
+    End Function
+
+    ''' <summary>Writes the program's Config.ini: the given text with the given lines added.</summary>
+    Public Sub WriteConfigText(text As String, ParamArray extra As String())
+        File.WriteAllText(Path.Combine(BaseDir(), "Config.ini"), text & String.Join(vbLf, extra) & vbLf)
     End Sub
+
+    Public Sub WriteConfig(ParamArray extra As String())
+        WriteConfigText(ShippedConfig(), extra)
+    End Sub
+
+    Public Function Invoke(f As Object, name As String, ParamArray args As Object()) As Object
+        Return f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Function
 End Module
 
 ''' <summary>Drives the window as a user does.</summary>
@@ -133,21 +144,24 @@ Public Module Window
         Return If(File.Exists(p), File.ReadAllText(p), "")
     End Function
 
-    ''' <summary>Jig readings for the next commands (firmware, battery, temp, refuse, silent).</summary>
+    ''' <summary>Jig readings for the next commands (firmware, battery, temp, refuse, silent); a new transcript.</summary>
     Public Sub JigSettings(ParamArray lines As String())
+        File.WriteAllText(Environment.GetEnvironmentVariable("JIG_SIM_TRANSCRIPT"), "")
         File.WriteAllText(Environment.GetEnvironmentVariable("JIG_SIM_FILE"),
             String.Join(vbLf, lines) & vbLf & "transcript=" & Environment.GetEnvironmentVariable("JIG_SIM_TRANSCRIPT") & vbLf)
     End Sub
 
-    ''' <summary>The instrument answers: the shipped file with the given query lines put first.</summary>
+    ''' <summary>The instrument answers of the tests' own file: the shipped ones, the given query lines replacing theirs.</summary>
     Public Sub InstrumentAnswers(ParamArray lines As String())
         Dim shipped As String() = File.ReadAllLines(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "..", "stubs", "instruments.ini"))
-        Dim scope As Integer = Array.FindIndex(shipped, Function(l) l.StartsWith("[USB0::0x2A8D"))
-        Dim spec As Integer = Array.FindIndex(shipped, Function(l) l.StartsWith("[USB0::0x0699"))
-        Dim result As New List(Of String)(shipped)
+        Dim keys As String() = lines.Select(Function(l) l.Split("="c)(0)).ToArray()
+        Dim result As New List(Of String)(shipped.Where(Function(l) Not keys.Contains(l.Split("="c)(0))))
+        Dim scope As Integer = result.FindIndex(Function(l) l.StartsWith("[USB0::0x2A8D"))
+        Dim spec As Integer = result.FindIndex(Function(l) l.StartsWith("[USB0::0x0699"))
         result.InsertRange(spec + 1, lines.Where(Function(l) l.StartsWith(":CALC")))
         result.InsertRange(scope + 1, lines.Where(Function(l) Not l.StartsWith(":CALC")))
-        Dim target As String = Environment.GetEnvironmentVariable("VISA_SIM_FILE")
+        Dim target As String = Path.Combine(BaseDir(), "instruments.ini")
+        Environment.SetEnvironmentVariable("VISA_SIM_FILE", target)
         File.WriteAllLines(target, result)
         File.SetLastWriteTimeUtc(target, DateTime.UtcNow)
     End Sub

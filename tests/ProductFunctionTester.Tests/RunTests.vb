@@ -114,4 +114,89 @@ Public Class RunTests
         Dim header As Integer
         Assert.That(CsvLast("COMPANY", header).Length, [Is].EqualTo(header))
     End Sub
+    <Test> Public Sub Choosing_a_step_sets_the_instruments_up_and_shows_its_counts()
+        Mysql("INSERT INTO telranorTesterDB.telranorMES_IQCTbl (IQC_Date, IQC_ALTOTotalCnt, IQC_ALTOOkCnt, IQC_ALTONgCnt) VALUES ('" & Format(Now, "yyyy-MM-dd") & "', 5, 4, 1)")
+        File.WriteAllText(Environment.GetEnvironmentVariable("VISA_SIM_TRANSCRIPT"), "")
+        Choose("ALTO", "iqcRFEP")
+        Assert.That(InstrumentTranscript(), Does.Contain("SIM0001::INSTR" & vbTab & "*RST").And.Contain(":MEASure:VRMS DISPlay,DC,CHANnel1"))
+        Assert.That({f.txbDayCount.Text, f.txbOkCount.Text, f.txbNgCount.Text}, [Is].EqualTo({"5", "4", "1"}))
+        Choose("DUAL", "iqcDsHF")
+        Assert.That(InstrumentTranscript(), Does.Contain("SIM0002::INSTR" & vbTab & ":FREQuency:CENTer 6850kHz"))
+        Assert.That(Field(f, "StartSwitch"), [Is].True)
+        File.WriteAllText(Environment.GetEnvironmentVariable("VISA_SIM_TRANSCRIPT"), "")
+        f.btnReStart.PerformClick()
+        Assert.That(InstrumentTranscript(), Does.Contain(":BANDwidth:AUTO OFF"))
+    End Sub
+
+    <Test> Public Sub A_scan_starts_each_unit_by_the_barcode_timer()
+        Choose("ALTO", "iqcRFEP")
+        For unit As Integer = 1 To 2
+            InstrumentAnswers()
+            f.txbBarcode.AppendText("[")
+            f.txbBarcode.AppendText("START]")
+            Pump(3000)
+            Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 합  격"), f.txbCmdWindow.Text)
+            Assert.That(f.txbDayCount.Text, [Is].EqualTo(CStr(unit)))
+        Next
+    End Sub
+
+    <Test> Public Sub A_reading_outside_its_limit_fails_the_stage_and_the_unit()
+        InstrumentAnswers(":MEASure:VPP? CHANnel2=20.0")
+        Choose("ALTO", "iqcRFEP")
+        Run(f, "[START]")
+        Assert.That({f.txbAlIQCEP.Text, f.txbAlIQCEP_1.Text, f.txbAlIQCRF.Text}, [Is].EqualTo({"F A I L", "FAIL", "O K"}))
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"))
+        Dim header As Integer
+        Assert.That(CsvLast("ALTOIQC", header).Last(), [Is].EqualTo("False"))
+        Assert.That(f.txbNgCount.Text, [Is].EqualTo("1"))
+    End Sub
+
+    <Test> Public Sub A_refused_jig_command_ends_the_run_without_records()
+        JigSettings("refuse=deviceon")
+        Choose("HIFU-G", "iqcHF")
+        Run(f, "[START]")
+        Assert.That(Messages, Has.Member("제품과의 연결이 올바르지 않습니다. 연결 상태를 확인하여 주십시오."))
+        Assert.That(JigTranscript(), Does.Contain("< [endmft]").And.Not.Contain("< [rdtemp]"))
+        Assert.That(Directory.Exists(Path.Combine(BaseDir(), "LogData")), [Is].False)
+        Assert.That(f.txbDayCount.Text, [Is].EqualTo("0"))
+    End Sub
+
+    <Test> Public Sub A_wrong_start_text_a_closed_jig_or_unset_instruments_end_with_their_message()
+        Choose("HIFU-G", "iqcHF")
+        Run(f, "[STOP]")
+        Assert.That(Messages.Last(), [Is].EqualTo("잘못된 시작 명령어를 입력하였습니다."))
+        f.JigSerial.Close()
+        Run(f, "[START]")
+        Assert.That(Messages.Last(), [Is].EqualTo("지그를 연결한 후 동작하여 주십시오."))
+        f.Close()
+        WriteConfigText(ShippedConfig().Replace("Scope=Scope SIM", "Scope="))
+        f = OpenMain()
+        ConnectJig(f)
+        Choose("ALTO", "prdRFEP")
+        Run(f, "[START]")
+        Assert.That(Messages.Last(), [Is].EqualTo("스코프와 스펙트럼을 연결한 후 동작하여 주십시오."))
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"))
+    End Sub
+
+    <Test> Public Sub A_second_run_of_a_serial_on_the_same_day_moves_the_counts_as_RFReCount_says()
+        InstrumentAnswers(":MEASure:VPP? CHANnel3=9.0")
+        Choose("MAX-A", "prdRFMCEP")
+        Run(f, "TD0001")
+        Assert.That({f.txbDayCount.Text, f.txbOkCount.Text, f.txbNgCount.Text, f.txbMCresult.Text}, [Is].EqualTo({"1", "0", "1", "F A I L"}))
+        InstrumentAnswers()
+        Run(f, "TD0001")
+        Assert.That({f.txbDayCount.Text, f.txbOkCount.Text, f.txbNgCount.Text}, [Is].EqualTo({"1", "1", "0"}))
+        Assert.That(Mysql("SELECT TestStep FROM telranorTesterDB.telranorCartridgeTbl WHERE PV_SN = 'TD0001'"), [Is].EqualTo("27"))
+        Assert.That(Mysql("SELECT PD1_MaxRFTotalCnt, PD1_MaxRFOkCnt, PD1_MaxRFNgCnt FROM telranorTesterDB.telranorMES_PD1Tbl"), [Is].EqualTo("1" & vbTab & "1" & vbTab & "0"))
+    End Sub
+
+    <Test> Public Sub The_PD_records_keep_one_row_per_serial()
+        Dim serial As String = "AL" & Format(Now, "yyMMdd") & "010001"
+        Psql("INSERT INTO prods (td_serial, p2_result) VALUES ('" & serial & "', 'False')")
+        Mysql("INSERT INTO telranorTesterDB.telranorNonTDTbl (PV_SN, TestStep) VALUES ('" & serial & "', 24)")
+        Choose("ALTO", "prdRFEP")
+        Run(f, "[START]")
+        Assert.That(Psql("SELECT count(*), min(p2_result) FROM prods"), [Is].EqualTo("1|True"))
+        Assert.That(Mysql("SELECT count(*), min(TestStep) FROM telranorTesterDB.telranorNonTDTbl"), [Is].EqualTo("1" & vbTab & "23"))
+    End Sub
 End Class
