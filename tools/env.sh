@@ -53,3 +53,10 @@ start_jig() {
   mono "$ROOT/stubs/JigStandIn/bin/Debug/net48/JigStandIn.exe" "$RUN/jigpeer" "$JIG_SIM_FILE" >"$RUN/jig.out" 2>&1 &
   sleep 1
 }
+
+start_all() {
+  start_databases
+  start_display
+  start_serial_line
+  start_jig
+}

@@ -3,10 +3,7 @@
 # schemas, the jig stand-in on its serial line, the instrument and camera stand-ins' settings.
 set -e
 source "$(dirname "$0")/env.sh"
-start_databases
-start_display
-start_serial_line
-start_jig
+start_all
 cd "$ROOT"
 dotnet build src -v q -nologo
 exec mono src/bin/Debug/net48/ProductFunctionTester.exe

@@ -54,24 +54,22 @@ Public Module Helpers
         Return f.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
-    Public Function Mysql(sql As String) As String
+    ''' <summary>Runs a database client and returns what it printed.</summary>
+    Private Function Client(tool As String, args As String) As String
         Dim p As New Diagnostics.Process()
-        p.StartInfo = New Diagnostics.ProcessStartInfo("mysql", "-N -B -e """ & sql.Replace("""", "\""") & """") With {
-            .UseShellExecute = False, .RedirectStandardOutput = True}
+        p.StartInfo = New Diagnostics.ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         p.Start()
         Dim output As String = p.StandardOutput.ReadToEnd()
         p.WaitForExit()
         Return output.Trim()
     End Function
 
+    Public Function Mysql(sql As String) As String
+        Return Client("mysql", "-N -B -e """ & sql.Replace("""", "\""") & """")
+    End Function
+
     Public Function Psql(sql As String) As String
-        Dim p As New Diagnostics.Process()
-        p.StartInfo = New Diagnostics.ProcessStartInfo("su", "postgres -c ""psql -t -A -d mes-data -c \""" & sql & "\""""") With {
-            .UseShellExecute = False, .RedirectStandardOutput = True}
-        p.Start()
-        Dim output As String = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return output.Trim()
+        Return Client("su", "postgres -c ""psql -t -A -d mes-data -c \""" & sql & "\""""")
     End Function
 
     ''' <summary>Models of the tests' own: code, name, device type and the HF/RF/EP/MC flags.</summary>
