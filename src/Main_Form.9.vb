@@ -657,9 +657,8 @@ Partial Public Class Main_Form
 
     ''' <summary>
     ''' Reads Config.ini from the program's folder. Each section's lines go to its loader by their
-    ''' position: a line is "name=value", the name only documents the value. [Setting] lines name a
-    ''' control and give its start value; [Mode] holds the model and step chosen last, selected
-    ''' again here.
+    ''' position: a line is "name=value", the name only documents the value. [Mode] holds the model
+    ''' and step chosen last, selected again here.
     ''' </summary>
     Private Sub ConfigIniLoad()
         Try
@@ -686,7 +685,6 @@ Partial Public Class Main_Form
                     Case "Standard" : Standard_LoadTxb(pos, value)
                     Case "EquipList" : EquipList_LoadTxb(value)
                     Case "Equip" : Equip_LoadTxb(pos, value)
-                    Case "Setting" : Setting_LoadTxb(key, value)
                     Case "Mode" : mode(key) = value
                 End Select
                 pos += 1
@@ -704,23 +702,6 @@ Partial Public Class Main_Form
         Catch ex As Exception
             MsgBox("오류 발생 :: " & ex.Message, MsgBoxStyle.Critical)
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' A start value for the control of that name: a number for a NumericUpDown, Y or N for a
-    ''' CheckBox, the text for the rest.
-    ''' </summary>
-    Private Sub Setting_LoadTxb(ctrlName As String, LoadData As String)
-        Dim found() As Control = Controls.Find(ctrlName, True)
-        If found.Length = 0 Then
-            MsgBox("설정_잘못된 데이터가 존재합니다.", MsgBoxStyle.Exclamation)
-        ElseIf TypeOf found(0) Is NumericUpDown Then
-            CType(found(0), NumericUpDown).Value = CDec(LoadData)
-        ElseIf TypeOf found(0) Is CheckBox Then
-            CType(found(0), CheckBox).Checked = (LoadData.ToUpper = "Y")
-        Else
-            found(0).Text = LoadData
-        End If
     End Sub
 
     ''' <summary>

@@ -915,6 +915,7 @@ Partial Class Main_Form
         Me.txbTDSNHead.Location = New Point(89, 3)
         Me.txbTDSNHead.Name = "txbTDSNHead"
         Me.txbTDSNHead.Size = New Size(120, 25)
+        Me.txbTDSNHead.Text = "TD"
         Me.btnReStart.Location = New Point(1395, 5)
         Me.btnReStart.Name = "btnReStart"
         Me.btnReStart.Size = New Size(170, 85)
@@ -959,6 +960,7 @@ Partial Class Main_Form
         Me.chbUseBarcode.AutoSize = True
         Me.chbUseBarcode.Size = New Size(106, 24)
         Me.chbUseBarcode.Text = "바코드 사용"
+        Me.chbUseBarcode.Checked = True
         Me.chbAutoMeasure.Location = New Point(18, 100)
         Me.chbAutoMeasure.Name = "chbAutoMeasure"
         Me.chbAutoMeasure.AutoSize = True

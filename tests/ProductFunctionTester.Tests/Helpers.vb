@@ -82,13 +82,13 @@ Public Module Helpers
         Return File.ReadAllText(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "..", "src", "Config.ini"))
     End Function
 
-    ''' <summary>Writes the program's Config.ini: the given text with the given lines added.</summary>
-    Public Sub WriteConfigText(text As String, ParamArray extra As String())
-        File.WriteAllText(Path.Combine(BaseDir(), "Config.ini"), text & String.Join(vbLf, extra) & vbLf)
+    ''' <summary>Writes the program's Config.ini.</summary>
+    Public Sub WriteConfigText(text As String)
+        File.WriteAllText(Path.Combine(BaseDir(), "Config.ini"), text)
     End Sub
 
-    Public Sub WriteConfig(ParamArray extra As String())
-        WriteConfigText(ShippedConfig(), extra)
+    Public Sub WriteConfig()
+        WriteConfigText(ShippedConfig())
     End Sub
 
     Public Function Invoke(f As Object, name As String, ParamArray args As Object()) As Object

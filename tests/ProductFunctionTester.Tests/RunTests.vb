@@ -12,8 +12,9 @@ Public Class RunTests
         If Directory.Exists(Path.Combine(BaseDir(), "LogData")) Then Directory.Delete(Path.Combine(BaseDir(), "LogData"), True)
         JigSettings()
         InstrumentAnswers()
-        WriteConfig("[Setting]", "ckbPostgre=Y")
+        WriteConfig()
         f = OpenMain()
+        f.ckbPostgre.Checked = True
         ConnectJig(f)
     End Sub
 
