@@ -104,7 +104,7 @@ Partial Public Class Main_Form
             Case 2
                 CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC.csv"
+                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC_HF.csv"
                 CSVgroup2 = CsvLogFilePath
 
             Case 9
@@ -130,8 +130,7 @@ Partial Public Class Main_Form
         End Select
 
         ' The header is written only when the day's file is first created, so every later row
-        ' follows whatever type opened that file. Types 1 and 2 both append to _IQC.csv with
-        ' different headers, so on a day that runs both, one type's rows will not match the
+        ' follows whatever type opened that file. Types that share a file (4 and 8) share its
         ' header.
         If File.Exists(CSVgroup2) Then
             ' Both branches open in append mode; they differ only in whether the header line goes

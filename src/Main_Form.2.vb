@@ -376,7 +376,9 @@ Partial Public Class Main_Form
         End If
 
         ' Leaves the scope configured for the RF stage after the common setup.
-        RF_Setting()
+        If RF_Setting() Then
+            ErrorAt = True
+        End If
 
         If ErrorAt Then
             Return True
@@ -388,9 +390,8 @@ Partial Public Class Main_Form
 
     ''' <summary>
     ''' Returns True on failure and stops at the first failed step, so later settings are not sent
-    ''' and the scope is left partly configured. The time scale text goes through implicit
-    ''' conversion rather than Val, so non-numeric text throws instead of becoming 0 as in the MC
-    ''' and EP stages.
+    ''' and the scope is left partly configured. Val turns empty or non-numeric time scale text
+    ''' into 0, as in the MC and EP stages.
     ''' </summary>
     Private Function RF_Setting() As Boolean
         'Trigger Edge Slope Setting
@@ -418,7 +419,7 @@ Partial Public Class Main_Form
             Return True
         End If
         'Time Scale
-        If Not TimeScale_Set(txbRFtime.Text) Then
+        If Not TimeScale_Set(Val(txbRFtime.Text)) Then
             Return True
         End If
         'Site Delay
@@ -864,8 +865,8 @@ Partial Public Class Main_Form
     End Function
 
     ''' <summary>
-    ''' Returns the parsed reply. It returns "close" if the port is not open and "timeout" if no
-    ''' full line arrives within RdTimeout.
+    ''' Returns the parsed reply. It returns "close" if the port is not open, "timeout" if no
+    ''' full line arrives within RdTimeout and "error" when the read fails otherwise.
     ''' </summary>
     Private Function PollingReceiveData(RdTimeout As Long) As String
         Try
@@ -888,7 +889,7 @@ Partial Public Class Main_Form
         Catch ex As Exception
             rxMessage = ""
             MsgBox(Err.Description, MsgBoxStyle.Critical)
-            Return "pass"
+            Return "error"
         End Try
     End Function
 #End Region

@@ -245,7 +245,7 @@ Partial Public Class Main_Form
             If RtnCode = "sucess" Then
                 Return False
             Else
-                Return False
+                Return True
             End If
         End If
     End Function
@@ -492,7 +492,7 @@ Partial Public Class Main_Form
             ' Counts only today's records, so earlier runs of the same serial do not count as
             ' duplicates.
             DBCmd = "SELECT COUNT(PV_SN) FROM " & TDTableList(tmpTD) & " WHERE PV_SN = '" & SqlText(TestData.Test_Serial) & "' AND DATE(TestDate) = CURDATE()"
-            Dim delResult As Short = DBQueryScalar(DBCmd)
+            Dim delResult As Short = Val(DBQueryScalar(DBCmd))
 
             If delResult > 0 Then
                 If TDTableList(tmpTD) = hfTableNow Then

@@ -168,7 +168,9 @@ Partial Public Class Main_Form
         End If
 
 
-        If Math.Abs(TestData.Test_HFInterval(0)) >= Math.Abs(Convert.ToDouble(HF_OutRange.Text)) Or Math.Abs(TestData.Test_HFInterval(1)) >= Math.Abs(Convert.ToDouble(HF_OutRange.Text)) Then
+        ' Like the other limits, Val gives 0 for an empty or non-numeric range, so every interval
+        ' fails it instead of the run throwing.
+        If Math.Abs(TestData.Test_HFInterval(0)) >= Math.Abs(Val(HF_OutRange.Text)) Or Math.Abs(TestData.Test_HFInterval(1)) >= Math.Abs(Val(HF_OutRange.Text)) Then
             txbWindow.AppendText("Run Hifu Range Value Fail" & vbCrLf)
             ErrorCheck = True
         End If

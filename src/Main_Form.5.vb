@@ -257,12 +257,13 @@ TestError:
                     End If
                     TestData.Test_EPVpp(i) = CSng(Convert.ToDouble(widthText).ToString("f12"))
                     ' A Vpp outside limits fails the channel on the attempt it happens, not only
-                    ' on the last one. The limit text is converted to a number for the compare, so
-                    ' non-numeric text throws and goes to the Catch.
+                    ' on the last one, and ends its attempts. The limit text is converted to a
+                    ' number for the compare, so non-numeric text throws and goes to the Catch.
                     If TestData.Test_EPVpp(i) < EPVppMin.Text Or TestData.Test_EPVpp(i) > EPVppMax.Text Then
                         txbWindow.AppendText("Run EP VPP FAIL" & i & " : " & TestData.Test_EPVpp(i) & vbNewLine)
                         epTestFail(i)
                         fail_checked = True
+                        Exit For
                     Else
                         widthText = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudEPCh.Value)
                         If InStr(1, widthText.ToLower, "error") > 0 Then

@@ -30,8 +30,10 @@ Partial Public Class Main_Form
                     ' reaches the top value.
                     For i As Decimal = 0 To nudOnRe.Value
                         ' These step functions return True when the run has to stop. A True result
-                        ' jumps to the save section instead of going on to the next step.
+                        ' marks the unit failed and jumps to the save section instead of going on
+                        ' to the next step.
                         If JigRun_On() Then
+                            TestError = False
                             GoTo CSVSave
                         Else
                             If FirmVerCheck() Then
@@ -41,10 +43,12 @@ Partial Public Class Main_Form
                                 Dim Ares() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
                                 If Ares(0) < 57 Then
                                     MsgBox("잘못된 펌웨어 버전입니다. 버전을 확인하여 주십시오.", vbCritical, (Program_Name & Program_Version))
+                                    TestError = False
                                     GoTo CSVSave
                                 Else
                                     If i = nudOnRe.Value Then
                                         MsgBox("전원 ON에 실패하였습니다. 다시 시도하여 주십시오.", vbCritical, (Program_Name & Program_Version))
+                                        TestError = False
                                         GoTo CSVSave
                                     End If
                                 End If
@@ -55,14 +59,13 @@ Partial Public Class Main_Form
                             End If
                         End If
                     Next
-                    If TempTest() Then GoTo CSVSave
-                    If BatteryTest() Then GoTo CSVSave
+                    If TempTest() Then TestError = False : GoTo CSVSave
+                    If BatteryTest() Then TestError = False : GoTo CSVSave
                     If RFTestRun() Then GoTo CSVSave
                     If EPTestRun() Then GoTo CSVSave
 CSVSave:
-                    ' Jig_End and the CSV write repeat until Save_Csv returns False, which is its
-                    ' success value. There is no attempt limit, so a write that keeps failing
-                    ' keeps this loop going.
+                    ' Jig_End and the CSV write run once. Save_Csv returns True on failure and has
+                    ' already reported it, so the loop ends either way.
                     Do While True
                         Jig_End()
                         ' CInt(Fix(x)) truncates toward zero, so 1234.9 becomes 1234 and -2.7
@@ -70,6 +73,7 @@ CSVSave:
                         Dim CSVCont As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & String.Join(",", TestData.Test_HFData) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError
                         If Save_Csv(CSVCont & Nothing) Then
                             txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
+                            Exit Do
                         Else
                             Exit Do
                         End If
@@ -261,20 +265,21 @@ EndLine:
                     GoTo NextLine
                 End If
                 delay_run(100)      '부저 테스트
-                ' These jumps leave TestError as the step left it, and they skip all saving and
+                ' A stage that stops the run marks the unit failed and goes on to its records and
                 ' the result display.
-                If TempTest() Then GoTo NextLine         '온도 테스트
-                If RFTestRun() Then GoTo NextLine          'RF 테스트
+                If TempTest() Then TestError = False : GoTo DBSave         '온도 테스트
+                If RFTestRun() Then TestError = False : GoTo DBSave          'RF 테스트
                 If BuzzerTestFunc(1) Then
                     TestError = False
                     GoTo NextLine
                 End If
                 delay_run(100)      '부저 테스트
-                If EPTestRun() Then GoTo NextLine          '덴트 업/다운 테스트
+                If EPTestRun() Then TestError = False : GoTo DBSave          '덴트 업/다운 테스트
                 If BuzzerTestFunc(2) Then
                     TestError = False
                     GoTo NextLine
                 End If
+DBSave:
                 ' Incremented before the local save so that the saved data and board_num in pcbs
                 ' carry this run's number. It is not reduced if a later save fails.
                 todayCount += 1
@@ -287,7 +292,7 @@ EndLine:
         Else
             MsgBox("스코프와 스펙트럼을 연결한 후 동작하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo EndLine
         End If
-        ' Reached only when every step passed and saveLocalFile returned False.
+        ' Reached when the stages ran or stopped the run, and saveLocalFile returned False.
         If ALIQC_PostReg() Then
             txbWindow.AppendText("PostgreSQL Data Save : OK" & vbCrLf)
             ' Unlike the PD record, this line has no serial and ends with the TestError text.

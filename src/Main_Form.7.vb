@@ -33,7 +33,7 @@ Partial Public Class Main_Form
                 txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
             End If
         Else
-            If CDbl(TDDataSet(0)) = 24 Or CDbl(TDDataSet(0)) = 28 Then
+            If Val(TDDataSet(0)) = 24 Or Val(TDDataSet(0)) = 28 Then
                 If processNum = 23 Or processNum = 27 Then
                     txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
                     txbNgCount.Text = CStr(Val(txbNgCount.Text) - 1)
@@ -333,7 +333,7 @@ Partial Public Class Main_Form
                     txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
                     If DBCommand(DBCmd) = False Then GoTo g02
                     DBCmd = "SELECT TestStep FROM " & NonTDTableNow & " WHERE PV_SN = '" & serialNo & "'"
-                    Dim nowStep As Short = CShort(DBQueryScalar(DBCmd))
+                    Dim nowStep As Short = CShort(Val(DBQueryScalar(DBCmd)))
                     txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(nowStep) & "//" & CStr(processNum) & vbCrLf)
                     If nowStep = processNum Then
                         nextSave = True

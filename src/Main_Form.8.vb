@@ -79,7 +79,7 @@ Partial Public Class Main_Form
                     Exit For
                 End If
                 DBCmd = "SELECT TestStep FROM " & TDTableNow & " WHERE PV_SN = '" & TestData.Test_Serial & "'"
-                Dim C As Short = DBQueryScalar(DBCmd)
+                Dim C As Short = Val(DBQueryScalar(DBCmd))
                 If C = processNum Then
                     chker = True
                     Exit For
@@ -170,7 +170,7 @@ Partial Public Class Main_Form
                     End If
                     DBCmd = "SELECT TestStep FROM " & TDTableNow & " WHERE PV_SN = '" & TestData.Test_Serial & "'"
                     Dim C As String = DBQueryScalar(DBCmd)
-                    If C = processNum Then
+                    If Val(C) = processNum Then
                         chker = True
                         Exit For
                     End If
@@ -236,6 +236,10 @@ Partial Public Class Main_Form
                         TestData.Test_HFData(1) & "','" &
                         TestData.Test_HFData(2) & "')"
         End If
+        If DBCommand(DBCmd) = False Then
+            txbWindow.AppendText("DataBase Save : FAIL" & vbCrLf)
+            Return True
+        End If
 
         '##############################################################
         '바코드 및 R(x)_MC, EP, RF span DB입력
@@ -273,6 +277,10 @@ Partial Public Class Main_Form
                     "','" & TestData.Test_EPVpp(2) & "','" & TestData.Test_EPFreq(2) &
                     "','" & TestData.Test_EPPWidth(2) & "','" & TestData.Test_EPNWidth(2) & "')"
         End If
+        If DBCommand(DBCmd) = False Then
+            txbWindow.AppendText("DataBase Save : FAIL" & vbCrLf)
+            Return True
+        End If
 
         '##############################################################
         'csv에 같이 입력할 내용 제작 ->HF, RF 동시
@@ -299,8 +307,9 @@ Partial Public Class Main_Form
 
             'trigger를 생성해 TestStep listener를 작동하게함.
             DBCmd = "SELECT TestStep FROM " & TDTableNow & " WHERE PV_SN = '" & TestData.Test_Serial & "'"
-            Dim TestStepNum As Short = DBQueryScalar(DBCmd)
+            Dim TestStepNum As Short = Val(DBQueryScalar(DBCmd))
             If TestStepNum = 23 Then Exit For
+            If i = nudSaveCk.Value - 1 Then txbWindow.AppendText("DataBase Save : FAIL" & vbCrLf) : Return True
         Next
         '----------완료 후 출력-----------'
         txbWindow.AppendText("[" & MeasureTimeFunc(False) & "ms] DataBase Save : Success" & vbCrLf)
@@ -324,7 +333,7 @@ Partial Public Class Main_Form
                 TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," &
                 TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," &
                 TestData.Test_EPNWidth(2) & ""
-        If Save_Csv(NowDate & "," & NowTime & "," & CsvAddData) = True Then
+        If Save_Csv(CsvAddData) = True Then
             txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
             Return True
         End If

@@ -441,11 +441,12 @@ Partial Public Class Main_Form
     End Sub
 
     ''' <summary>
-    ''' Stops at Count - 2 because the grid's last row is the empty row for new entries. Each
-    ''' selected row is confirmed separately; the combos are then rebuilt from what is left.
+    ''' Starts at Count - 2 because the grid's last row is the empty row for new entries, and goes
+    ''' up the grid so a removal does not move the rows still to be checked. Each selected row is
+    ''' confirmed separately; the combos are then rebuilt from what is left.
     ''' </summary>
     Private Sub btnScDel_Click(sender As Object, e As EventArgs) Handles btnScDel.Click
-        For i = 0 To dgvID.Rows.Count - 2
+        For i = dgvID.Rows.Count - 2 To 0 Step -1
             If dgvID.Rows(i).Selected = True Then
                 If MsgBox("해당 장비 데이터를 삭제하시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation) = vbYes Then
                     dgvID.Rows.Remove(dgvID.Rows(i))

@@ -427,7 +427,7 @@ Partial Public Class Main_Form
         '오늘 짜리 데이터가 있는지 체크 혹은 삽입
         If formType = 1 Or formType = 3 Or formType = 2 Then
             DBCmd = "SELECT COUNT(NUMBER) FROM " & iqcCntTableNow & " WHERE IQC_Date = '" & NowDate & "'"
-            If DBQueryScalar(DBCmd) = 0 Then
+            If Val(DBQueryScalar(DBCmd)) = 0 Then
                 DBCmd = "INSERT INTO " & iqcCntTableNow & " (IQC_Date) VALUES ('" & NowDate & "')"
                 If DBCommand(DBCmd) = False Then
                     todayCountSet = True
@@ -436,7 +436,7 @@ Partial Public Class Main_Form
             End If
         Else
             DBCmd = "SELECT COUNT(NUMBER) FROM " & pd1CntTableNow & " WHERE PD1_Date = '" & NowDate & "'"
-            If DBQueryScalar(DBCmd) = 0 Then
+            If Val(DBQueryScalar(DBCmd)) = 0 Then
                 DBCmd = "INSERT INTO " & pd1CntTableNow & " (PD1_Date) VALUES ('" & NowDate & "')"
                 If DBCommand(DBCmd) = False Then
                     todayCountSet = True
@@ -611,12 +611,12 @@ Partial Public Class Main_Form
     Private Function SpecConnectSelect(SpecID As String) As Short
         Dim Temp As String
         Dim cnt As Integer
-        If SpecID = "" Then
+        If InStr(1, SpecID, "0:") = 0 Then
             Return -1
         End If
         ' Takes the text before the first "0:", e.g. "GPIB0::..." gives "GPIB" and returns 1. An
-        ' empty ID or an unmatched prefix returns -1. Relies on ConnectName being filled in
-        ' Main_Form_Load.
+        ' empty ID, one without "0:" or an unmatched prefix returns -1. Relies on ConnectName
+        ' being filled in Main_Form_Load.
         Temp = Mid(SpecID, 1, InStr(1, SpecID, "0:") - 1)
         cnt = 0
         Do

@@ -103,7 +103,8 @@ Module MySqlMoudule
 
             sqlCmd.CommandText = cmdStr
             sqlCmd.Connection = sqlCon
-            result = CStr(sqlCmd.ExecuteScalar())
+            ' Convert.ToString gives an empty text for a NULL value, where CStr would throw.
+            result = Convert.ToString(sqlCmd.ExecuteScalar())
 
             Return result
 
@@ -144,7 +145,7 @@ Module MySqlMoudule
 
                 For i As Integer = 0 To sqlDataMaxIndex - 1
                     dType = sqlData.GetDataTypeName(i)
-                    If dType = "DATE" Then
+                    If dType = "DATE" AndAlso Not sqlData.IsDBNull(i) Then
                         val = sqlData.GetDateTime(i)
                     Else
                         val = sqlData.GetValue(i)

@@ -2,7 +2,8 @@ Imports System.Threading
 Imports Ivi.Visa.Interop
 
 ''' <summary>
-''' One session at a time; each ScopeOpen replaces both myMgr and myscope.
+''' One session at a time; each ScopeOpen closes the session in myscope and replaces both myMgr
+''' and myscope.
 ''' </summary>
 Module ScopeMoudule
     Public myMgr As ResourceManager
@@ -15,6 +16,7 @@ Module ScopeMoudule
     '-----------------------------------------------------------------------
     Public Function ScopeOpen(ScopeID As String, timeoutNum As Integer) As String
         Try
+            myscope?.IO?.Close()
             ' Create the IResourceManager instance.
             myMgr = New ResourceManager()
 

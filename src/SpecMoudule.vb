@@ -16,6 +16,8 @@ Module SpecMoudule
         Dim scopeMgr As ResourceManager = myMgr
         Dim scope As FormattedIO488 = myscope
         Try
+            ' The analyser's last session is the one ScopeOpen closes.
+            myscope = mySpec
             SpecOpen = ScopeOpen(SpecID, timeoutNum)
             specMgr = myMgr
             mySpec = myscope

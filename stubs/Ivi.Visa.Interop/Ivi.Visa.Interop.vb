@@ -21,6 +21,7 @@ Namespace Ivi.Visa.Interop
         Sub WriteLine(data As String)
         Function ReadLine() As String
         Sub DiscardReplies()
+        Sub Close()
     End Interface
 
     Public Interface IResourceManager3
@@ -112,6 +113,7 @@ Namespace Ivi.Visa.Interop
 
         Private ReadOnly resource As String
         Private ReadOnly pending As New Queue(Of String)
+        Private closed As Boolean
 
         Public Sub New(resourceName As String)
             resource = resourceName
@@ -127,7 +129,14 @@ Namespace Ivi.Visa.Interop
             pending.Clear()
         End Sub
 
+        ''' <summary>A closed session takes no more writes.</summary>
+        Public Sub Close() Implements IMessage.Close
+            closed = True
+            pending.Clear()
+        End Sub
+
         Public Sub WriteLine(data As String) Implements IMessage.WriteLine
+            If closed Then Throw New System.Runtime.InteropServices.COMException("VI_ERROR_INV_OBJECT: the session is closed.")
             SimulatedInstruments.Record(resource, data)
             If data.Contains("?") Then
                 Dim reply As String = SimulatedInstruments.NextReply(resource, data.Trim())

@@ -13,6 +13,13 @@ Public Class RulesTests
         Dim cells As Integer = MySqlMoudule.DBQueryReader("SELECT ModelCode, CartTypeName FROM telranorTesterDB.telranorModelInfoTbl ORDER BY ModelCode")
         Assert.That(cells, [Is].EqualTo(6))
         Assert.That(MySqlMoudule.sqlDataQuery, [Is].EqualTo(New Object() {"AL", "0", "DS", "0", "MX", "HS"}))
+        Assert.That(MySqlMoudule.DBQueryReader("SELECT 'x', CAST(NULL AS DATE)"), [Is].EqualTo(2))
+        Assert.That(MySqlMoudule.sqlDataQuery, [Is].EqualTo(New Object() {"x", "0"}))
+    End Sub
+
+    <Test> Public Sub DBQueryScalar_reads_a_null_value_as_empty_text()
+        Assert.That(MySqlMoudule.DBQueryScalar("SELECT NULL"), [Is].Empty)
+        Assert.That(Messages, [Is].Empty)
     End Sub
 
     <Test> Public Sub pgDBQueryScalar_answers_from_the_MES_database_and_False_on_a_bad_query()

@@ -58,7 +58,7 @@ Public Class RunTests
     <Test> Public Sub Step2_iqcHF_passes()
         Choose("HIFU-G", "iqcHF")
         Run(f, "[START]")
-        AssertPass("IQC")
+        AssertPass("IQC_HF")
         Assert.That(Mysql("SELECT IQC_EFFECTTotalCnt FROM telranorTesterDB.telranorMES_IQCTbl"), [Is].EqualTo("1"))
     End Sub
 
@@ -199,5 +199,77 @@ Public Class RunTests
         Run(f, "[START]")
         Assert.That(Psql("SELECT count(*), min(p2_result) FROM prods"), [Is].EqualTo("1|True"))
         Assert.That(Mysql("SELECT count(*), min(TestStep) FROM telranorTesterDB.telranorNonTDTbl"), [Is].EqualTo("1" & vbTab & "23"))
+    End Sub
+
+    <Test> Public Sub A_unit_stopped_at_power_on_or_by_its_temperature_is_recorded_as_failed()
+        JigSettings("temp=99.0,26.0")
+        Choose("ALTO", "iqcRFEP")
+        Run(f, "[START]")
+        Dim header As Integer
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
+        Assert.That(CsvLast("ALTOIQC", header).Last(), [Is].EqualTo("False"))
+        Assert.That({f.txbNgCount.Text, Psql("SELECT test_result FROM pcbs")}, [Is].EqualTo({"1", "False"}))
+        Choose("ALTO", "company")
+        Run(f, "[START]")
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
+        Assert.That(CsvLast("COMPANY", header).Last(), [Is].EqualTo("False"))
+        JigSettings("refuse=deviceon")
+        Run(f, "[START]")
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
+        Assert.That(CsvLast("COMPANY", header).Last(), [Is].EqualTo("False"))
+    End Sub
+
+    <Test> Public Sub A_refused_RF_run_fails_the_unit()
+        JigSettings("refuse=runrf")
+        Choose("ALTO", "prdRFEP")
+        Run(f, "[START]")
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
+        Assert.That(Psql("SELECT p2_result FROM prods"), [Is].EqualTo("False"))
+    End Sub
+
+    <Test> Public Sub An_empty_HF_range_limit_fails_the_unit()
+        Choose("HIFU-G", "iqcHF")
+        f.txbHFMin.Text = ""
+        Run(f, "[START]")
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
+        Dim header As Integer
+        Assert.That(CsvLast("IQC_HF", header).Last(), [Is].EqualTo("False"))
+    End Sub
+
+    <Test> Public Sub A_company_log_that_cannot_be_written_is_reported_once()
+        Dim blocked As String = Path.Combine(BaseDir(), "LogData", Now.Year & "_" & Now.Month & "_" & Now.Day & "_COMPANY.csv")
+        Directory.CreateDirectory(blocked)
+        ' Lets a run that keeps retrying end after the third report.
+        Dim unblock As New Timer With {.Interval = 100}
+        AddHandler unblock.Tick, Sub() If Messages.Where(Function(m) m.StartsWith("Logdata save fail!")).Count() >= 3 AndAlso Directory.Exists(blocked) Then Directory.Delete(blocked)
+        unblock.Start()
+        Choose("ALTO", "company")
+        Run(f, "[START]")
+        unblock.Stop()
+        Assert.That(Messages.Where(Function(m) m.StartsWith("Logdata save fail!")).Count(), [Is].EqualTo(1))
+    End Sub
+
+    <Test> Public Sub A_failed_record_lookup_fails_the_PD_unit()
+        Mysql("RENAME TABLE telranorTesterDB.telranorRFTestTbl TO telranorTesterDB.telranorRFTestTbl_away")
+        Try
+            Choose("ALTO", "prdRFEP")
+            Run(f, "[START]")
+        Finally
+            Mysql("RENAME TABLE telranorTesterDB.telranorRFTestTbl_away TO telranorTesterDB.telranorRFTestTbl")
+        End Try
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
+    End Sub
+
+    <Test> Public Sub A_bad_RF_scope_setting_fails_the_scope_set_up()
+        Choose("ALTO", "iqcRFEP")
+        f.txbRFtime.Text = ""
+        f.btnReStart.PerformClick()
+        Assert.That(Field(f, "StartSwitch"), [Is].True, f.txbCmdWindow.Text)
+        f.txbRFtime.Text = "0.001"
+        ' The ninth command of the set-up, RF_Setting's first, is refused.
+        InstrumentAnswers(":SYSTem:ERRor?=+0|+0|+0|+0|+0|+0|+0|+0|-221,""Settings conflict""|+0")
+        f.btnReStart.PerformClick()
+        Assert.That(Field(f, "StartSwitch"), [Is].False, f.txbCmdWindow.Text)
+        Assert.That(f.txbCmdWindow.Text, Does.EndWith("Scope Setting Fail!!" & vbNewLine))
     End Sub
 End Class

@@ -62,12 +62,28 @@ Public Class WindowTests
         f.btnScRg.PerformClick()
         f.cbbScopeID.SelectedItem = "Scope B"
         Assert.That(f.txbScopeID.Text, [Is].EqualTo("USB0::B::INSTR"))
+        f.txbRgScName.Text = "Scope C"
+        f.txbRgScID.Text = "USB0::C::INSTR"
+        f.cbbRgScType.SelectedItem = "scope"
+        f.btnScRg.PerformClick()
         f.dgvID.ClearSelection()
         f.dgvID.Rows(f.dgvID.Rows.Count - 2).Selected = True
+        f.dgvID.Rows(f.dgvID.Rows.Count - 3).Selected = True
         Answer = DialogResult.Yes
         f.btnScDel.PerformClick()
-        Assert.That(f.cbbScopeID.Items, Has.No.Member("Scope B").And.Member("Scope SIM"))
+        Assert.That(f.cbbScopeID.Items, Has.No.Member("Scope B").And.No.Member("Scope C").And.Member("Scope SIM"))
         Assert.That(f.dgvID.Rows.Count, [Is].EqualTo(3))
+    End Sub
+
+    <Test> Public Sub An_analyser_off_board_0_is_reported_as_not_found()
+        f.btnSetup.PerformClick()
+        f.txbRgScName.Text = "Serial analyser"
+        f.txbRgScID.Text = "ASRL1::INSTR"
+        f.cbbRgScType.SelectedItem = "spectrum"
+        f.btnScRg.PerformClick()
+        f.cbbSpecID.SelectedItem = "Serial analyser"
+        f.btnOpExit.PerformClick()
+        Assert.That(Messages, Has.Member("연결된 Spectrum 이 존재하지 않습니다. 연결을 확인하여 주십시오."))
     End Sub
 
     <Test> Public Sub The_LED_and_OLED_cameras_are_scanned_and_never_the_same()
