@@ -47,6 +47,11 @@ Public Class RunTests
         Assert.That(f.txbDayCount.Text, [Is].EqualTo("1"))
         Assert.That(f.txbOkCount.Text, [Is].EqualTo("1"))
     End Sub
+    Private Sub AssertFail(kind As String)
+        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), String.Join("|", Messages) & f.txbCmdWindow.Text)
+        Dim header As Integer
+        Assert.That(CsvLast(kind, header).Last(), [Is].EqualTo("False"))
+    End Sub
 
     <Test> Public Sub Step1_iqcHFRFEP_passes()
         Choose("MAX-A", "iqcHFRFEP")
@@ -146,9 +151,7 @@ Public Class RunTests
         Choose("ALTO", "iqcRFEP")
         Run(f, "[START]")
         Assert.That({f.txbAlIQCEP.Text, f.txbAlIQCEP_1.Text, f.txbAlIQCRF.Text}, [Is].EqualTo({"F A I L", "FAIL", "O K"}))
-        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"))
-        Dim header As Integer
-        Assert.That(CsvLast("ALTOIQC", header).Last(), [Is].EqualTo("False"))
+        AssertFail("ALTOIQC")
         Assert.That(f.txbNgCount.Text, [Is].EqualTo("1"))
     End Sub
 
@@ -205,18 +208,14 @@ Public Class RunTests
         JigSettings("temp=99.0,26.0")
         Choose("ALTO", "iqcRFEP")
         Run(f, "[START]")
-        Dim header As Integer
-        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
-        Assert.That(CsvLast("ALTOIQC", header).Last(), [Is].EqualTo("False"))
+        AssertFail("ALTOIQC")
         Assert.That({f.txbNgCount.Text, Psql("SELECT test_result FROM pcbs")}, [Is].EqualTo({"1", "False"}))
         Choose("ALTO", "company")
         Run(f, "[START]")
-        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
-        Assert.That(CsvLast("COMPANY", header).Last(), [Is].EqualTo("False"))
+        AssertFail("COMPANY")
         JigSettings("refuse=deviceon")
         Run(f, "[START]")
-        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
-        Assert.That(CsvLast("COMPANY", header).Last(), [Is].EqualTo("False"))
+        AssertFail("COMPANY")
     End Sub
 
     <Test> Public Sub A_refused_RF_run_fails_the_unit()
@@ -231,9 +230,7 @@ Public Class RunTests
         Choose("HIFU-G", "iqcHF")
         f.txbHFMin.Text = ""
         Run(f, "[START]")
-        Assert.That(f.txbBarcode.Text, [Is].EqualTo(" 불  합  격"), f.txbCmdWindow.Text)
-        Dim header As Integer
-        Assert.That(CsvLast("IQC_HF", header).Last(), [Is].EqualTo("False"))
+        AssertFail("IQC_HF")
     End Sub
 
     <Test> Public Sub A_company_log_that_cannot_be_written_is_reported_once()
