@@ -43,7 +43,7 @@ Partial Public Class Main_Form
         ' formType picks both the header and the file suffix. Types 4 and 8 share _DS_HF.csv with
         ' one header, and 1 and 9 use the same header layout in different files.
         Select Case formType
-            Case 0
+            Case formTypeList.full
                 CSVgroup1 =
                     "TestDate,TestTime,PV_SN,FW_VER,Battery_Level,Div_Temp,Cart_Temp," &
                     "HIFU_6850,HIFU_Diff1,HIFU_7000,HIFU_Diff2,HIFU_7150," &
@@ -57,13 +57,13 @@ Partial Public Class Main_Form
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALL.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 5
+            Case formTypeList.prdHF
                 CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_HF.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 6
+            Case formTypeList.prdRFMCEP
                 CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "MC_R1Wave,MC_R1Vpp,MC_R1Freq,MC_R2Wave,MC_R2Vpp,MC_R2Freq," &
@@ -73,7 +73,7 @@ Partial Public Class Main_Form
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_RF.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 3
+            Case formTypeList.iqcRFEP
                 CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
@@ -82,7 +82,7 @@ Partial Public Class Main_Form
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOIQC.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 7
+            Case formTypeList.prdRFEP
                 CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver,Div_Temp,Cart_Temp,Battery_Level," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
@@ -91,7 +91,7 @@ Partial Public Class Main_Form
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOPD.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 1
+            Case formTypeList.iqcHFRFEP
                 CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
@@ -101,13 +101,13 @@ Partial Public Class Main_Form
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 2
+            Case formTypeList.iqcHF
                 CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC_HF.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 9
+            Case formTypeList.company
                 CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
@@ -117,7 +117,7 @@ Partial Public Class Main_Form
                 Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_COMPANY.csv"
                 CSVgroup2 = CsvLogFilePath
 
-            Case 4, 8 'D
+            Case formTypeList.iqcDsHF, formTypeList.prdDsHF 'D
                 CSVgroup1 =
                     "TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
                     "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
@@ -279,9 +279,9 @@ EH:
         ' prepare the scope. SpecSet and EquipSet return True on failure, and StartSwitch is set
         ' only on success.
         Select Case formType
-            Case 0, 1
+            Case formTypeList.full, formTypeList.iqcHFRFEP
                 EquipSetting()
-            Case 2, 4, 5, 8
+            Case formTypeList.iqcHF, formTypeList.iqcDsHF, formTypeList.prdHF, formTypeList.prdDsHF
                 If SpecSet() Then
                     txbWindow.AppendText("Spectrum Setting Fail!!" & vbNewLine)
                     failSwitch = True
@@ -293,7 +293,7 @@ EH:
                     StartSwitch = True
                 End If
 
-            Case 3, 6, 7, 9
+            Case formTypeList.iqcRFEP, formTypeList.prdRFMCEP, formTypeList.prdRFEP, formTypeList.company
                 If EquipSet() Then
                     txbWindow.AppendText("Scope Setting Fail!!" & vbNewLine)
                     failSwitch = True
@@ -481,7 +481,7 @@ EH:
                     pnIQCEP.Visible = True
                     pnIQCRun3.Visible = True
 
-                    formType = 1
+                    formType = formTypeList.iqcHFRFEP
                 Case "iqcHF"
                     gbIQC.Visible = True
 
@@ -494,34 +494,34 @@ EH:
                     pnIQCEP.Visible = False
                     pnIQCRun3.Visible = False
 
-                    formType = 2
+                    formType = formTypeList.iqcHF
                 Case "iqcRFEP"
                     gbAltoIQC.Visible = True
-                    formType = 3
+                    formType = formTypeList.iqcRFEP
 
                 Case "iqcDsHF"
                     gbDSForm.Visible = True
-                    formType = 4
+                    formType = formTypeList.iqcDsHF
 
                 Case "prdHF"
                     gbHFTest.Visible = True
-                    formType = 5
+                    formType = formTypeList.prdHF
 
                 Case "prdRFMCEP"
                     gbRFMCEP.Visible = True
-                    formType = 6
+                    formType = formTypeList.prdRFMCEP
 
                 Case "prdRFEP"
                     gbAltoIQC.Visible = True
-                    formType = 7
+                    formType = formTypeList.prdRFEP
 
                 Case "prdDsHF"
                     gbDSForm.Visible = True
-                    formType = 8
+                    formType = formTypeList.prdDsHF
 
                 Case "company"
                     gbAltoIQC.Visible = True
-                    formType = 9
+                    formType = formTypeList.company
             End Select
 
             changeMode()

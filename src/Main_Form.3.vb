@@ -478,11 +478,11 @@ Partial Public Class Main_Form
 
         ' Form type 5 checks only the HF table, types 6 and 7 check only the RF table, and any
         ' other type checks both.
-        If formType = 0 Then
+        If formType = formTypeList.full Then
             TDTableList = {hfTableNow, rfTableNow}
-        ElseIf formType = 5 Then
+        ElseIf formType = formTypeList.prdHF Then
             TDTableList = {hfTableNow}
-        ElseIf formType = 6 Or formType = 7 Then
+        ElseIf formType = formTypeList.prdRFMCEP Or formType = formTypeList.prdRFEP Then
             TDTableList = {rfTableNow}
         Else
             TDTableList = {hfTableNow, rfTableNow}

@@ -101,8 +101,8 @@ Partial Public Class Main_Form
 
             TestData.Test_HFData(i) = Math.Round(Convert.ToDouble(SpecQueryStr(":CALCulate:MARKer1:Y?")), 3)
 
-            If formType = TestType.HS_Cart Or formType = TestType.DS_Cart Then
-                ' On the cart forms, steps 1 and 3 (indexes 0 and 2) use the DSSub limits and step
+            If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
+                ' On the DS forms, steps 1 and 3 (indexes 0 and 2) use the DSSub limits and step
                 ' 2 uses the DShfOut_st limits. Other forms use HF_OutMIN and HF_OutMax for all
                 ' three.
                 If i Mod 2 = 0 Then
@@ -139,11 +139,11 @@ Partial Public Class Main_Form
             End If
         Next
 
-        ' For the cart forms only one step difference is kept and the other is forced to zero. If
+        ' For the DS forms only one step difference is kept and the other is forced to zero. If
         ' step 1 reads above or equal to step 3, interval 0 is step 1 minus step 2. Otherwise
         ' interval 1 is step 2 minus step 3. Example: 10.0, 12.5, 9.0 gives -2.5 and 0, while 9.0,
         ' 12.5, 10.0 gives 0 and 2.5.
-        If formType = TestType.DS_Cart Or formType = TestType.HS_Cart Then
+        If formType = formTypeList.prdDsHF Or formType = formTypeList.iqcDsHF Then
             If TestData.Test_HFData(0) > TestData.Test_HFData(2) Then
                 TestData.Test_HFInterval(0) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
                 txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(0) & vbCrLf)
@@ -198,12 +198,12 @@ RunEnd:
     End Function
 
     ''' <summary>
-    ''' Maps step index 0, 1 and 2 to boxes 1, 2 and 3 of the panel for the current form: HFGen, the
-    ''' cart forms, or otherwise the IQC boxes. Refresh repaints the box at once instead of waiting
+    ''' Maps step index 0, 1 and 2 to boxes 1, 2 and 3 of the panel for the current form: prdHF, the
+    ''' DS forms, or otherwise the IQC boxes. Refresh repaints the box at once instead of waiting
     ''' for the next paint message.
     ''' </summary>
     Private Sub hfTestState(cnt As Int16)
-        If formType = TestType.HFGen Then
+        If formType = formTypeList.prdHF Then
             If cnt = 0 Then
                 txbHFtest1.Text = "측정중"
                 txbHFtest1.BackColor = Color.Yellow
@@ -217,7 +217,7 @@ RunEnd:
                 txbHFtest3.BackColor = Color.Yellow
                 txbHFtest3.Refresh()
             End If
-        ElseIf formType = TestType.HS_Cart Or formType = TestType.DS_Cart Then
+        ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
             If cnt = 0 Then
                 txbDSHifu_1.Text = "측정중"
                 txbDSHifu_1.BackColor = Color.Yellow
@@ -249,7 +249,7 @@ RunEnd:
     End Sub
 
     Private Sub hfTestFail(cnt As Int16)
-        If formType = TestType.HFGen Then
+        If formType = formTypeList.prdHF Then
             If cnt = 0 Then
                 txbHFtest1.Text = "FAIL"
                 txbHFtest1.BackColor = Color.Red
@@ -263,7 +263,7 @@ RunEnd:
                 txbHFtest3.BackColor = Color.Red
                 txbHFtest3.Refresh()
             End If
-        ElseIf formType = TestType.HS_Cart Or formType = TestType.DS_Cart Then
+        ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
             If cnt = 0 Then
                 txbDSHifu_1.Text = "FAIL"
                 txbDSHifu_1.BackColor = Color.Red
@@ -295,7 +295,7 @@ RunEnd:
     End Sub
 
     Private Sub hfTestSuccess(cnt As Int16)
-        If formType = TestType.HFGen Then
+        If formType = formTypeList.prdHF Then
             If cnt = 0 Then
                 txbHFtest1.Text = "SUCCESS"
                 txbHFtest1.BackColor = Color.Green
@@ -309,7 +309,7 @@ RunEnd:
                 txbHFtest3.BackColor = Color.Green
                 txbHFtest3.Refresh()
             End If
-        ElseIf formType = TestType.HS_Cart Or formType = TestType.DS_Cart Then
+        ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
             If cnt = 0 Then
                 txbDSHifu_1.Text = "SUCCESS"
                 txbDSHifu_1.BackColor = Color.Green
@@ -384,8 +384,8 @@ RunEnd:
                 Dim cal As Int16 = 0
                 ch = i
 
-                If formType = TestType.GEN_HF Or formType = TestType.BODY_FAT Then
-                    ' GEN_HF and BODY_FAT send codes 6, 4 and 2 for indexes 2, 1 and 0. Other
+                If formType = formTypeList.prdRFEP Or formType = formTypeList.company Then
+                    ' prdRFEP and company send codes 6, 4 and 2 for indexes 2, 1 and 0. Other
                     ' forms send the index itself.
                     cal = i * 2 + 2
                 Else
@@ -459,10 +459,10 @@ RunAbort:
 
     ''' <summary>
     ''' Index 2 is shown in box 1 and index 0 in box 3, matching RFTestRun measuring from 2 down.
-    ''' Form types other than RF, GEN_HF, BODY_FAT and AL_IQC use the IQC boxes.
+    ''' Form types other than prdRFMCEP, prdRFEP, company and iqcRFEP use the IQC boxes.
     ''' </summary>
     Private Sub rfTestState(cnt As Int16)
-        If formType = TestType.RF Then
+        If formType = formTypeList.prdRFMCEP Then
             If cnt = 2 Then
                 txbRFtest1.Text = "측정중"
                 txbRFtest1.BackColor = Color.Yellow
@@ -476,7 +476,7 @@ RunAbort:
                 txbRFtest3.BackColor = Color.Yellow
                 txbRFtest3.Refresh()
             End If
-        ElseIf formType = TestType.GEN_HF Or formType = TestType.BODY_FAT Or formType = TestType.AL_IQC Then
+        ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.company Or formType = formTypeList.iqcRFEP Then
             If cnt = 2 Then
                 txbAlIQCRF_1.Text = "측정중"
                 txbAlIQCRF_1.BackColor = Color.Yellow
@@ -509,7 +509,7 @@ RunAbort:
     End Sub
 
     Private Sub rfTestFail(cnt As Int16)
-        If formType = TestType.RF Then
+        If formType = formTypeList.prdRFMCEP Then
             If cnt = 2 Then
                 txbRFtest1.Text = "FAIL"
                 txbRFtest1.BackColor = Color.Red
@@ -523,7 +523,7 @@ RunAbort:
                 txbRFtest3.BackColor = Color.Red
                 txbRFtest3.Refresh()
             End If
-        ElseIf formType = TestType.GEN_HF Or formType = TestType.BODY_FAT Or formType = TestType.AL_IQC Then
+        ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.company Or formType = formTypeList.iqcRFEP Then
             If cnt = 2 Then
                 txbAlIQCRF_1.Text = "FAIL"
                 txbAlIQCRF_1.BackColor = Color.Red
@@ -555,7 +555,7 @@ RunAbort:
     End Sub
 
     Private Sub rfTestSuccess(cnt As Int16)
-        If formType = TestType.RF Then
+        If formType = formTypeList.prdRFMCEP Then
             If cnt = 2 Then
                 txbRFtest1.Text = "SUCCESS"
                 txbRFtest1.BackColor = Color.Green
@@ -569,7 +569,7 @@ RunAbort:
                 txbRFtest3.BackColor = Color.Green
                 txbRFtest3.Refresh()
             End If
-        ElseIf formType = TestType.GEN_HF Or formType = TestType.BODY_FAT Or formType = TestType.AL_IQC Then
+        ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.company Or formType = formTypeList.iqcRFEP Then
             If cnt = 2 Then
                 txbAlIQCRF_1.Text = "SUCCESS"
                 txbAlIQCRF_1.BackColor = Color.Green

@@ -352,7 +352,7 @@ EPTestError1:
     ''' box. epTestFail and epTestSuccess use the same mapping.
     ''' </summary>
     Private Sub epTestState(ByVal cnt As Short)
-        If formType = 6 Then
+        If formType = formTypeList.prdRFMCEP Then
             If cnt = 0 Then
                 txbEPtest1.Text = "진행중"
                 txbEPtest1.BackColor = Color.Yellow
@@ -367,7 +367,7 @@ EPTestError1:
                 txbEPtest3.BackColor = Color.Yellow
                 txbEPtest3.Refresh()
             End If
-        ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+        ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
             If cnt = 0 Then
                 txbAlIQCEP_1.Text = "진행중"
                 txbAlIQCEP_1.BackColor = Color.Yellow
@@ -400,7 +400,7 @@ EPTestError1:
     End Sub
 
     Private Sub epTestFail(ByVal cnt As Short)
-        If formType = 6 Then
+        If formType = formTypeList.prdRFMCEP Then
             If cnt = 0 Then
                 txbEPtest1.Text = "FAIL"
                 txbEPtest1.BackColor = Color.Red
@@ -414,7 +414,7 @@ EPTestError1:
                 txbEPtest3.BackColor = Color.Red
                 txbEPtest3.Refresh()
             End If
-        ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+        ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
             If cnt = 0 Then
                 txbAlIQCEP_1.Text = "FAIL"
                 txbAlIQCEP_1.BackColor = Color.Red
@@ -446,7 +446,7 @@ EPTestError1:
     End Sub
 
     Private Sub epTestSuccess(ByVal cnt As Short)
-        If formType = 6 Then
+        If formType = formTypeList.prdRFMCEP Then
             If cnt = 0 Then
                 txbEPtest1.Text = "SUCCESS"
                 txbEPtest1.BackColor = Color.Green
@@ -460,7 +460,7 @@ EPTestError1:
                 txbEPtest3.BackColor = Color.Green
                 txbEPtest3.Refresh()
             End If
-        ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+        ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
             If cnt = 0 Then
                 txbAlIQCEP_1.Text = "SUCCESS"
                 txbAlIQCEP_1.BackColor = Color.Green
@@ -640,10 +640,10 @@ EPTestError1:
     ''' for 5 only when ckbModeV2 is checked.
     ''' </summary>
     Private Function TempCheck() As Boolean
-        If formType = 1 Or formType = 3 Or formType = 2 Then
+        If formType = formTypeList.iqcHFRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.iqcHF Then
             Return True
-        ElseIf formType = 5 Or formType = 4 Or formType = 8 Then
-            If ckbModeV2.Checked Or formType = 4 Or formType = 8 Then
+        ElseIf formType = formTypeList.prdHF Or formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
+            If ckbModeV2.Checked Or formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                 Return True
             Else
                 Return False

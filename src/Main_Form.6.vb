@@ -405,13 +405,13 @@ EndLine:
     Private Sub btnRun_Click(sender As Object, e As EventArgs) Handles btnRun.Click
         StartClear()
         Select Case formType
-            Case 3
+            Case formTypeList.iqcRFEP
                 altoFunctionIQC()
-            Case 7
+            Case formTypeList.prdRFEP
                 AltoFunctionPD()
-            Case 9
+            Case formTypeList.company
                 CompanyFunction()
-            Case 1, 2, 4, 5, 6, 8
+            Case formTypeList.iqcHFRFEP, formTypeList.iqcHF, formTypeList.iqcDsHF, formTypeList.prdHF, formTypeList.prdRFMCEP, formTypeList.prdDsHF
                 StepFunction()
         End Select
         TestStep = TestList.Wait
@@ -433,7 +433,7 @@ EndLine:
             FailMain()
             MsgBox("지그를 연결한 후 동작하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo EndLine
         End If
-        If formType = 5 Or formType = 6 Then
+        If formType = formTypeList.prdHF Or formType = formTypeList.prdRFMCEP Then
             If CheckTDSNHead() = False Then
                 MsgBox("잘못된 시작 명령어를 입력하였습니다.", vbExclamation, (Program_Name & Program_Version)) : GoTo EndLine
             End If
@@ -458,21 +458,21 @@ EndLine:
             End If
         Next
         ' A stage that stops the run marks the unit failed and goes on to its records.
-        If formType = 4 Or formType = 5 Or formType = 8 Then
+        If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdHF Or formType = formTypeList.prdDsHF Then
             If BatteryTest() Then TestError = False : GoTo Save
         End If
-        If formType <> 6 Then
+        If formType <> formTypeList.prdRFMCEP Then
             If TempTest() Then TestError = False : GoTo Save
             If HFTestRun() Then GoTo Save
         End If
-        If formType = 1 Or formType = 6 Then
+        If formType = formTypeList.iqcHFRFEP Or formType = formTypeList.prdRFMCEP Then
             If RFTestRun() Then GoTo Save
-            If formType = 6 AndAlso MCTestRunSp() Then GoTo Save
+            If formType = formTypeList.prdRFMCEP AndAlso MCTestRunSp() Then GoTo Save
             If EPTestRun() Then GoTo Save
         End If
-        If formType = 4 Or formType = 8 Then
+        If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
             If DataWriteAL() Then TestError = False : GoTo Save
-        ElseIf formType = 5 Then
+        ElseIf formType = formTypeList.prdHF Then
             MeasureTimeFunc(True)
             MainTextChange("정보 입력중")
             TestStep = TestList.DataWrite
@@ -486,9 +486,9 @@ EndLine:
             txbWindow.AppendText("TD Data Write Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
         End If
 Save:
-        If formType = 5 Then
+        If formType = formTypeList.prdHF Then
             dbHFSave()
-        ElseIf formType = 6 Then
+        ElseIf formType = formTypeList.prdRFMCEP Then
             dbRFSave()
         End If
         TestStep = TestList.COUNT
@@ -506,13 +506,13 @@ Save:
         Next
         Dim recoder As String
         Select Case formType
-            Case 1
+            Case formTypeList.iqcHFRFEP
                 recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & HF & "," & RF & EP
-            Case 2
+            Case formTypeList.iqcHF
                 recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & HF
-            Case 5
+            Case formTypeList.prdHF
                 recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & HF
-            Case 6
+            Case formTypeList.prdRFMCEP
                 recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & RF
                 For n As Integer = 0 To 1
                     recoder &= "," & TestData.Test_MCWidth(n) & "," & TestData.Test_MCVpp(n) & "," & TestData.Test_MCFreq(n)
@@ -581,7 +581,7 @@ EndLine:
     ''' saves them. True = saved.
     ''' </summary>
     Private Function CountChanage() As Boolean
-        If formType = 6 Or formType = 7 Then
+        If formType = formTypeList.prdRFMCEP Or formType = formTypeList.prdRFEP Then
             RFReCount()
         Else
             IQCReCount()

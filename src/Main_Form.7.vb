@@ -47,25 +47,25 @@ Partial Public Class Main_Form
         End If
     End Sub
     Private Function CountUpdate() As Boolean
-        If formType = 7 Then
+        If formType = formTypeList.prdRFEP Then
             DBCmd = "UPDATE " & pd1CntTableNow & " SET PD1_AltoCnt = '" & txbDayCount.Text & "', PD1_AltoOkCnt = '" & txbOkCount.Text & _
                 "', PD1_AltoNgCnt = '" & txbNgCount.Text & "' WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 5 Then
+        ElseIf formType = formTypeList.prdHF Then
             DBCmd = "UPDATE " & pd1CntTableNow & " SET PD1_MaxHFTotalCnt = '" & txbDayCount.Text & "', PD1_MaxHFOkCnt = '" & txbOkCount.Text & _
                 "', PD1_MaxHFNgCnt = '" & txbNgCount.Text & "' WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 6 Then
+        ElseIf formType = formTypeList.prdRFMCEP Then
             DBCmd = "UPDATE " & pd1CntTableNow & " SET PD1_MaxRFTotalCnt = '" & txbDayCount.Text & "', PD1_MaxRFOkCnt = '" & txbOkCount.Text & _
                 "', PD1_MaxRFNgCnt = '" & txbNgCount.Text & "' WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 1 Then
+        ElseIf formType = formTypeList.iqcHFRFEP Then
             DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_MAXTotalCnt = '" & txbDayCount.Text & "', IQC_MAXOkCnt = '" & txbOkCount.Text & _
                 "', IQC_MAXNgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
-        ElseIf formType = 3 Then
+        ElseIf formType = formTypeList.iqcRFEP Then
             DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_ALTOTotalCnt = '" & txbDayCount.Text & "', IQC_ALTOOkCnt = '" & txbOkCount.Text & _
                 "', IQC_ALTONgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
-        ElseIf formType = 2 Then
+        ElseIf formType = formTypeList.iqcHF Then
             DBCmd = "UPDATE " & iqcCntTableNow & " SET IQC_EFFECTTotalCnt = '" & txbDayCount.Text & "', IQC_EFFECTOkCnt = '" & txbOkCount.Text & _
                 "', IQC_EFFECTNgCnt = '" & txbNgCount.Text & "' WHERE IQC_Date = '" & NowDate & "'"
-        ElseIf formType = 8 Then
+        ElseIf formType = formTypeList.prdDsHF Then
             Return Not DBCommand("UPDATE " & pd1CntTableNow & " SET PD1_DevTotalCnt = @p0, PD1_DevOkCnt = @p1, PD1_DevNgCnt = @p2 WHERE PD1_Date = @p3",
                                  txbDayCount.Text, txbOkCount.Text, txbNgCount.Text, NowDate)
         Else
@@ -160,85 +160,85 @@ Partial Public Class Main_Form
         Dim result As Boolean = True
         Select Case TestStep
             Case 12
-                If formType = 4 Or formType = 8 Then
+                If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSFirm
                 Else
                     result = False
                 End If
             Case 5
-                If formType = 5 Then
+                If formType = formTypeList.prdHF Then
                     targetLamp = txbBat
-                ElseIf formType = 4 Or formType = 8 Then
+                ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSBat
                 Else
                     result = False
                 End If
             Case 6
-                If formType = 5 Then
+                If formType = formTypeList.prdHF Then
                     targetLamp = txbTemp
-                ElseIf formType = 4 Or formType = 8 Then
+                ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSTemp
                 Else
                     result = False
                 End If
             Case 1
-                If formType = 5 Then
+                If formType = formTypeList.prdHF Then
                     targetLamp = txbHFresult
-                ElseIf formType = 1 Or formType = 2 Then
+                ElseIf formType = formTypeList.iqcHFRFEP Or formType = formTypeList.iqcHF Then
                     targetLamp = txbIQCHF
-                ElseIf formType = 4 Or formType = 8 Then
+                ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSHifu
                 Else
                     result = False
                 End If
             Case 2
-                If formType = 6 Then
+                If formType = formTypeList.prdRFMCEP Then
                     targetLamp = txbRFresult
-                ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+                ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
                     targetLamp = txbAlIQCRF
-                ElseIf formType = 1 Then
+                ElseIf formType = formTypeList.iqcHFRFEP Then
                     targetLamp = txbIQCRF
                 Else
                     result = False
                 End If
             Case 3
-                If formType = 6 Then
+                If formType = formTypeList.prdRFMCEP Then
                     targetLamp = txbMCresult
                 Else
                     result = False
                 End If
             Case 4
-                If formType = 6 Then
+                If formType = formTypeList.prdRFMCEP Then
                     targetLamp = txbEPresult
-                ElseIf formType = 7 Or formType = 3 Or formType = 9 Then
+                ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
                     targetLamp = txbAlIQCEP
-                ElseIf formType = 1 Then
+                ElseIf formType = formTypeList.iqcHFRFEP Then
                     targetLamp = txbIQCEP
                 Else
                     result = False
                 End If
             Case 7
-                If formType = 5 Then
+                If formType = formTypeList.prdHF Then
                     targetLamp = txbTDreg
-                ElseIf formType = 4 Or formType = 8 Then
+                ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSWrite
                 Else
                     result = False
                 End If
             Case 9
-                If formType = 5 Then
+                If formType = formTypeList.prdHF Then
                     targetLamp = txbDBreg
                 Else
                     result = False
                 End If
             Case 10
-                If formType = 4 Or formType = 8 Then
+                If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSWrite_2
                 Else
                     result = False
                 End If
             Case 11
-                If formType = 4 Or formType = 8 Then
+                If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSWrite_3
                 Else
                     result = False
@@ -280,7 +280,7 @@ Partial Public Class Main_Form
     End Sub
     Private Function dbAltoSave() As Boolean
         Dim isExist As Boolean
-        If formType = 7 Then
+        If formType = formTypeList.prdRFEP Then
             MeasureTimeFunc(True)
             MainTextChange("DB입력중..")
             TestStep = 9

@@ -152,7 +152,7 @@ Partial Public Class Main_Form
         End If
 
         If DBCommand(DBCmd) = True Then
-            If formType = 5 Or formType = 6 Then
+            If formType = formTypeList.prdHF Or formType = formTypeList.prdRFMCEP Then
                 '스텝 먼저 입력 후 완료.
                 For i As Decimal = 1 To nudSaveCk.Value
                     chker = False

@@ -134,7 +134,7 @@ Partial Public Class Main_Form
     ''' so later edits to a box are seen without calling this again.
     ''' </summary>
     Private Sub typeDataSetting()
-        If formType = 3 Or formType = 7 Then
+        If formType = formTypeList.iqcRFEP Or formType = formTypeList.prdRFEP Then
             TmpMin(0) = txbTpDevMin_AL '디바이스 온도 최소
             TmpMin(1) = txbTpCartMin_AL '카트리지 온도 최소
             TmpMax(0) = txbTpDevMax_AL 'txbTpDevMax 디바이스 온도 최대
@@ -160,7 +160,7 @@ Partial Public Class Main_Form
             FWVerNow = txbFirmVer_AL
             BatCapacityMin = txbBatMin_AL
             BatCapacityMax = txbBatMax_AL
-        ElseIf formType = 4 Or formType = 8 Then
+        ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
             TmpMin(0) = txbDSTmpDe_stMin
             TmpMin(1) = txbDSTmpCa_stMin
             TmpMax(0) = txbDSTmpDe_stMax
@@ -204,7 +204,7 @@ Partial Public Class Main_Form
         End If
 
         ' formType 9 keeps no daily counts. On any count error the display falls back to 0.
-        If formType <> 9 Then
+        If formType <> formTypeList.company Then
             If todayCountSet() Then
                 txbWindow.AppendText("Today Count Setting Error ! " & vbCrLf)
                 txbDayCount.Text = "0"
@@ -425,7 +425,7 @@ Partial Public Class Main_Form
         ' The date is stored as yyyy-MM-dd text and matched exactly in the WHERE clauses.
         NowDate = Format(Now(), "yyyy-MM-dd")
         '오늘 짜리 데이터가 있는지 체크 혹은 삽입
-        If formType = 1 Or formType = 3 Or formType = 2 Then
+        If formType = formTypeList.iqcHFRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.iqcHF Then
             DBCmd = "SELECT COUNT(NUMBER) FROM " & iqcCntTableNow & " WHERE IQC_Date = '" & NowDate & "'"
             If Val(DBQueryScalar(DBCmd)) = 0 Then
                 DBCmd = "INSERT INTO " & iqcCntTableNow & " (IQC_Date) VALUES ('" & NowDate & "')"
@@ -446,19 +446,19 @@ Partial Public Class Main_Form
         End If
 
         '모델 별 DB 정보 읽어오기.
-        If formType = 7 Then
+        If formType = formTypeList.prdRFEP Then
             DBCmd = "SELECT PD1_AltoCnt,PD1_AltoOkCnt,PD1_AltoNgCnt FROM " & pd1CntTableNow & " WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 5 Then
+        ElseIf formType = formTypeList.prdHF Then
             DBCmd = "SELECT PD1_MaxHFTotalCnt,PD1_MaxHFOkCnt,PD1_MaxHFNgCnt FROM " & pd1CntTableNow & " WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 6 Then
+        ElseIf formType = formTypeList.prdRFMCEP Then
             DBCmd = "SELECT PD1_MaxRFTotalCnt,PD1_MaxRFOkCnt,PD1_MaxRFNgCnt FROM " & pd1CntTableNow & " WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 8 Then
+        ElseIf formType = formTypeList.prdDsHF Then
             DBCmd = "SELECT PD1_DevTotalCnt,PD1_DevOkCnt,PD1_DevNgCnt FROM " & pd1CntTableNow & " WHERE PD1_Date = '" & NowDate & "'"
-        ElseIf formType = 1 Then
+        ElseIf formType = formTypeList.iqcHFRFEP Then
             DBCmd = "SELECT IQC_MAXTotalCnt,IQC_MAXOkCnt,IQC_MAXNgCnt FROM " & iqcCntTableNow & " WHERE IQC_Date = '" & NowDate & "'"
-        ElseIf formType = 3 Then
+        ElseIf formType = formTypeList.iqcRFEP Then
             DBCmd = "SELECT IQC_ALTOTotalCnt,IQC_ALTOOkCnt,IQC_ALTONgCnt FROM " & iqcCntTableNow & " WHERE IQC_Date = '" & NowDate & "'"
-        ElseIf formType = 2 Then
+        ElseIf formType = formTypeList.iqcHF Then
             DBCmd = "SELECT IQC_EFFECTTotalCnt,IQC_EFFECTOkCnt,IQC_EFFECTNgCnt FROM " & iqcCntTableNow & " WHERE IQC_Date = '" & NowDate & "'"
         Else
             todayCountSwitch1 = True

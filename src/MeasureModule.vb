@@ -26,18 +26,10 @@ Module MeasureModule
     End Function
 
     ''' <summary>
-    ''' Code_HiFU and Code_RF are the jig's test-mode codes (mftmode), in the order of TestList.
-    ''' The rest are formType values, named after the boxes each form fills.
+    ''' The jig's test-mode codes (mftmode), in the order of TestList.
     ''' </summary>
     Public Enum TestType
         Code_HiFU = 1
         Code_RF = 2
-        AL_IQC = 3
-        HS_Cart = 4
-        HFGen = 5
-        RF = 6
-        GEN_HF = 7
-        DS_Cart = 8
-        BODY_FAT = 9
     End Enum
 End Module
