@@ -21,7 +21,7 @@ Partial Public Class Main_Form
         ' Any failure, including folder creation or file access, jumps to EH, which reports it and
         ' marks the run red instead of throwing.
         On Error GoTo EH
-        TestStep = 11
+        TestStep = TestList.CSV
 
         Dim CSVgroup1 As String
         Dim CSVgroup2 As String

@@ -165,7 +165,7 @@ Partial Public Class Main_Form
     End Function
 
     Private Function FirmVerCheck() As Boolean
-        TestStep = 12
+        TestStep = TestList.Firmware
         ' Cleared first so that a failed send leaves the version empty instead of holding the
         ' previous unit's value.
         TestData.Test_Firmware = String.Empty

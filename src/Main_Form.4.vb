@@ -18,7 +18,7 @@ Partial Public Class Main_Form
     Public Function HFTestRun() As Boolean
         MeasureTimeFunc(True)
         MainTextChange("HIFU 측정중")
-        TestStep = 1
+        TestStep = TestList.HIFU
 
         TestRunningState(0, Color.Yellow)
 
@@ -353,7 +353,7 @@ RunEnd:
         Try
             MeasureTimeFunc(True)
             MainTextChange("RF 측정중")
-            TestStep = 2
+            TestStep = TestList.RF
 
             TestRunningState(0, Color.Yellow)
 

@@ -32,7 +32,7 @@ Partial Public Class Main_Form
 
             MeasureTimeFunc(True)
             MainTextChange("미세전류 측정중")
-            TestStep = 3
+            TestStep = TestList.MC
             TestRunningState(0, Color.Yellow)
 
             Dim widthText As String
@@ -215,7 +215,7 @@ TestError:
 
         Dim i As Short = 0
         Try
-            TestStep = 4
+            TestStep = TestList.EP
             MeasureTimeFunc(True)
             MainTextChange("EP 측정중")
             TestRunningState(0, Color.Yellow)
@@ -495,7 +495,7 @@ EPTestError1:
     Private Function JigRun_On() As Boolean
         Try
             MeasureTimeFunc(True)
-            TestStep = 0
+            TestStep = TestList.Start
             MainTextChange("전원 ON")
             If TestMode_On(0) = False Then
                 Jig_End()
@@ -519,7 +519,7 @@ EPTestError1:
     Private Function BatteryTest() As Boolean
         MeasureTimeFunc(True)
         MainTextChange("배터리 측정중")
-        TestStep = 5
+        TestStep = TestList.Battey
         TestRunningState(0, Color.Yellow)
         TestData.Test_Battery = 0
         Try
@@ -560,7 +560,7 @@ EPTestError1:
 
         MeasureTimeFunc(True)
         MainTextChange("온도 데이터 측정중")
-        TestStep = 6
+        TestStep = TestList.Temp
         TestRunningState(0, Color.Yellow)
 
         Temp_Data = RunTemp()

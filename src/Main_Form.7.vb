@@ -159,13 +159,13 @@ Partial Public Class Main_Form
         Dim targetLamp As New TextBox
         Dim result As Boolean = True
         Select Case TestStep
-            Case 12
+            Case TestList.Firmware
                 If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSFirm
                 Else
                     result = False
                 End If
-            Case 5
+            Case TestList.Battey
                 If formType = formTypeList.prdHF Then
                     targetLamp = txbBat
                 ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
@@ -173,7 +173,7 @@ Partial Public Class Main_Form
                 Else
                     result = False
                 End If
-            Case 6
+            Case TestList.Temp
                 If formType = formTypeList.prdHF Then
                     targetLamp = txbTemp
                 ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
@@ -181,7 +181,7 @@ Partial Public Class Main_Form
                 Else
                     result = False
                 End If
-            Case 1
+            Case TestList.HIFU
                 If formType = formTypeList.prdHF Then
                     targetLamp = txbHFresult
                 ElseIf formType = formTypeList.iqcHFRFEP Or formType = formTypeList.iqcHF Then
@@ -191,7 +191,7 @@ Partial Public Class Main_Form
                 Else
                     result = False
                 End If
-            Case 2
+            Case TestList.RF
                 If formType = formTypeList.prdRFMCEP Then
                     targetLamp = txbRFresult
                 ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
@@ -201,13 +201,13 @@ Partial Public Class Main_Form
                 Else
                     result = False
                 End If
-            Case 3
+            Case TestList.MC
                 If formType = formTypeList.prdRFMCEP Then
                     targetLamp = txbMCresult
                 Else
                     result = False
                 End If
-            Case 4
+            Case TestList.EP
                 If formType = formTypeList.prdRFMCEP Then
                     targetLamp = txbEPresult
                 ElseIf formType = formTypeList.prdRFEP Or formType = formTypeList.iqcRFEP Or formType = formTypeList.company Then
@@ -217,7 +217,7 @@ Partial Public Class Main_Form
                 Else
                     result = False
                 End If
-            Case 7
+            Case TestList.DataWrite
                 If formType = formTypeList.prdHF Then
                     targetLamp = txbTDreg
                 ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
@@ -225,19 +225,19 @@ Partial Public Class Main_Form
                 Else
                     result = False
                 End If
-            Case 9
+            Case TestList.DBWrite
                 If formType = formTypeList.prdHF Then
                     targetLamp = txbDBreg
                 Else
                     result = False
                 End If
-            Case 10
+            Case TestList.COUNT
                 If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSWrite_2
                 Else
                     result = False
                 End If
-            Case 11
+            Case TestList.CSV
                 If formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
                     targetLamp = txbDSWrite_3
                 Else
@@ -283,7 +283,7 @@ Partial Public Class Main_Form
         If formType = formTypeList.prdRFEP Then
             MeasureTimeFunc(True)
             MainTextChange("DB입력중..")
-            TestStep = 9
+            TestStep = TestList.DBWrite
             TestRunningState(0, Color.Yellow)
             Dim serialNo As String = SqlLiteral(TestData.Test_Serial)
             Dim firmware As String = SqlLiteral(TestData.Test_Firmware)

@@ -21,7 +21,7 @@ Partial Public Class Main_Form
         MeasureTimeFunc(True)
 
         MainTextChange("DB입력중..")
-        TestStep = 9
+        TestStep = TestList.DBWrite
         TestRunningState(0, Color.Yellow)
         Dim chker As Boolean = False
         ''''''''''''''''''''''''''''''''
@@ -102,7 +102,7 @@ Partial Public Class Main_Form
         MeasureTimeFunc(True)
 
         MainTextChange("DB입력중..")
-        TestStep = 9
+        TestStep = TestList.DBWrite
         TestRunningState(0, Color.Yellow)
         Dim chker As Boolean = False
         processNum = 0

@@ -88,10 +88,10 @@ Partial Public Class Main_Form
     Dim TDDataSet(5) As String
 
     ''' <summary>
-    ''' txbBarcode_TextChanged handles scans only while TestStep is 13, so this start value lets
-    ''' barcodes be read straight after load.
+    ''' txbBarcode_TextChanged handles scans only while TestStep is TestList.Wait, so this start
+    ''' value lets barcodes be read straight after load.
     ''' </summary>
-    Dim TestStep As Integer = 13
+    Dim TestStep As Integer = TestList.Wait
 
     Dim HifuStep(4) As Short
     Dim HFTest_Count As Integer = 2
@@ -326,7 +326,7 @@ Partial Public Class Main_Form
         ' Only the first character of a scan is handled here. After SetInputCnt, InputCnt is
         ' nonzero, so later characters just accumulate in the box until BarTimer counts down.
         If InputCnt = 0 And chbUseBarcode.Checked = True Then
-            If TestStep = 13 Then
+            If TestStep = TestList.Wait Then
                 Dim SNfull As String = txbBarcode.Text
                 txbCmdWindow.AppendText(SNfull)
                 If Len(SNfull) > 1 Then
