@@ -144,12 +144,12 @@ Partial Public Class Main_Form
         End If
         FileWriter.Close()
 
-        TestRunningState(2, Color.Green)
+        TestRunningState(testRunningList.Success, Color.Green)
         Return False
 
 EH:
         MsgBox("Logdata save fail!" & Err.Description)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         Return True
     End Function
 

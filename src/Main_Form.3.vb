@@ -184,12 +184,12 @@ Partial Public Class Main_Form
             ' The version must match the expected text in FWVerNow exactly, case included.
             If TestData.Test_Firmware = FWVerNow.Text Then
                 txbVer.ForeColor = Color.Blue
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
                 txbWindow.AppendText("Firmware Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
                 Return False 'OK
             Else
                 txbVer.ForeColor = Color.Red
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 txbWindow.AppendText("Firmware Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
                 Return True 'ERROR
             End If

@@ -20,7 +20,7 @@ Partial Public Class Main_Form
         MainTextChange("HIFU 측정중")
         TestStep = TestList.HIFU
 
-        TestRunningState(0, Color.Yellow)
+        TestRunningState(testRunningList.Running, Color.Yellow)
 
         Dim ErrorCheck As Boolean = False
 
@@ -178,10 +178,10 @@ Partial Public Class Main_Form
         ' A limit failure still falls through to the timing log and Return False. Only an early
         ' stop reaches RunFail.
         If ErrorCheck Then
-            TestRunningState(1, Color.Red)
+            TestRunningState(testRunningList.Fail, Color.Red)
             TestError = False
         Else
-            TestRunningState(2, Color.Green)
+            TestRunningState(testRunningList.Success, Color.Green)
         End If
 
         txbWindow.AppendText("Hifu Test Full Time : " & MeasureTimeFunc(False) & vbCrLf)
@@ -192,7 +192,7 @@ RunFail:
 RunEnd:
         MeasureTimeFunc(False)
         TestError = False
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         Return True
 
     End Function
@@ -355,7 +355,7 @@ RunEnd:
             MainTextChange("RF 측정중")
             TestStep = TestList.RF
 
-            TestRunningState(0, Color.Yellow)
+            TestRunningState(testRunningList.Running, Color.Yellow)
 
             Dim scopypResult As String = String.Empty
             Dim ErrorCheck As Boolean = False
@@ -433,10 +433,10 @@ RunEnd:
             Next
 
             If ErrorCheck Then
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 TestError = False
             Else
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
             End If
 
             txbWindow.AppendText("RF Test Full Time : " & MeasureTimeFunc(False) & vbCrLf)
@@ -451,7 +451,7 @@ RunFail:
         rfTestFail(ch)
 RunAbort:
         txbWindow.AppendText("Run RF FAIL" & vbCrLf)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
         MeasureTimeFunc(False)
         Return True

@@ -33,7 +33,7 @@ Partial Public Class Main_Form
             MeasureTimeFunc(True)
             MainTextChange("미세전류 측정중")
             TestStep = TestList.MC
-            TestRunningState(0, Color.Yellow)
+            TestRunningState(testRunningList.Running, Color.Yellow)
 
             Dim widthText As String
             Dim trigStr As String
@@ -102,10 +102,10 @@ Partial Public Class Main_Form
             Next
 
             If Fail_checked Then
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 TestError = False
             Else
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
             End If
             txbWindow.AppendText("MC Test Full Time : " & MeasureTimeFunc(False) & vbNewLine)
         Catch ex As Exception
@@ -116,7 +116,7 @@ Partial Public Class Main_Form
 ' This failure path also stops the timer started at entry, as every other exit does.
 TestError:
         txbWindow.AppendText("Run MC FAIL" & vbNewLine)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
         MeasureTimeFunc(False)
         Return True
@@ -218,7 +218,7 @@ TestError:
             TestStep = TestList.EP
             MeasureTimeFunc(True)
             MainTextChange("EP 측정중")
-            TestRunningState(0, Color.Yellow)
+            TestRunningState(testRunningList.Running, Color.Yellow)
 
             fail_checked = False
 
@@ -319,10 +319,10 @@ TestError:
             Next
 
             If fail_checked Then
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 TestError = False
             Else
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
             End If
             txbWindow.AppendText("EP Test Full Time : " & MeasureTimeFunc(False) & vbNewLine)
 
@@ -340,7 +340,7 @@ EPTestError:
         epTestFail(i)
 EPTestError1:
         txbWindow.AppendText("Run EP FAIL" & vbNewLine)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
         MeasureTimeFunc(False)
         EPTestRun = True
@@ -520,14 +520,14 @@ EPTestError1:
         MeasureTimeFunc(True)
         MainTextChange("배터리 측정중")
         TestStep = TestList.Battey
-        TestRunningState(0, Color.Yellow)
+        TestRunningState(testRunningList.Running, Color.Yellow)
         TestData.Test_Battery = 0
         Try
             Dim Bat_Data As String
             Bat_Data = RunBattery()
             If Bat_Data = "conerror" Then
                 txbWindow.AppendText("JIG Serial Battery Test Connect Error " & vbNewLine)
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 MeasureTimeFunc(False)
                 Return True
             End If
@@ -536,18 +536,18 @@ EPTestError1:
             ' Both limits are inclusive. Unlike MC and EP, an out-of-range reading returns True.
             If TestData.Test_Battery >= CSng(BatCapacityMin.Text) And TestData.Test_Battery <= CSng(BatCapacityMax.Text) Then
                 txbVolt.ForeColor = Color.Blue
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
                 txbWindow.AppendText("Battery Volt Check : " & MeasureTimeFunc(False) & vbNewLine)
                 Return False
             Else
                 txbVolt.ForeColor = Color.Red
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 txbWindow.AppendText("Battery Volt Check FAIL : " & MeasureTimeFunc(False) & vbNewLine)
                 Return True
             End If
         Catch ex As InvalidCastException
             txbWindow.AppendText("JIG Serial Battery Test Min Or Max Result Error : TimeOut" & vbNewLine)
-            TestRunningState(1, Color.Red)
+            TestRunningState(testRunningList.Fail, Color.Red)
             MeasureTimeFunc(False)
             Return True
         End Try
@@ -561,13 +561,13 @@ EPTestError1:
         MeasureTimeFunc(True)
         MainTextChange("온도 데이터 측정중")
         TestStep = TestList.Temp
-        TestRunningState(0, Color.Yellow)
+        TestRunningState(testRunningList.Running, Color.Yellow)
 
         Temp_Data = RunTemp()
         If Temp_Data = "conerror" Then
             MsgBox("제품과의 연결이 올바르지 않습니다. 연결 상태를 확인하여 주십시오.", MsgBoxStyle.Critical, Program_Name & Program_Version)
             MeasureTimeFunc(False)
-            TestRunningState(1, Color.Red)
+            TestRunningState(testRunningList.Fail, Color.Red)
             Return True
         End If
         fail_checked = False
@@ -598,7 +598,7 @@ EPTestError1:
         Else
             txbWindow.AppendText("Temperature Test Connecter Error : " & vbNewLine)
             MeasureTimeFunc(False)
-            TestRunningState(1, Color.Red)
+            TestRunningState(testRunningList.Fail, Color.Red)
             Return True
         End If
         ' In single-sensor mode only sensor 0 is judged. Sensor 1 is zeroed after it has already
@@ -627,11 +627,11 @@ EPTestError1:
         TempSet(1).Refresh()
         If fail_checked Then
             txbWindow.AppendText("Temperature Full Time : " & MeasureTimeFunc(False) & vbNewLine)
-            TestRunningState(1, Color.Red)
+            TestRunningState(testRunningList.Fail, Color.Red)
             Return True
         Else
             txbWindow.AppendText("Temperature Full Time : " & MeasureTimeFunc(False) & vbNewLine)
-            TestRunningState(2, Color.Green)
+            TestRunningState(testRunningList.Success, Color.Green)
             Return False
         End If
     End Function

@@ -476,12 +476,12 @@ EndLine:
             MeasureTimeFunc(True)
             MainTextChange("정보 입력중")
             TestStep = TestList.DataWrite
-            TestRunningState(0, Color.Yellow)
+            TestRunningState(testRunningList.Running, Color.Yellow)
             If ResetData() OrElse SerialWrite(TestData.Test_Serial) OrElse FreqWrite(Val(TDDataSet(TD_Data.Freq)), Val(TDDataSet(TD_Data.power))) Then
-                TestRunningState(1, Color.Red)
+                TestRunningState(testRunningList.Fail, Color.Red)
                 TestError = False
             Else
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
             End If
             txbWindow.AppendText("TD Data Write Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
         End If
@@ -493,9 +493,9 @@ Save:
         End If
         TestStep = TestList.COUNT
         If CountChanage() Then
-            TestRunningState(2, Color.Green)
+            TestRunningState(testRunningList.Success, Color.Green)
         Else
-            TestRunningState(1, Color.Red)
+            TestRunningState(testRunningList.Fail, Color.Red)
             TestError = False
         End If
         Dim HF As String = String.Join(",", TestData.Test_HFData)
@@ -561,17 +561,17 @@ EndLine:
         MeasureTimeFunc(True)
         MainTextChange("정보 입력중")
         TestStep = TestList.DataWrite
-        TestRunningState(0, Color.Yellow)
+        TestRunningState(testRunningList.Running, Color.Yellow)
         Dim fields As String = TestData.Test_Serial & "," & ModelCode & "," & NowDate & "," & nudJigNum.Value & "," & TestData.Test_Firmware
         If ModelCode.Length = 2 Then fields &= "," & CartTypeName & "," & TestData.Test_Battery
         tmpCmdMessage = "wrsconf1"
         cmdMessage = "[" & tmpCmdMessage & " " & fields & "]"
         If SendData(cmdMessage) = False AndAlso PollingReceiveData(JIGDT_Timeout) = fields Then
-            TestRunningState(2, Color.Green)
+            TestRunningState(testRunningList.Success, Color.Green)
             txbWindow.AppendText("Data Write Time(ms) : " & MeasureTimeFunc(False) & vbCrLf)
             Return False
         End If
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         txbWindow.AppendText("Data Write FAIL : " & MeasureTimeFunc(False) & vbCrLf)
         Return True
     End Function

@@ -155,7 +155,7 @@ Partial Public Class Main_Form
         textRunning(TestStep).Text = "F A I L"
         textRunning(TestStep).BackColor = Color.Red
     End Sub
-    Private Sub TestRunningState(ByVal stateType As Short, ByVal bColor As Color)
+    Private Sub TestRunningState(ByVal stateType As testRunningList, ByVal bColor As Color)
         Dim targetLamp As New TextBox
         Dim result As Boolean = True
         Select Case TestStep
@@ -284,7 +284,7 @@ Partial Public Class Main_Form
             MeasureTimeFunc(True)
             MainTextChange("DB입력중..")
             TestStep = TestList.DBWrite
-            TestRunningState(0, Color.Yellow)
+            TestRunningState(testRunningList.Running, Color.Yellow)
             Dim serialNo As String = SqlLiteral(TestData.Test_Serial)
             Dim firmware As String = SqlLiteral(TestData.Test_Firmware)
             DBCmd = "SELECT EXISTS(SELECT 1 FROM " & rfTableNow & " WHERE PV_SN='" & serialNo & "') AS A;"
@@ -343,13 +343,13 @@ Partial Public Class Main_Form
                 If nextSave = False Then GoTo g02
             End If
             txbWindow.AppendText("DataBase Save Full Time : " & CStr(MeasureTimeFunc(False)) & vbCrLf)
-            TestRunningState(2, Color.Green)
+            TestRunningState(testRunningList.Success, Color.Green)
         End If
         Return True
 g02:
         txbWindow.AppendText("DataBase Save FAIL" & vbCrLf)
         MeasureTimeFunc(False)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
         Return False
     End Function

@@ -22,7 +22,7 @@ Partial Public Class Main_Form
 
         MainTextChange("DB입력중..")
         TestStep = TestList.DBWrite
-        TestRunningState(0, Color.Yellow)
+        TestRunningState(testRunningList.Running, Color.Yellow)
         Dim chker As Boolean = False
         ''''''''''''''''''''''''''''''''
         ''RF DB 처리
@@ -87,14 +87,14 @@ Partial Public Class Main_Form
             Next
             If chker = True Then
                 txbWindow.AppendText("DataBase Save Full Time : " & MeasureTimeFunc(False) & vbCrLf)
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
                 Return True
             End If
         End If
 
         txbWindow.AppendText("DataBase Save FAIL" & vbCrLf)
         MeasureTimeFunc(False)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
         Return False
     End Function
@@ -103,7 +103,7 @@ Partial Public Class Main_Form
 
         MainTextChange("DB입력중..")
         TestStep = TestList.DBWrite
-        TestRunningState(0, Color.Yellow)
+        TestRunningState(testRunningList.Running, Color.Yellow)
         Dim chker As Boolean = False
         processNum = 0
         ''''''''''''''''''''''''''''''''
@@ -181,14 +181,14 @@ Partial Public Class Main_Form
 
             If chker = True Then
                 txbWindow.AppendText("DataBase Save Full Time : " & MeasureTimeFunc(False) & vbCrLf)
-                TestRunningState(2, Color.Green)
+                TestRunningState(testRunningList.Success, Color.Green)
                 Return True
             End If
         End If
 
         txbWindow.AppendText("DataBase Save FAIL" & vbCrLf)
         MeasureTimeFunc(False)
-        TestRunningState(1, Color.Red)
+        TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
         Return False
     End Function

@@ -218,9 +218,9 @@ Partial Public Class Main_Form
     Public Sub Data_Setting()
         typeDataSetting()
 
-        testState(0) = "Running"
-        testState(1) = "F A I L"
-        testState(2) = "O K"
+        testState(testRunningList.Running) = "Running"
+        testState(testRunningList.Fail) = "F A I L"
+        testState(testRunningList.Success) = "O K"
 
         'JIGON Duty Set
         HifuStep(0) = CShort(txbFrStep1.Text) 'txbFrStep1 : JIGON duty Step1
