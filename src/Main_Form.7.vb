@@ -8,7 +8,7 @@ Partial Public Class Main_Form
     'Application Data
     Private XMoveCrd As Short
     Private YMoveCrd As Short
-    Private processNum As Short
+    Private processNum As TestStepList
 
     Friend WithEvents txbTDSN As System.Windows.Forms.TextBox
     Friend WithEvents txbDate As System.Windows.Forms.TextBox
@@ -27,19 +27,19 @@ Partial Public Class Main_Form
     Private Sub RFReCount()
         If dupDATA = 0 Then
             txbDayCount.Text = CStr(Val(txbDayCount.Text) + 1)
-            If processNum = 23 Or processNum = 27 Then
+            If processNum = TestStepList.RF_NewSuc Or processNum = TestStepList.RF_ReSuc Then
                 txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
             Else
                 txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
             End If
         Else
-            If Val(TDDataSet(0)) = 24 Or Val(TDDataSet(0)) = 28 Then
-                If processNum = 23 Or processNum = 27 Then
+            If Val(TDDataSet(0)) = TestStepList.RF_NewFail Or Val(TDDataSet(0)) = TestStepList.RF_ReFail Then
+                If processNum = TestStepList.RF_NewSuc Or processNum = TestStepList.RF_ReSuc Then
                     txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
                     txbNgCount.Text = CStr(Val(txbNgCount.Text) - 1)
                 End If
             Else
-                If processNum = 24 Or processNum = 28 Then
+                If processNum = TestStepList.RF_NewFail Or processNum = TestStepList.RF_ReFail Then
                     txbOkCount.Text = CStr(Val(txbOkCount.Text) - 1)
                     txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
                 End If
@@ -299,9 +299,9 @@ Partial Public Class Main_Form
                 "',EP_R3Freq='" & TestData.Test_EPFreq(2) & "',EP_R3PWidth='" & TestData.Test_EPPWidth(2) & "',EP_R3NWidth='" & TestData.Test_EPNWidth(2) & _
                 "' WHERE PV_SN = '" & serialNo & "'"
                 If TestError = False Then
-                    processNum = 28
+                    processNum = TestStepList.RF_ReFail
                 Else
-                    processNum = 27
+                    processNum = TestStepList.RF_ReSuc
                 End If
             Else
                 DBCmd = "INSERT INTO " & rfTableNow & "(PV_SN,TestDate,TestTime,RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq,EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," & _
@@ -312,9 +312,9 @@ Partial Public Class Main_Form
                     "','" & TestData.Test_EPPWidth(1) & "','" & TestData.Test_EPNWidth(1) & "','" & TestData.Test_EPVpp(2) & "','" & TestData.Test_EPFreq(2) & _
                     "','" & TestData.Test_EPPWidth(2) & "','" & TestData.Test_EPNWidth(2) & "')"
                 If TestError = False Then
-                    processNum = 24
+                    processNum = TestStepList.RF_NewFail
                 Else
-                    processNum = 23
+                    processNum = TestStepList.RF_NewSuc
                 End If
             End If
             txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(processNum) & vbCrLf)

@@ -46,9 +46,9 @@ Partial Public Class Main_Form
                     "',EP_R3Vpp='" & TestData.Test_EPVpp(2) & "',EP_R3Freq='" & TestData.Test_EPFreq(2) &
                     "',EP_R3PWidth='" & TestData.Test_EPPWidth(2) & "',EP_R3NWidth='" & TestData.Test_EPNWidth(2) & "' WHERE PV_SN = '" & TestData.Test_Serial & "'"
             If TestError = False Then
-                processNum = 28
+                processNum = TestStepList.RF_ReFail
             Else
-                processNum = 27
+                processNum = TestStepList.RF_ReSuc
             End If
         Else
             DBCmd = "INSERT INTO " & rfTableNow & "(PV_SN,TestDate,TestTime,RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq,MC_R1Wave,MC_R1Vpp,MC_R1Freq,MC_R2Wave,MC_R2Vpp,MC_R2Freq,EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth,EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth,EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth) VALUE ('" & TestData.Test_Serial & "','" & NowDate & "','" & NowTime &
@@ -65,9 +65,9 @@ Partial Public Class Main_Form
                     "','" & TestData.Test_EPVpp(2) & "','" & TestData.Test_EPFreq(2) &
                     "','" & TestData.Test_EPPWidth(2) & "','" & TestData.Test_EPNWidth(2) & "')"
             If TestError = False Then
-                processNum = 24
+                processNum = TestStepList.RF_NewFail
             Else
-                processNum = 23
+                processNum = TestStepList.RF_NewSuc
             End If
         End If
         '스텝 먼저 입력 후 완료.
@@ -125,11 +125,11 @@ Partial Public Class Main_Form
                         "HF_R3Value = '" & TestData.Test_HFData(2) & "'" &
                         " WHERE PV_SN = '" & TestData.Test_Serial & "'"
             If TestError = False Then
-                '성공 시
-                processNum = 26
-            Else
                 '실패 시
-                processNum = 25
+                processNum = TestStepList.HF_ReFail
+            Else
+                '성공 시
+                processNum = TestStepList.HF_ReSuc
             End If
         Else
             '없을 경우
@@ -145,9 +145,9 @@ Partial Public Class Main_Form
                         TestData.Test_HFData(1) & "','" &
                         TestData.Test_HFData(2) & "')"
             If TestError = False Then
-                processNum = 22
+                processNum = TestStepList.HF_NEWFail
             Else
-                processNum = 21
+                processNum = TestStepList.HF_NewSuc
             End If
         End If
 
@@ -290,7 +290,7 @@ Partial Public Class Main_Form
         'Testdata to Savedb
         '##############################################################
         For i As Decimal = 0 To nudSaveCk.Value - 1
-            DBCmd = "Update " & TDTableNow & " SET TestStep = '" & 23 &
+            DBCmd = "Update " & TDTableNow & " SET TestStep = '" & TestStepList.RF_NewSuc &
                     "', Ct_Model = '" & ModelName &
                     "', Ct_Type = '" & CartTypeName &
                     "',Ct_Frequency = '" & TDDataSet(2) &
@@ -308,7 +308,7 @@ Partial Public Class Main_Form
             'trigger를 생성해 TestStep listener를 작동하게함.
             DBCmd = "SELECT TestStep FROM " & TDTableNow & " WHERE PV_SN = '" & TestData.Test_Serial & "'"
             Dim TestStepNum As Short = Val(DBQueryScalar(DBCmd))
-            If TestStepNum = 23 Then Exit For
+            If TestStepNum = TestStepList.RF_NewSuc Then Exit For
             If i = nudSaveCk.Value - 1 Then txbWindow.AppendText("DataBase Save : FAIL" & vbCrLf) : Return True
         Next
         '----------완료 후 출력-----------'
