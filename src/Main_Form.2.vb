@@ -79,7 +79,7 @@ Partial Public Class Main_Form
 
         ' Only *CLS is sent, never *RST, so it clears status and leaves settings alone. Any
         ' analyser setting not sent below keeps whatever state the instrument already had.
-        If ConnectSelect = 0 Then
+        If ConnectSelect = ConnectList.USB Then
             Result = RunCommand("*CLS")
             If Result <> "PASS" Then
                 txbWindow.AppendText("Spectrum Data initialization Error:" & Result & vbCrLf)
@@ -207,7 +207,7 @@ Partial Public Class Main_Form
                 txbWindow.AppendText("Spectrum Ref Level Setting :" & Result & vbCrLf)
             End If
 
-        ElseIf ConnectSelect = 1 Then 'LAN Command
+        ElseIf ConnectSelect = ConnectList.GPIB Then 'LAN Command
 
         Else
             MsgBox("잘못된 연결 방식의 Spectrum 입니다. 확인하여 주십시오.", MsgBoxStyle.Critical)

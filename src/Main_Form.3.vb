@@ -511,10 +511,11 @@ Partial Public Class Main_Form
 
     Private Function StepSearch() As Boolean
         DBCmd = "SELECT TestStep FROM " & NonTDTableNow & " WHERE PV_SN = '" & SqlText(TestData.Test_Serial) & "'"
-        TDDataSet(0) = DBQueryScalar(DBCmd)
+        TDDataSet(TD_Data.TestStep) = DBQueryScalar(DBCmd)
 
-        ' Returns True when the load fails. Otherwise TDDataSet(0) holds the raw TestStep value.
-        If TDDataSet(0) = "False" Then
+        ' Returns True when the load fails. Otherwise TDDataSet(TD_Data.TestStep) holds the raw
+        ' TestStep value.
+        If TDDataSet(TD_Data.TestStep) = "False" Then
             txbWindow.AppendText("DataBase TestStep DATA Load Fail!!" & vbCrLf)
             Return True
         Else

@@ -50,7 +50,7 @@ Partial Public Class Main_Form
 
             ' With ConnectSelect 1 the analyser is only reset. The center frequency, trace clear
             ' and max hold setup are done only on the other path.
-            If ConnectSelect = 1 Then
+            If ConnectSelect = ConnectList.GPIB Then
 
 
                 If TektronixReset() = False Then
@@ -145,32 +145,32 @@ Partial Public Class Main_Form
         ' 12.5, 10.0 gives 0 and 2.5.
         If formType = formTypeList.prdDsHF Or formType = formTypeList.iqcDsHF Then
             If TestData.Test_HFData(0) > TestData.Test_HFData(2) Then
-                TestData.Test_HFInterval(0) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
-                txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(0) & vbCrLf)
-                TestData.Test_HFInterval(1) = 0
-                txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(1) & vbCrLf)
+                TestData.Test_HFInterval(HifuTest_Diff.Step1_2) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
+                txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(HifuTest_Diff.Step1_2) & vbCrLf)
+                TestData.Test_HFInterval(HifuTest_Diff.Step2_3) = 0
+                txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(HifuTest_Diff.Step2_3) & vbCrLf)
             ElseIf TestData.Test_HFData(0) = TestData.Test_HFData(2) Then
-                TestData.Test_HFInterval(0) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
-                txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(0) & vbCrLf)
-                TestData.Test_HFInterval(1) = 0
-                txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(1) & vbCrLf)
+                TestData.Test_HFInterval(HifuTest_Diff.Step1_2) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
+                txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(HifuTest_Diff.Step1_2) & vbCrLf)
+                TestData.Test_HFInterval(HifuTest_Diff.Step2_3) = 0
+                txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(HifuTest_Diff.Step2_3) & vbCrLf)
             Else
-                TestData.Test_HFInterval(0) = 0
-                txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(0) & vbCrLf)
-                TestData.Test_HFInterval(1) = TestData.Test_HFData(1) - TestData.Test_HFData(2)
-                txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(1) & vbCrLf)
+                TestData.Test_HFInterval(HifuTest_Diff.Step1_2) = 0
+                txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(HifuTest_Diff.Step1_2) & vbCrLf)
+                TestData.Test_HFInterval(HifuTest_Diff.Step2_3) = TestData.Test_HFData(1) - TestData.Test_HFData(2)
+                txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(HifuTest_Diff.Step2_3) & vbCrLf)
             End If
         Else
-            TestData.Test_HFInterval(0) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
-            txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(0) & vbCrLf)
-            TestData.Test_HFInterval(1) = TestData.Test_HFData(1) - TestData.Test_HFData(2)
-            txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(1) & vbCrLf)
+            TestData.Test_HFInterval(HifuTest_Diff.Step1_2) = TestData.Test_HFData(0) - TestData.Test_HFData(1)
+            txbWindow.AppendText("Run Hifu Step1 - Step2 : " & TestData.Test_HFInterval(HifuTest_Diff.Step1_2) & vbCrLf)
+            TestData.Test_HFInterval(HifuTest_Diff.Step2_3) = TestData.Test_HFData(1) - TestData.Test_HFData(2)
+            txbWindow.AppendText("Run Hifu Step2 - Step3 : " & TestData.Test_HFInterval(HifuTest_Diff.Step2_3) & vbCrLf)
         End If
 
 
         ' Like the other limits, Val gives 0 for an empty or non-numeric range, so every interval
         ' fails it instead of the run throwing.
-        If Math.Abs(TestData.Test_HFInterval(0)) >= Math.Abs(Val(HF_OutRange.Text)) Or Math.Abs(TestData.Test_HFInterval(1)) >= Math.Abs(Val(HF_OutRange.Text)) Then
+        If Math.Abs(TestData.Test_HFInterval(HifuTest_Diff.Step1_2)) >= Math.Abs(Val(HF_OutRange.Text)) Or Math.Abs(TestData.Test_HFInterval(HifuTest_Diff.Step2_3)) >= Math.Abs(Val(HF_OutRange.Text)) Then
             txbWindow.AppendText("Run Hifu Range Value Fail" & vbCrLf)
             ErrorCheck = True
         End If

@@ -606,13 +606,13 @@ EPTestError1:
         If TempCheck() Then
             ' The limits are exclusive: a reading equal to TmpMin or TmpMax fails. Battery limits
             ' are inclusive.
-            If TestData.Test_Temperature(0) <= CSng(TmpMin(0).Text) Or TestData.Test_Temperature(0) >= CSng(TmpMax(0).Text) Then
-                TempSet(0).ForeColor = Color.Red
+            If TestData.Test_Temperature(TempData.DivTemp) <= CSng(TmpMin(TempData.DivTemp).Text) Or TestData.Test_Temperature(TempData.DivTemp) >= CSng(TmpMax(TempData.DivTemp).Text) Then
+                TempSet(TempData.DivTemp).ForeColor = Color.Red
                 fail_checked = True
             Else
-                TempSet(0).ForeColor = Color.Blue
+                TempSet(TempData.DivTemp).ForeColor = Color.Blue
             End If
-            TestData.Test_Temperature(1) = 0
+            TestData.Test_Temperature(TempData.CartTemp) = 0
         Else
             For i As Integer = 0 To 1
                 If TestData.Test_Temperature(i) <= CSng(TmpMin(i).Text) Or TestData.Test_Temperature(i) >= CSng(TmpMax(i).Text) Then
@@ -623,8 +623,8 @@ EPTestError1:
                 End If
             Next
         End If
-        TempSet(0).Refresh()
-        TempSet(1).Refresh()
+        TempSet(TempData.DivTemp).Refresh()
+        TempSet(TempData.CartTemp).Refresh()
         If fail_checked Then
             txbWindow.AppendText("Temperature Full Time : " & MeasureTimeFunc(False) & vbNewLine)
             TestRunningState(testRunningList.Fail, Color.Red)

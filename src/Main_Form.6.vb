@@ -70,7 +70,7 @@ CSVSave:
                         Jig_End()
                         ' CInt(Fix(x)) truncates toward zero, so 1234.9 becomes 1234 and -2.7
                         ' becomes -2. A value outside the Int32 range throws OverflowException.
-                        Dim CSVCont As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & String.Join(",", TestData.Test_HFData) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError
+                        Dim CSVCont As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & String.Join(",", TestData.Test_HFData) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError
                         If Save_Csv(CSVCont & Nothing) Then
                             txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
                             Exit Do
@@ -166,7 +166,7 @@ DBSave:
                 If ALPD_PostReg() = True Then
                     If dbAltoSave() = True Then
                         If CountChanage() Then
-                            Dim recoder As String = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & TestData.Test_Battery & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
+                            Dim recoder As String = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & TestData.Test_Temperature(TempData.CartTemp) & "," & TestData.Test_Battery & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
                             ' Save_Csv returns True on failure. In that case only the log line is
                             ' written and no pass or fail result is shown.
                             If Save_Csv(recoder) Then
@@ -296,7 +296,7 @@ DBSave:
         If ALIQC_PostReg() Then
             txbWindow.AppendText("PostgreSQL Data Save : OK" & vbCrLf)
             ' Unlike the PD record, this line has no serial and ends with the TestError text.
-            Dim recoder As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
+            Dim recoder As String = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & TestData.Test_RFVRMS(0) & "," & CInt(Fix(TestData.Test_RFFreq(0))) & "," & TestData.Test_RFVRMS(1) & "," & CInt(Fix(TestData.Test_RFFreq(1))) & "," & TestData.Test_RFVRMS(2) & "," & CInt(Fix(TestData.Test_RFFreq(2))) & "," & TestData.Test_EPVpp(0) & "," & TestData.Test_EPFreq(0) & "," & TestData.Test_EPPWidth(0) & "," & TestData.Test_EPNWidth(0) & "," & TestData.Test_EPVpp(1) & "," & TestData.Test_EPFreq(1) & "," & TestData.Test_EPPWidth(1) & "," & TestData.Test_EPNWidth(1) & "," & TestData.Test_EPVpp(2) & "," & TestData.Test_EPFreq(2) & "," & TestData.Test_EPPWidth(2) & "," & TestData.Test_EPNWidth(2) & "," & TestError & "" + Nothing            '테스트 수치 로그파일 기록
             If Save_Csv(recoder) Then
                 txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
                 FailMain()
@@ -507,11 +507,11 @@ Save:
         Dim recoder As String
         Select Case formType
             Case formTypeList.iqcHFRFEP
-                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & HF & "," & RF & EP
+                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & HF & "," & RF & EP
             Case formTypeList.iqcHF
-                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(0) & "," & HF
+                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & HF
             Case formTypeList.prdHF
-                recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & HF
+                recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & TestData.Test_Temperature(TempData.CartTemp) & "," & HF
             Case formTypeList.prdRFMCEP
                 recoder = TestData.Test_Serial & "," & NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & RF
                 For n As Integer = 0 To 1
@@ -519,7 +519,7 @@ Save:
                 Next
                 recoder &= EP
             Case Else
-                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," & HF
+                recoder = NowDate & "," & NowTime & "," & TestData.Test_Firmware & "," & TestData.Test_Battery & "," & TestData.Test_Temperature(TempData.DivTemp) & "," & TestData.Test_Temperature(TempData.CartTemp) & "," & HF
         End Select
         If Save_Csv(recoder & "," & TestError) Then
             txbWindow.AppendText("CSV Data Save : FAIL" & vbCrLf)
@@ -545,7 +545,7 @@ EndLine:
         TestData.Test_Serial = ModelCode & Format(Now, "yyMMdd") & Format(nudJigNum.Value, "00") & Format(Val(txbDayCount.Text) + 1, "0000")
         txbWindow.AppendText("Serial : " & TestData.Test_Serial & vbCrLf)
         If NonTDExist() Then
-            TDDataSet(0) = "11"
+            TDDataSet(TD_Data.TestStep) = "11"
         ElseIf StepSearch() Then
             Return True
         End If

@@ -33,7 +33,7 @@ Partial Public Class Main_Form
                 txbNgCount.Text = CStr(Val(txbNgCount.Text) + 1)
             End If
         Else
-            If Val(TDDataSet(0)) = TestStepList.RF_NewFail Or Val(TDDataSet(0)) = TestStepList.RF_ReFail Then
+            If Val(TDDataSet(TD_Data.TestStep)) = TestStepList.RF_NewFail Or Val(TDDataSet(TD_Data.TestStep)) = TestStepList.RF_ReFail Then
                 If processNum = TestStepList.RF_NewSuc Or processNum = TestStepList.RF_ReSuc Then
                     txbOkCount.Text = CStr(Val(txbOkCount.Text) + 1)
                     txbNgCount.Text = CStr(Val(txbNgCount.Text) - 1)
@@ -87,18 +87,18 @@ Partial Public Class Main_Form
                 MeasureTimeFunc(False)
                 Return True
             Else
-                If CDbl(TDDataSet(0)) = 1 Then
+                If CDbl(TDDataSet(TD_Data.TestStep)) = 1 Then
                     MsgBox("전류측정을 진행하지 않은 TD 시리얼 번호입니다. 전류측정을 진행하여 주십시오.", MsgBoxStyle.Critical, Program_Name & Program_Version)
                     MeasureTimeFunc(False)
                     Return True
                 Else
                     txbTDSN.Text = TestData.Test_Serial
                     txbTDSN.Refresh()
-                    txbDate.Text = TDDataSet(1)
+                    txbDate.Text = TDDataSet(TD_Data.TestDate)
                     txbDate.Refresh()
-                    txbFreq.Text = TDDataSet(2)
+                    txbFreq.Text = TDDataSet(TD_Data.Freq)
                     txbFreq.Refresh()
-                    txbGrade.Text = TDDataSet(3)
+                    txbGrade.Text = TDDataSet(TD_Data.Grade)
                     txbGrade.Refresh()
                     txbWindow.AppendText("TD Data Time(s) : " & CStr(MeasureTimeFunc(False)) & vbCrLf)
                     Return False
@@ -319,9 +319,9 @@ Partial Public Class Main_Form
             End If
             txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(processNum) & vbCrLf)
             If DBCommand(DBCmd) = False Then GoTo g02
-            If TDDataSet(0) = "11" Then
+            If TDDataSet(TD_Data.TestStep) = "11" Then
                 DBCmd = "INSERT INTO " & NonTDTableNow & "(TestStep,PV_SN,P1_DateTime,Fw_Ver,DivTemp,CtTemp,BatteryLv) VALUES('" & CStr(processNum) & "','" & _
-                    serialNo & "','" & NowDate & " " & NowTime & "','" & firmware & "','" & TestData.Test_Temperature(0) & "','" & TestData.Test_Temperature(1) & "','" & TestData.Test_Battery & "')"
+                    serialNo & "','" & NowDate & " " & NowTime & "','" & firmware & "','" & TestData.Test_Temperature(TempData.DivTemp) & "','" & TestData.Test_Temperature(TempData.CartTemp) & "','" & TestData.Test_Battery & "')"
                 txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
                 If DBCommand(DBCmd) = False Then GoTo g02
             Else
@@ -329,7 +329,7 @@ Partial Public Class Main_Form
                 For i As Decimal = 1 To nudSaveCk.Value Step 1
                     nextSave = False
                     DBCmd = "UPDATE " & NonTDTableNow & " SET TestStep = '" & CStr(processNum) & "', P1_DateTime = '" & NowDate & " " & NowTime & "', Fw_Ver = '" & firmware & "', " & _
-                        "DivTemp = '" & TestData.Test_Temperature(0) & "', CtTemp = '" & TestData.Test_Temperature(1) & "', BatteryLv = '" & TestData.Test_Battery & "' WHERE PV_SN = '" & serialNo & "'"
+                        "DivTemp = '" & TestData.Test_Temperature(TempData.DivTemp) & "', CtTemp = '" & TestData.Test_Temperature(TempData.CartTemp) & "', BatteryLv = '" & TestData.Test_Battery & "' WHERE PV_SN = '" & serialNo & "'"
                     txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
                     If DBCommand(DBCmd) = False Then GoTo g02
                     DBCmd = "SELECT TestStep FROM " & NonTDTableNow & " WHERE PV_SN = '" & serialNo & "'"

@@ -118,8 +118,8 @@ Partial Public Class Main_Form
                         "TestTime = '" & NowTime & "', " &
                         "FW_Ver = '" & TestData.Test_Firmware & "', " &
                         "BatteryLv = '" & TestData.Test_Battery & "', " &
-                        "DivTemp = '" & TestData.Test_Temperature(0) & "', " &
-                        "CtTemp = '" & TestData.Test_Temperature(1) & "', " &
+                        "DivTemp = '" & TestData.Test_Temperature(TempData.DivTemp) & "', " &
+                        "CtTemp = '" & TestData.Test_Temperature(TempData.CartTemp) & "', " &
                         "HF_R1Value = '" & TestData.Test_HFData(0) & "', " &
                         "HF_R2Value = '" & TestData.Test_HFData(1) & "', " &
                         "HF_R3Value = '" & TestData.Test_HFData(2) & "'" &
@@ -139,8 +139,8 @@ Partial Public Class Main_Form
                         NowTime & "','" &
                         TestData.Test_Firmware & "','" &
                         TestData.Test_Battery & "','" &
-                        TestData.Test_Temperature(0) & "','" &
-                        TestData.Test_Temperature(1) & "','" &
+                        TestData.Test_Temperature(TempData.DivTemp) & "','" &
+                        TestData.Test_Temperature(TempData.CartTemp) & "','" &
                         TestData.Test_HFData(0) & "','" &
                         TestData.Test_HFData(1) & "','" &
                         TestData.Test_HFData(2) & "')"
@@ -159,12 +159,12 @@ Partial Public Class Main_Form
                     DBCmd = "UPDATE " & TDTableNow & " SET TestStep='" & processNum & "', " &
                             "Ct_Model='" & ModelName & "', " &
                             "Ct_Type='" & CartTypeName & "'," &
-                            "Ct_Frequency='" & TDDataSet(2) & "'," &
+                            "Ct_Frequency='" & TDDataSet(TD_Data.Freq) & "'," &
                             "P1_Date='" & NowDate & "'," &
                             "P1_Time='" & NowTime & "'," &
                             "P1_Model='" & ModelName & "'," &
                             "P1_CartType='" & CartTypeName & "'," &
-                            "P1_Frequency='" & TDDataSet(2) & "' WHERE PV_SN = '" & TestData.Test_Serial & "'"
+                            "P1_Frequency='" & TDDataSet(TD_Data.Freq) & "' WHERE PV_SN = '" & TestData.Test_Serial & "'"
                     If DBCommand(DBCmd) = False Then
                         Exit For
                     End If
@@ -214,8 +214,8 @@ Partial Public Class Main_Form
                         "TestTime = '" & NowTime & "', " &
                         "FW_Ver = '" & TestData.Test_Firmware & "', " &
                         "BatteryLv = '" & TestData.Test_Battery & "', " &
-                        "DivTemp = '" & TestData.Test_Temperature(0) & "', " &
-                        "CtTemp = '" & TestData.Test_Temperature(1) & "', " &
+                        "DivTemp = '" & TestData.Test_Temperature(TempData.DivTemp) & "', " &
+                        "CtTemp = '" & TestData.Test_Temperature(TempData.CartTemp) & "', " &
                         "HF_R1Value = '" & TestData.Test_HFData(0) & "', " &
                         "HF_R2Value = '" & TestData.Test_HFData(1) & "', " &
                         "HF_R3Value = '" & TestData.Test_HFData(2) & "'" &
@@ -230,8 +230,8 @@ Partial Public Class Main_Form
                         NowTime & "','" &
                         TestData.Test_Firmware & "','" &
                         TestData.Test_Battery & "','" &
-                        TestData.Test_Temperature(0) & "','" &
-                        TestData.Test_Temperature(1) & "','" &
+                        TestData.Test_Temperature(TempData.DivTemp) & "','" &
+                        TestData.Test_Temperature(TempData.CartTemp) & "','" &
                         TestData.Test_HFData(0) & "','" &
                         TestData.Test_HFData(1) & "','" &
                         TestData.Test_HFData(2) & "')"
@@ -293,12 +293,12 @@ Partial Public Class Main_Form
             DBCmd = "Update " & TDTableNow & " SET TestStep = '" & TestStepList.RF_NewSuc &
                     "', Ct_Model = '" & ModelName &
                     "', Ct_Type = '" & CartTypeName &
-                    "',Ct_Frequency = '" & TDDataSet(2) &
+                    "',Ct_Frequency = '" & TDDataSet(TD_Data.Freq) &
                     "', P1_Date = '" & NowDate &
                     "', P1_Time = '" & NowTime &
                     "', P1_Model = '" & ModelName &
                     "', P1_CartType = '" & CartTypeName &
-                    "', P1_Frequency = '" & TDDataSet(2) &
+                    "', P1_Frequency = '" & TDDataSet(TD_Data.Freq) &
                     "' WHERE PV_SN = '" & TestData.Test_Serial & "'"
             If DBCommand(DBCmd) = False Then
                 txbWindow.AppendText("DataBase Save : FAIL" & vbCrLf)
@@ -318,9 +318,9 @@ Partial Public Class Main_Form
         CsvAddData = NowDate & "," & NowTime & "," & TestData.Test_Serial & "," &
                 TestData.Test_Firmware & "," &
                 TestData.Test_Battery & "," &
-                TestData.Test_Temperature(0) & "," & TestData.Test_Temperature(1) & "," &
-                TestData.Test_HFData(0) & "," & TestData.Test_HFInterval(0) & "," &
-                TestData.Test_HFData(1) & "," & TestData.Test_HFInterval(1) & "," &
+                TestData.Test_Temperature(TempData.DivTemp) & "," & TestData.Test_Temperature(TempData.CartTemp) & "," &
+                TestData.Test_HFData(0) & "," & TestData.Test_HFInterval(HifuTest_Diff.Step1_2) & "," &
+                TestData.Test_HFData(1) & "," & TestData.Test_HFInterval(HifuTest_Diff.Step2_3) & "," &
                 TestData.Test_HFData(2) & "," & TestData.Test_RFVRMS(0) & "," &
                 TestData.Test_RFFreq(0) & "," & TestData.Test_RFVRMS(1) & "," &
                 TestData.Test_RFFreq(1) & "," & TestData.Test_RFVRMS(2) & "," &

@@ -135,10 +135,10 @@ Partial Public Class Main_Form
     ''' </summary>
     Private Sub typeDataSetting()
         If formType = formTypeList.iqcRFEP Or formType = formTypeList.prdRFEP Then
-            TmpMin(0) = txbTpDevMin_AL '디바이스 온도 최소
-            TmpMin(1) = txbTpCartMin_AL '카트리지 온도 최소
-            TmpMax(0) = txbTpDevMax_AL 'txbTpDevMax 디바이스 온도 최대
-            TmpMax(1) = txbTpCartMax_AL 'txbTpCartMax 카트리지 온도 최대
+            TmpMin(TempData.DivTemp) = txbTpDevMin_AL '디바이스 온도 최소
+            TmpMin(TempData.CartTemp) = txbTpCartMin_AL '카트리지 온도 최소
+            TmpMax(TempData.DivTemp) = txbTpDevMax_AL 'txbTpDevMax 디바이스 온도 최대
+            TmpMax(TempData.CartTemp) = txbTpCartMax_AL 'txbTpCartMax 카트리지 온도 최대
 
 
             RF_VRMSMin(0) = txbRFVRmin1_AL 'CONFIG.txbRFVRmin1
@@ -161,10 +161,10 @@ Partial Public Class Main_Form
             BatCapacityMin = txbBatMin_AL
             BatCapacityMax = txbBatMax_AL
         ElseIf formType = formTypeList.iqcDsHF Or formType = formTypeList.prdDsHF Then
-            TmpMin(0) = txbDSTmpDe_stMin
-            TmpMin(1) = txbDSTmpCa_stMin
-            TmpMax(0) = txbDSTmpDe_stMax
-            TmpMax(1) = txbDSTmpCa_stMax
+            TmpMin(TempData.DivTemp) = txbDSTmpDe_stMin
+            TmpMin(TempData.CartTemp) = txbDSTmpCa_stMin
+            TmpMax(TempData.DivTemp) = txbDSTmpDe_stMax
+            TmpMax(TempData.CartTemp) = txbDSTmpCa_stMax
 
             BatCapacityMin = txbDSbat_stMin
             BatCapacityMax = txbDSbat_stMax
@@ -177,10 +177,10 @@ Partial Public Class Main_Form
             HF_OutMIN = txbHFOutMin 'txbHFOutMin; HF 출력 최소
             HF_OutMax = txbHFOutMax 'txbHFOutMax : HF 출력 최대
             HF_OutRange = txbHFMin 'txbHFMin; 주파수 주입 간격
-            TmpMin(0) = txbTpDevMin 'txbTpDevMin 디바이스 온도 최소
-            TmpMin(1) = txbTpCartMin 'txbTpCartMin 카트리지 온도 최소
-            TmpMax(0) = txbTpDevMax 'txbTpDevMax 디바이스 온도 최대
-            TmpMax(1) = txbTpCartMax 'txbTpCartMax 카트리지 온도 최대
+            TmpMin(TempData.DivTemp) = txbTpDevMin 'txbTpDevMin 디바이스 온도 최소
+            TmpMin(TempData.CartTemp) = txbTpCartMin 'txbTpCartMin 카트리지 온도 최소
+            TmpMax(TempData.DivTemp) = txbTpDevMax 'txbTpDevMax 디바이스 온도 최대
+            TmpMax(TempData.CartTemp) = txbTpCartMax 'txbTpCartMax 카트리지 온도 최대
 
             RF_VRMSMin(0) = txbRFVRmin1 'CONFIG.txbRFVRmin1
             RF_VRMSMin(1) = txbRFVRmin2 'CONFIG.txbRFVRmin2
@@ -223,18 +223,18 @@ Partial Public Class Main_Form
         testState(testRunningList.Success) = "O K"
 
         'JIGON Duty Set
-        HifuStep(0) = CShort(txbFrStep1.Text) 'txbFrStep1 : JIGON duty Step1
-        HifuStep(1) = CShort(txbFrStep2.Text) 'txbFrStep2 : JIGON duty Step2
-        HifuStep(2) = CShort(txbFrStep3.Text) 'txbFrStep3 : JIGON duty Step3
+        HifuStep(HifuTest_Step.Step1) = CShort(txbFrStep1.Text) 'txbFrStep1 : JIGON duty Step1
+        HifuStep(HifuTest_Step.Step2) = CShort(txbFrStep2.Text) 'txbFrStep2 : JIGON duty Step2
+        HifuStep(HifuTest_Step.step3) = CShort(txbFrStep3.Text) 'txbFrStep3 : JIGON duty Step3
         ' Steps 4 and 5 are fixed and not read from the form; the strings are converted to Short
         ' on assignment.
-        HifuStep(3) = "7100" 'dutystep 4
-        HifuStep(4) = "7150" 'dutystep 5
+        HifuStep(HifuTest_Step.step4) = "7100" 'dutystep 4
+        HifuStep(HifuTest_Step.step5) = "7150" 'dutystep 5
 
         '장비(PAM) Temp SET
-        TempSet(0) = txbDevTmp
-        TempSet(1) = txbCartTmp
-        TempSet(2) = txbCPUTemp
+        TempSet(TempData.DivTemp) = txbDevTmp
+        TempSet(TempData.CartTemp) = txbCartTmp
+        TempSet(TempData.CPUTemp) = txbCPUTemp
 
         'HF+MC+RFID PC 측에서 정보 주입 RF(V)
         EPFreq(0) = txbEPFreq1 'txbEPFreq1
@@ -366,8 +366,8 @@ Partial Public Class Main_Form
 
         WebCamNum = -1
 
-        ConnectName(0) = "USB"
-        ConnectName(1) = "GPIB"
+        ConnectName(ConnectList.USB) = "USB"
+        ConnectName(ConnectList.GPIB) = "GPIB"
 
         TestDBCon()
         ComboBoxSetting()
@@ -624,7 +624,7 @@ Partial Public Class Main_Form
                 Return CShort(cnt)
             End If
             cnt += 1
-        Loop While cnt < 2
+        Loop While cnt < ConnectList.MAXConnect
         Return -1
     End Function
 
