@@ -23,14 +23,10 @@ Partial Public Class Main_Form
         On Error GoTo EH
         TestStep = TestList.CSV
 
-        Dim CSVgroup1 As String
-        Dim CSVgroup2 As String
+        Dim CsvHeader As String
+        Dim CsvLogFilePath As String
         Dim CSVPath As String
         Dim FileWriter As StreamWriter
-
-        Dim y As String = DateAndTime.Year(Now())
-        Dim m As String = DateAndTime.Month(Now())
-        Dim d As String = DateAndTime.Day(Now())
 
         CSVPath = AppDomain.CurrentDomain.BaseDirectory & "\LogData"
 
@@ -44,7 +40,7 @@ Partial Public Class Main_Form
         ' one header, and 1 and 9 use the same header layout in different files.
         Select Case formType
             Case formTypeList.full
-                CSVgroup1 =
+                CsvHeader =
                     "TestDate,TestTime,PV_SN,FW_VER,Battery_Level,Div_Temp,Cart_Temp," &
                     "HIFU_6850,HIFU_Diff1,HIFU_7000,HIFU_Diff2,HIFU_7150," &
                     "RF_1VRMS,RF_1Freq,RF_2VRMS,RF_2Freq,RF_3VRMS,RF_3Freq," &
@@ -54,92 +50,83 @@ Partial Public Class Main_Form
                     "EP_3Vpp,EP_3Freq,EP_3PWidth,EP_3NWidth,Test_Result"
                 ' Month and day are not zero-padded, so month 3, day 5 gives "_3_5_" in the name,
                 ' and files do not sort by name in date order.
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALL.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALL.csv"
 
             Case formTypeList.prdHF
-                CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
+                CsvHeader = "PV_SN,TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_HF.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_HF.csv"
 
             Case formTypeList.prdRFMCEP
-                CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver," &
+                CsvHeader = "PV_SN,TestDate,TestTime,FW_Ver," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "MC_R1Wave,MC_R1Vpp,MC_R1Freq,MC_R2Wave,MC_R2Vpp,MC_R2Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_RF.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_RF.csv"
 
             Case formTypeList.iqcRFEP
-                CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
+                CsvHeader = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOIQC.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOIQC.csv"
 
             Case formTypeList.prdRFEP
-                CSVgroup1 = "PV_SN,TestDate,TestTime,FW_Ver,Div_Temp,Cart_Temp,Battery_Level," &
+                CsvHeader = "PV_SN,TestDate,TestTime,FW_Ver,Div_Temp,Cart_Temp,Battery_Level," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOPD.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_ALTOPD.csv"
 
             Case formTypeList.iqcHFRFEP
-                CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
+                CsvHeader = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC.csv"
 
             Case formTypeList.iqcHF
-                CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
+                CsvHeader = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC_HF.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_IQC_HF.csv"
 
             Case formTypeList.company
-                CSVgroup1 = "TestDate,TestTime,FW_Ver,Div_Temp," &
+                CsvHeader = "TestDate,TestTime,FW_Ver,Div_Temp," &
                         "HF_R1Value,HF_R2Value,HF_R3Value," &
                         "RF_R1Vrms,RF_R1Freq,RF_R2Vrms,RF_R2Freq,RF_R3Vrms,RF_R3Freq," &
                         "EP_R1Vpp,EP_R1Freq,EP_R1PWidth,EP_R1NWidth," &
                         "EP_R2Vpp,EP_R2Freq,EP_R2PWidth,EP_R2NWidth," &
                         "EP_R3Vpp,EP_R3Freq,EP_R3PWidth,EP_R3NWidth,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_COMPANY.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_COMPANY.csv"
 
             Case formTypeList.iqcDsHF, formTypeList.prdDsHF 'D
-                CSVgroup1 =
+                CsvHeader =
                     "TestDate,TestTime,FW_Ver,BatteryLv,DivTemp,CtTemp," &
                     "HF_R1Value,HF_R2Value,HF_R3Value,Test_Result"
-                Dim CsvLogFilePath As String = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_DS_HF.csv"
-                CSVgroup2 = CsvLogFilePath
+                CsvLogFilePath = CSVPath & "\" & Year(Now()) & "_" & Month(Now()) & "_" & DateAndTime.Day(Now()) & "_DS_HF.csv"
 
             Case Else
-                CSVgroup2 = "Null"
-                CSVgroup1 = "Null"
+                CsvLogFilePath = "Null"
+                CsvHeader = "Null"
         End Select
 
         ' The header is written only when the day's file is first created, so every later row
         ' follows whatever type opened that file. Types that share a file (4 and 8) share its
         ' header.
-        If File.Exists(CSVgroup2) Then
+        If File.Exists(CsvLogFilePath) Then
             ' Both branches open in append mode; they differ only in whether the header line goes
             ' first.
-            FileWriter = New StreamWriter(CSVgroup2, True)
+            FileWriter = New StreamWriter(CsvLogFilePath, True)
             FileWriter.WriteLine(SaveData)
         Else
-            FileWriter = New StreamWriter(CSVgroup2, True)
-            FileWriter.WriteLine(CSVgroup1)
+            FileWriter = New StreamWriter(CsvLogFilePath, True)
+            FileWriter.WriteLine(CsvHeader)
             FileWriter.WriteLine(SaveData)
         End If
         FileWriter.Close()
