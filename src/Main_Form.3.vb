@@ -30,7 +30,7 @@ Partial Public Class Main_Form
         Dim tmpData(8) As String   '수신 문자열 배열화
 
         Try
-            Dim ReportTime As String = "0"
+            Dim replyCommand As String = "0"
             If rxMessage = "" Then
                 ' The function returns text, so this gives "False" and the end of the block gives
                 ' "True". An exception gives the error description. Callers must tell these apart
@@ -43,7 +43,7 @@ Partial Public Class Main_Form
                     cmdMessage = Mid(rxMessage, 2, Len(rxMessage))      '수신 데이터 확인
                     ' The command name runs from after "[" up to the first space. For "[rdtemp
                     ' 25,31]" the space is at position 8, so 6 characters give "rdtemp".
-                    ReportTime = Mid(cmdMessage, 1, InStr(rxMessage, " ") - 2)  '변환시간 확인
+                    replyCommand = Mid(cmdMessage, 1, InStr(rxMessage, " ") - 2)  '변환시간 확인
                     ' Keeps everything after the first space, including the closing "]", e.g.
                     ' "25,31]".
                     cmdMessage = Mid(rxMessage, InStr(rxMessage, " ") + 1, Len(cmdMessage))
@@ -65,67 +65,49 @@ Partial Public Class Main_Form
                     ' The returned text keeps the fields joined by commas, and callers compare it
                     ' against the echo they expect. A command name not listed here falls through
                     ' and yields "True".
-                    Select Case ReportTime      '변환시간에 따른 작동
+                    Select Case replyCommand      '변환시간에 따른 작동
                         Case "deviceon"     '딜레이 없는 커맨드
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "entermft"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "mftmode"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "runmc"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "runrf"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "runep"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "endmft"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "runhifu"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "dsfwver"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "rdbattlv"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "rdtemp"
-                            ReportTime = tmpData(1) + "," + tmpData(2)
-                            Return ReportTime
+                            Return tmpData(1) + "," + tmpData(2)
                         Case "resetinf"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "settdsn"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "settdcnf"
-                            ReportTime = tmpData(1) + "," + tmpData(2)
-                            Return ReportTime
+                            Return tmpData(1) + "," + tmpData(2)
                         Case "wrsconf1"
                             ' Two-character model codes report seven config fields, other model
                             ' codes report five.
                             If ModelCode.Length = 2 Then
-                                ReportTime = tmpData(1) + "," + tmpData(2) + "," + tmpData(3) + "," + tmpData(4) + "," + tmpData(5) + "," + tmpData(6) + "," + tmpData(7)
+                                Return tmpData(1) + "," + tmpData(2) + "," + tmpData(3) + "," + tmpData(4) + "," + tmpData(5) + "," + tmpData(6) + "," + tmpData(7)
                             Else
-                                ReportTime = tmpData(1) + "," + tmpData(2) + "," + tmpData(3) + "," + tmpData(4) + "," + tmpData(5)
+                                Return tmpData(1) + "," + tmpData(2) + "," + tmpData(3) + "," + tmpData(4) + "," + tmpData(5)
                             End If
-                            Return ReportTime
                         Case "runled"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                         Case "setmotor"
-                            ReportTime = tmpData(1) + "," + tmpData(2) + "," + tmpData(3) + "," + tmpData(4) + "," + tmpData(5)
-                            Return ReportTime
+                            Return tmpData(1) + "," + tmpData(2) + "," + tmpData(3) + "," + tmpData(4) + "," + tmpData(5)
                         Case "runbuzz"
-                            ReportTime = tmpData(1)
-                            Return ReportTime
+                            Return tmpData(1)
                     End Select
                 End If
 
