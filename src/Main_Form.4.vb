@@ -357,7 +357,7 @@ RunEnd:
 
             TestRunningState(testRunningList.Running, Color.Yellow)
 
-            Dim scopypResult As String = String.Empty
+            Dim scopeResult As String = String.Empty
             Dim ErrorCheck As Boolean = False
 
             '---------채널마다 TEST 결과가 달라지는 문제가 있어 결과 변수명 확인하여 수정.
@@ -381,15 +381,15 @@ RunEnd:
             ' Channels are measured from index 2 down to 0. The status helpers show index 2 in box
             ' 1, so the boxes still fill top to bottom in measuring order.
             For i = 2 To 0 Step -1
-                Dim cal As Int16 = 0
+                Dim rfCode As Int16 = 0
                 ch = i
 
                 If formType = formTypeList.prdRFEP Or formType = formTypeList.company Then
                     ' prdRFEP and company send codes 6, 4 and 2 for indexes 2, 1 and 0. Other
                     ' forms send the index itself.
-                    cal = i * 2 + 2
+                    rfCode = i * 2 + 2
                 Else
-                    cal = i
+                    rfCode = i
                 End If
 
                 rfTestState(i)
@@ -398,25 +398,25 @@ RunEnd:
                 ' this step's capture.
                 ScopeMoudule.DoCommand(":Single")
 
-                If RunRF(cal) Then
+                If RunRF(rfCode) Then
                     GoTo RunFail
                 End If
 
                 ' All three steps read the same scope channel. Only the code passed to RunRF
                 ' changes between them.
-                scopypResult = ScopeMoudule.DoQueryString(":MEASure:VRMS? CHANnel" & nudRFCh.Value) 'Trim 사용 불필요 set 입력 뒤 return 값이라 빈거 없음
+                scopeResult = ScopeMoudule.DoQueryString(":MEASure:VRMS? CHANnel" & nudRFCh.Value) 'Trim 사용 불필요 set 입력 뒤 return 값이라 빈거 없음
                 ' Any reply containing "error", in any case, is treated as a failed channel.
-                If InStr(1, scopypResult.ToLower, "error") > 0 Then GoTo RunFail
+                If InStr(1, scopeResult.ToLower, "error") > 0 Then GoTo RunFail
 
-                TestData.Test_RFVRMS(i) = Convert.ToDouble(scopypResult).ToString("f12")
+                TestData.Test_RFVRMS(i) = Convert.ToDouble(scopeResult).ToString("f12")
 
-                scopypResult = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudRFCh.Value)
-                If InStr(1, scopypResult.ToLower, "error") > 0 Then GoTo RunFail
+                scopeResult = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudRFCh.Value)
+                If InStr(1, scopeResult.ToLower, "error") > 0 Then GoTo RunFail
 
                 ' The reply is in hertz and is rounded to whole MHz, then must equal i + 1. So
                 ' index 2 expects 3 MHz, index 1 expects 2 MHz and index 0 expects 1 MHz. Example:
                 ' 2000350 Hz gives 2.00035, rounded to 2, which passes at index 1.
-                TestData.Test_RFFreq(i) = Math.Round(Convert.ToDouble(scopypResult).ToString("f12") / 1000000)
+                TestData.Test_RFFreq(i) = Math.Round(Convert.ToDouble(scopeResult).ToString("f12") / 1000000)
 
                 ' The limit arrays are indexed by i, the measuring index, not by the box number.
                 ' They need at least three entries.

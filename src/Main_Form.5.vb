@@ -35,11 +35,9 @@ Partial Public Class Main_Form
             TestStep = TestList.MC
             TestRunningState(testRunningList.Running, Color.Yellow)
 
-            Dim widthText As String
+            Dim scopeResult As String
             Dim trigStr As String
             trigStr = "NWIDth"
-            Dim MCTrigSet As Short
-            MCTrigSet = 0
             Dim Fail_checked As Boolean
             Fail_checked = False
             For i As Integer = 0 To 1
@@ -48,19 +46,18 @@ Partial Public Class Main_Form
                 TestData.Test_MCFreq(i) = 0
             Next
             If MC_Setting() Then
-                GoTo TestError
+                GoTo RunAbort
             End If
             If TestMode_On(3) Then
-                GoTo TestError
+                GoTo RunAbort
             End If
 
             For i As Integer = 0 To 1
-                MCTrigSet = i
                 ' Pass 0 uses the slope MC_Setting leaves and reads the negative width. Pass 1
                 ' switches the trigger to the negative slope and reads the positive width.
                 If i = 1 Then
                     If Not TrigSlope_Set("NEG") Then
-                        GoTo TestError
+                        GoTo RunAbort
                     End If
                     trigStr = "PWIDth"
                 End If
@@ -70,26 +67,26 @@ Partial Public Class Main_Form
                 ScopeMoudule.DoCommand(":Single")
 
                 If RunMC(i, nudMCFVRun.Value) Then
-                    GoTo TestError
+                    GoTo RunAbort
                 End If
 
-                widthText = ScopeMoudule.DoQueryString(":MEASure:" & trigStr & "? CHANnel" & nudMCCh.Value)
-                If InStr(1, widthText.ToLower, "error") > 0 Then
-                    GoTo TestError
+                scopeResult = ScopeMoudule.DoQueryString(":MEASure:" & trigStr & "? CHANnel" & nudMCCh.Value)
+                If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                    GoTo RunAbort
                 End If
                 ' Seconds × 1000, so the txbMCDYmin/txbMCDYmax limits are in milliseconds; for
                 ' example, 2.0E-04 reads as 0.2.
-                TestData.Test_MCWidth(i) = Convert.ToDouble(widthText).ToString("f12") * 1000
-                widthText = ScopeMoudule.DoQueryString(":MEASure:VPP? CHANnel" & nudMCCh.Value)
-                If InStr(1, widthText.ToLower, "error") > 0 Then
-                    GoTo TestError
+                TestData.Test_MCWidth(i) = Convert.ToDouble(scopeResult).ToString("f12") * 1000
+                scopeResult = ScopeMoudule.DoQueryString(":MEASure:VPP? CHANnel" & nudMCCh.Value)
+                If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                    GoTo RunAbort
                 End If
-                TestData.Test_MCVpp(i) = CSng(Convert.ToDouble(widthText).ToString("f12"))
-                widthText = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudMCCh.Value)
-                If InStr(1, widthText.ToLower, "error") > 0 Then
-                    GoTo TestError
+                TestData.Test_MCVpp(i) = CSng(Convert.ToDouble(scopeResult).ToString("f12"))
+                scopeResult = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudMCCh.Value)
+                If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                    GoTo RunAbort
                 End If
-                TestData.Test_MCFreq(i) = CSng(Convert.ToDouble(widthText).ToString("f12"))
+                TestData.Test_MCFreq(i) = CSng(Convert.ToDouble(scopeResult).ToString("f12"))
 
                 If TestData.Test_MCVpp(i) < CDbl(txbMCVPmin.Text) Or TestData.Test_MCVpp(i) > CDbl(txbMCVPmax.Text) Or
                     TestData.Test_MCFreq(i) < CDbl(txbMCFrmin.Text) Or TestData.Test_MCFreq(i) > CDbl(txbMCFrmax.Text) Or
@@ -110,11 +107,11 @@ Partial Public Class Main_Form
             txbWindow.AppendText("MC Test Full Time : " & MeasureTimeFunc(False) & vbNewLine)
         Catch ex As Exception
             txbWindow.AppendText("MC Try Error : " & ex.Message & vbNewLine)
-            GoTo TestError
+            GoTo RunAbort
         End Try
         Return False
 ' This failure path also stops the timer started at entry, as every other exit does.
-TestError:
+RunAbort:
         txbWindow.AppendText("Run MC FAIL" & vbNewLine)
         TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
@@ -210,7 +207,7 @@ TestError:
     ''' frequency and width limits. Testing stops at the first failed channel.
     ''' </summary>
     Public Function EPTestRun() As Boolean
-        Dim widthText As String
+        Dim scopeResult As String
         Dim fail_checked As Boolean
 
         Dim i As Short = 0
@@ -235,10 +232,10 @@ TestError:
                 TestData.Test_EPNWidth(idx) = 0
             Next
             If EP_Setting() Then
-                GoTo EPTestError1
+                GoTo RunAbort
             End If
             If TestMode_On(4) Then
-                GoTo EPTestError1
+                GoTo RunAbort
             End If
 
             For i = 0 To 2
@@ -248,14 +245,14 @@ TestError:
                     epTestState(i)
                     ScopeMoudule.DoCommand(":Single")
                     If RunEP(Val(EPFreq(i).Text)) Then
-                        GoTo EPTestError
+                        GoTo RunFail
                     End If
 
-                    widthText = ScopeMoudule.DoQueryString(":MEASure:VPP? CHANnel" & nudEPCh.Value)
-                    If InStr(1, widthText.ToLower, "error") > 0 Then
-                        GoTo EPTestError
+                    scopeResult = ScopeMoudule.DoQueryString(":MEASure:VPP? CHANnel" & nudEPCh.Value)
+                    If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                        GoTo RunFail
                     End If
-                    TestData.Test_EPVpp(i) = CSng(Convert.ToDouble(widthText).ToString("f12"))
+                    TestData.Test_EPVpp(i) = CSng(Convert.ToDouble(scopeResult).ToString("f12"))
                     ' A Vpp outside limits fails the channel on the attempt it happens, not only
                     ' on the last one, and ends its attempts. The limit text is converted to a
                     ' number for the compare, so non-numeric text throws and goes to the Catch.
@@ -265,11 +262,11 @@ TestError:
                         fail_checked = True
                         Exit For
                     Else
-                        widthText = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudEPCh.Value)
-                        If InStr(1, widthText.ToLower, "error") > 0 Then
-                            GoTo EPTestError
+                        scopeResult = ScopeMoudule.DoQueryString(":MEASure:FREQuency? CHANnel" & nudEPCh.Value)
+                        If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                            GoTo RunFail
                         End If
-                        TestData.Test_EPFreq(i) = Convert.ToDouble(widthText).ToString("f12") / 10000
+                        TestData.Test_EPFreq(i) = Convert.ToDouble(scopeResult).ToString("f12") / 10000
                         ' Both sides are divided by 10000 and rounded, so they only need to agree
                         ' in 10 kHz steps. With a setpoint of 50000, a reading of 54000 gives 5.4
                         ' → 5 and passes, while 56000 gives 5.6 → 6 and fails. Math.Round rounds
@@ -283,18 +280,18 @@ TestError:
                                 fail_checked = True
                             End If
                         Else
-                            widthText = ScopeMoudule.DoQueryString(":MEASure:NWIDth? CHANnel" & nudEPCh.Value)
-                            If InStr(1, widthText.ToLower, "error") > 0 Then
-                                GoTo EPTestError
+                            scopeResult = ScopeMoudule.DoQueryString(":MEASure:NWIDth? CHANnel" & nudEPCh.Value)
+                            If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                                GoTo RunFail
                             End If
                             ' The scope reports seconds; × 1000000 gives microseconds, so 8.0E-06
                             ' reads as 8.
-                            TestData.Test_EPNWidth(i) = Convert.ToDouble(widthText).ToString("f12") * 1000000
-                            widthText = ScopeMoudule.DoQueryString(":MEASure:PWIDth? CHANnel" & nudEPCh.Value)
-                            If InStr(1, widthText.ToLower, "error") > 0 Then
-                                GoTo EPTestError
+                            TestData.Test_EPNWidth(i) = Convert.ToDouble(scopeResult).ToString("f12") * 1000000
+                            scopeResult = ScopeMoudule.DoQueryString(":MEASure:PWIDth? CHANnel" & nudEPCh.Value)
+                            If InStr(1, scopeResult.ToLower, "error") > 0 Then
+                                GoTo RunFail
                             End If
-                            TestData.Test_EPPWidth(i) = Convert.ToDouble(widthText).ToString("f12") * 1000000
+                            TestData.Test_EPPWidth(i) = Convert.ToDouble(scopeResult).ToString("f12") * 1000000
                             ' The pass test uses the difference between the positive and negative
                             ' widths in microseconds, not either width alone. For example, 10 µs
                             ' and 8 µs give 2. Val turns blank limit text into 0.
@@ -331,14 +328,14 @@ TestError:
         Catch ex As Exception
             txbWindow.AppendText("EP Try Error : " & ex.Message & " : " & vbNewLine)
 
-            GoTo EPTestError1
+            GoTo RunAbort
         End Try
 ' Entered with i still set to the channel in progress, so that channel's box is shown as FAIL.
-' Setup failures and exceptions jump straight to EPTestError1, which leaves the channel boxes
+' Setup failures and exceptions jump straight to RunAbort, which leaves the channel boxes
 ' alone.
-EPTestError:
+RunFail:
         epTestFail(i)
-EPTestError1:
+RunAbort:
         txbWindow.AppendText("Run EP FAIL" & vbNewLine)
         TestRunningState(testRunningList.Fail, Color.Red)
         TestError = False
