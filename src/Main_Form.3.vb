@@ -474,9 +474,9 @@ Partial Public Class Main_Form
             ' Counts only today's records, so earlier runs of the same serial do not count as
             ' duplicates.
             DBCmd = "SELECT COUNT(PV_SN) FROM " & TDTableList(tmpTD) & " WHERE PV_SN = '" & SqlText(TestData.Test_Serial) & "' AND DATE(TestDate) = CURDATE()"
-            Dim delResult As Short = Val(DBQueryScalar(DBCmd))
+            Dim sameDayCount As Short = Val(DBQueryScalar(DBCmd))
 
-            If delResult > 0 Then
+            If sameDayCount > 0 Then
                 If TDTableList(tmpTD) = hfTableNow Then
                     tmpCount = 1
                 Else

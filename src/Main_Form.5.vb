@@ -553,7 +553,7 @@ RunAbort:
     Private Function TempTest() As Boolean
         Dim fail_checked As Boolean
         Dim Temp_Data As String
-        Dim Temp_Data_Start_Pos As String
+        Dim Temp_Field As String
 
         MeasureTimeFunc(True)
         MainTextChange("온도 데이터 측정중")
@@ -576,19 +576,19 @@ RunAbort:
         If (upper_val <> 0) And (upper_val = 1 Or upper_val = 2) Then
             For i As Integer = 0 To upper_val
                 If i = upper_val Then
-                    Temp_Data_Start_Pos = Mid(Temp_Data, 1, Temp_Data.Length)
+                    Temp_Field = Mid(Temp_Data, 1, Temp_Data.Length)
                 Else
-                    Temp_Data_Start_Pos = Mid(Temp_Data, 1, InStr(Temp_Data, ",") - 1)
+                    Temp_Field = Mid(Temp_Data, 1, InStr(Temp_Data, ",") - 1)
                     Temp_Data = Mid(Temp_Data, InStr(Temp_Data, ",") + 1, Temp_Data.Length)
                 End If
 
                 ' A field longer than 5 characters is stored as 0 instead of being parsed. An
                 ' empty or non-numeric short field makes CDbl throw, and TempTest has no handler
                 ' for it.
-                If Temp_Data_Start_Pos.Length > 5 Then
+                If Temp_Field.Length > 5 Then
                     TestData.Test_Temperature(i) = 0
                 Else
-                    TestData.Test_Temperature(i) = CDbl(Temp_Data_Start_Pos)
+                    TestData.Test_Temperature(i) = CDbl(Temp_Field)
                 End If
                 TempSet(i).Text = TestData.Test_Temperature(i)
             Next

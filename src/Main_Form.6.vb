@@ -37,11 +37,11 @@ Partial Public Class Main_Form
                             GoTo CSVSave
                         Else
                             If FirmVerCheck() Then
-                                ' Encoding.Unicode is UTF-16 little-endian, so Ares(0) is the low
-                                ' byte of the first firmware character. An empty firmware string
-                                ' gives an empty array, and this index throws.
-                                Dim Ares() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
-                                If Ares(0) < 57 Then
+                                ' Encoding.Unicode is UTF-16 little-endian, so firmwareBytes(0) is
+                                ' the low byte of the first firmware character. An empty firmware
+                                ' string gives an empty array, and this index throws.
+                                Dim firmwareBytes() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
+                                If firmwareBytes(0) < 57 Then
                                     MsgBox("잘못된 펌웨어 버전입니다. 버전을 확인하여 주십시오.", vbCritical, (Program_Name & Program_Version))
                                     TestError = False
                                     GoTo CSVSave
@@ -119,8 +119,8 @@ CSVSave:
                 For i As Decimal = 0 To nudOnRe.Value           '펌웨어 체크 ON/_OFF 테스트
                     If JigRun_On() Then GoTo NextLine        'ON명령어 호출
                     If FirmVerCheck() Then             '펌웨어 버전이 맞다면
-                        Dim Ares() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
-                        If Ares(0) < 57 Then
+                        Dim firmwareBytes() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
+                        If firmwareBytes(0) < 57 Then
                             ' A wrong firmware version goes straight to Jig_End. Nothing is saved,
                             ' and neither FailMain nor SuccessMain runs.
                             MsgBox("잘못된 펌웨어 버전입니다. 버전을 확인하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo NextLine
@@ -246,8 +246,8 @@ EndLine:
                 For i As Decimal = 0 To nudOnRe.Value           '펌웨어 체크 ON/_OFF 테스트
                     If JigRun_On() Then GoTo NextLine        'ON명령어 호출
                     If FirmVerCheck() Then             '펌웨어 버전이 맞다면
-                        Dim Ares() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
-                        If Ares(0) < 57 Then
+                        Dim firmwareBytes() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
+                        If firmwareBytes(0) < 57 Then
                             MsgBox("잘못된 펌웨어 버전입니다. 버전을 확인하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo NextLine
                         Else    '아니면 다시 진행
                             If i = nudOnRe.Value Then
@@ -447,8 +447,8 @@ EndLine:
         For i As Decimal = 0 To nudOnRe.Value
             If JigRun_On() Then GoTo NextLine
             If FirmVerCheck() Then
-                Dim Ares() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
-                If Ares(0) < 57 Then
+                Dim firmwareBytes() As Byte = Encoding.Unicode.GetBytes(TestData.Test_Firmware)
+                If firmwareBytes(0) < 57 Then
                     MsgBox("잘못된 펌웨어 버전입니다. 버전을 확인하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo NextLine
                 ElseIf i = nudOnRe.Value Then
                     MsgBox("전원 ON에 실패하였습니다. 다시 시도하여 주십시오.", vbCritical, (Program_Name & Program_Version)) : GoTo NextLine

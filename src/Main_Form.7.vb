@@ -318,12 +318,12 @@ Partial Public Class Main_Form
                 End If
             End If
             txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(processNum) & vbCrLf)
-            If DBCommand(DBCmd) = False Then GoTo g02
+            If DBCommand(DBCmd) = False Then GoTo SaveFail
             If TDDataSet(TD_Data.TestStep) = "11" Then
                 DBCmd = "INSERT INTO " & NonTDTableNow & "(TestStep,PV_SN,P1_DateTime,Fw_Ver,DivTemp,CtTemp,BatteryLv) VALUES('" & CStr(processNum) & "','" & _
                     serialNo & "','" & NowDate & " " & NowTime & "','" & firmware & "','" & TestData.Test_Temperature(TempData.DivTemp) & "','" & TestData.Test_Temperature(TempData.CartTemp) & "','" & TestData.Test_Battery & "')"
                 txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
-                If DBCommand(DBCmd) = False Then GoTo g02
+                If DBCommand(DBCmd) = False Then GoTo SaveFail
             Else
                 Dim nextSave As Boolean = False
                 For i As Decimal = 1 To nudSaveCk.Value Step 1
@@ -331,7 +331,7 @@ Partial Public Class Main_Form
                     DBCmd = "UPDATE " & NonTDTableNow & " SET TestStep = '" & CStr(processNum) & "', P1_DateTime = '" & NowDate & " " & NowTime & "', Fw_Ver = '" & firmware & "', " & _
                         "DivTemp = '" & TestData.Test_Temperature(TempData.DivTemp) & "', CtTemp = '" & TestData.Test_Temperature(TempData.CartTemp) & "', BatteryLv = '" & TestData.Test_Battery & "' WHERE PV_SN = '" & serialNo & "'"
                     txbWindow.AppendText("DataBase Save FAIL" & DBCmd & vbCrLf)
-                    If DBCommand(DBCmd) = False Then GoTo g02
+                    If DBCommand(DBCmd) = False Then GoTo SaveFail
                     DBCmd = "SELECT TestStep FROM " & NonTDTableNow & " WHERE PV_SN = '" & serialNo & "'"
                     Dim nowStep As Short = CShort(Val(DBQueryScalar(DBCmd)))
                     txbWindow.AppendText("DataBase Save FAIL" & DBCmd & "//" & CStr(nowStep) & "//" & CStr(processNum) & vbCrLf)
@@ -340,13 +340,13 @@ Partial Public Class Main_Form
                         Exit For
                     End If
                 Next
-                If nextSave = False Then GoTo g02
+                If nextSave = False Then GoTo SaveFail
             End If
             txbWindow.AppendText("DataBase Save Full Time : " & CStr(MeasureTimeFunc(False)) & vbCrLf)
             TestRunningState(testRunningList.Success, Color.Green)
         End If
         Return True
-g02:
+SaveFail:
         txbWindow.AppendText("DataBase Save FAIL" & vbCrLf)
         MeasureTimeFunc(False)
         TestRunningState(testRunningList.Fail, Color.Red)

@@ -30,8 +30,8 @@ Partial Public Class Main_Form
         DBCmd = "SELECT EXISTS(SELECT 1 FROM " & rfTableNow & " WHERE PV_SN='" & TestData.Test_Serial & "') AS A;"
 
         'EXISTS로 해당 바코드의 열이 있는지를 알아내고 DBQueryScalar로 읽어내면 된다. 
-        Dim CHK As Boolean = DBQueryScalar(DBCmd)
-        If CHK = True Then
+        Dim isExist As Boolean = DBQueryScalar(DBCmd)
+        If isExist = True Then
             DBCmd = "UPDATE " & rfTableNow & " SET TestDate='" & NowDate & "',TestTime='" & NowTime &
                     "',RF_R1Vrms='" & TestData.Test_RFVRMS(0) & "',RF_R1Freq='" & TestData.Test_RFFreq(0) &
                     "',RF_R2Vrms='" & TestData.Test_RFVRMS(1) & "',RF_R2Freq='" & TestData.Test_RFFreq(1) &
@@ -79,8 +79,8 @@ Partial Public Class Main_Form
                     Exit For
                 End If
                 DBCmd = "SELECT TestStep FROM " & TDTableNow & " WHERE PV_SN = '" & TestData.Test_Serial & "'"
-                Dim C As Short = Val(DBQueryScalar(DBCmd))
-                If C = processNum Then
+                Dim nowStep As Short = Val(DBQueryScalar(DBCmd))
+                If nowStep = processNum Then
                     chker = True
                     Exit For
                 End If
@@ -109,8 +109,8 @@ Partial Public Class Main_Form
         ''''''''''''''''''''''''''''''''
         ''HF 처리 
         DBCmd = "SELECT EXISTS(SELECT 1 FROM " & hfTableNow & " WHERE PV_SN='" & TestData.Test_Serial & "') AS A;"
-        Dim CHK As Boolean = DBQueryScalar(DBCmd)
-        If CHK = True Then
+        Dim isExist As Boolean = DBQueryScalar(DBCmd)
+        If isExist = True Then
             '기존의 시리얼 번호가 존재할경우 update 진행
             '바코드 데이터 포함
             DBCmd = "UPDATE " & hfTableNow & " SET " &
@@ -169,8 +169,8 @@ Partial Public Class Main_Form
                         Exit For
                     End If
                     DBCmd = "SELECT TestStep FROM " & TDTableNow & " WHERE PV_SN = '" & TestData.Test_Serial & "'"
-                    Dim C As String = DBQueryScalar(DBCmd)
-                    If Val(C) = processNum Then
+                    Dim nowStep As String = DBQueryScalar(DBCmd)
+                    If Val(nowStep) = processNum Then
                         chker = True
                         Exit For
                     End If
@@ -205,8 +205,8 @@ Partial Public Class Main_Form
         '##############################################################
         DBCmd = "SELECT EXISTS(SELECT 1 FROM " & hfTableNow & " WHERE PV_SN='" & TestData.Test_Serial & "') AS A;"
 
-        Dim CHK As Boolean = DBQueryScalar(DBCmd)
-        If CHK = True Then
+        Dim isExist As Boolean = DBQueryScalar(DBCmd)
+        If isExist = True Then
             '기존의 시리얼 번호가 존재할경우 update 진행
             '바코드 데이터 포함
             DBCmd = "UPDATE " & hfTableNow & " SET " &
@@ -246,8 +246,8 @@ Partial Public Class Main_Form
         '##############################################################
         DBCmd = "SELECT EXISTS(SELECT 1 FROM " & rfTableNow & " WHERE PV_SN='" & TestData.Test_Serial & "') AS A;"
 
-        CHK = DBQueryScalar(DBCmd)
-        If CHK = True Then
+        isExist = DBQueryScalar(DBCmd)
+        If isExist = True Then
             'MC, EP, RF span update
             DBCmd = "UPDATE " & rfTableNow & " SET TestDate='" & NowDate & "',TestTime='" & NowTime &
                     "',RF_R1Vrms='" & TestData.Test_RFVRMS(0) & "',RF_R1Freq='" & TestData.Test_RFFreq(0) &
