@@ -127,8 +127,7 @@ RunAbort:
         For retryCount As Integer = 0 To maxRetries
             txbWindow.AppendText($"JIG 종료 시도 {retryCount + 1}/{maxRetries + 1}" & vbNewLine)
 
-            Dim executeResult As Boolean = EndTest()
-            If executeResult = True Then
+            If EndTest() = True Then
                 txbWindow.AppendText($"JIG Serial Test End : FAIL (시도 {retryCount + 1})" & vbNewLine)
 
                 If retryCount < maxRetries Then
@@ -510,8 +509,7 @@ RunAbort:
             MsgBox("JIG ON_오류 발생 ! : " & ex.Message, MsgBoxStyle.Critical)
             Return True
         End Try
-        ' Nothing converts to False, which callers read as success.
-        Return Nothing
+        Return False
     End Function
     Private Function BatteryTest() As Boolean
         MeasureTimeFunc(True)

@@ -111,8 +111,6 @@ Module ScopeMoudule
             ErrStr = CheckInstrumentErrors()
             If ErrStr.Replace(" ", "") <> "" Then
                 DoQueryString = DoQueryString & " / " & ErrStr
-            Else
-                DoQueryString = DoQueryString
             End If
         Catch Ex As Exception
             DoQueryString = "VISA COM Error: " & vbCrLf & Err.Number & ", " & Err.Source & "," & Err.Description
