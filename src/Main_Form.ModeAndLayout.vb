@@ -368,8 +368,8 @@ EH:
             checkBoxEpUse.Checked = False
             checkBoxMcUse.Checked = False
 
-            ' ModelCode is escaped because it is concatenated into the SQL text. Item(0) to
-            ' Item(6) below depend on this column order.
+            ' ModelCode is escaped because it is concatenated into the SQL text.
+            ' sqlDataQuery(0) to sqlDataQuery(6) below depend on this column order.
             DBCmd = "SELECT DeviceTypeCode, CartTypeName, TDUseYn, HifuUseYn, RfUseYn, EpUseYn, McUseYn FROM " & ApplyModelInfoDB & " WHERE ModelCode = '" & MySqlHelper.EscapeString(ModelCode) & "' LIMIT 1"
             If DBQueryReader(DBCmd) Then
                 DeviceTypeCode = sqlDataQuery(0)
